@@ -1,0 +1,4 @@
+Partial Class frmFacturasE
+    Inherits RG.Controls.frmPlantilla
+
+End Class

@@ -1,0 +1,5 @@
+Public Class Actualizaciones
+
+    Public Property Archivos As List(Of Archivo)
+
+End Class

@@ -1,0 +1,35 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmPrincipal
+  Inherits SIO8Plantillas.frmPrincipal
+
+  'Form invalida a Dispose para limpiar la lista de componentes.
+  <System.Diagnostics.DebuggerNonUserCode()> _
+  Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+    If disposing AndAlso components IsNot Nothing Then
+      components.Dispose()
+    End If
+    MyBase.Dispose(disposing)
+  End Sub
+
+  'Requerido por el Diseñador de Windows Forms
+  Private components As System.ComponentModel.IContainer
+
+  'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+  'Se puede modificar usando el Diseñador de Windows Forms.  
+  'No lo modifique con el editor de código.
+  <System.Diagnostics.DebuggerStepThrough()> _
+  Private Sub InitializeComponent()
+    Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker
+    Me.SuspendLayout()
+    '
+    'frmPrincipal
+    '
+    Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+    Me.ClientSize = New System.Drawing.Size(950, 506)
+    Me.Name = "frmPrincipal"
+    Me.ResumeLayout(False)
+
+  End Sub
+  Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+
+End Class
