@@ -280,16 +280,16 @@ Public Class clsSQL
 
         RE = Nothing
         Try
-            SQLReader = cmd.ExecuteReader()
+            SQLReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             RE = SQLReader
             ' Detaches the parameters so the same _Parametros list can be attached to later
             ' commands.
             cmd.Parameters.Clear()
             cmd.Dispose()
         Catch ex As Exception
+            Desconectar()
             x.genera_excepcion("010", "Funcion: EjecutarSentencia", ex.Message)
         End Try
-        Desconectar()
 
         Return RE
 
@@ -652,13 +652,13 @@ Public Class clsOLEDB
         Dim RE As OleDbDataReader = Nothing
 
         Try
-            SQLReader = cmd.ExecuteReader()
+            SQLReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             RE = SQLReader
             cmd.Parameters.Clear()
         Catch ex As Exception
+            Desconectar()
             x.genera_excepcion("010", "Funcion: ObtieneDataReader", ex.Message)
         End Try
-        Desconectar()
 
         Return RE
 

@@ -1,0 +1,24 @@
+' The stand-in server: one ASP.NET Core program that stands in for the company's SOAP web services
+' (each one in its own file of this folder, with its data in Datos\), listening on 127.0.0.1.
+Imports Microsoft.AspNetCore.Builder
+Imports Microsoft.AspNetCore.Http
+Imports Microsoft.Extensions.DependencyInjection
+Imports SoapCore
+
+Module Program
+
+    ''' <summary>The folder of the data files the services load at start.</summary>
+    Public ReadOnly Property CarpetaDatos As String = IO.Path.Combine(AppContext.BaseDirectory, "Datos")
+
+    Sub Main(args As String())
+        Dim builder = WebApplication.CreateBuilder(args)
+        builder.Services.AddSoapCore()
+        ' Services: builder.Services.AddSingleton(Of IServicio, Servicio)() for each one.
+        Dim app = builder.Build()
+        Dim ab = CType(app, IApplicationBuilder)
+        ' Endpoints: ab.UseSoapEndpoint(Of IServicio)("/path/x.asmx", New SoapEncoderOptions(), SoapSerializer.XmlSerializer)
+        app.MapGet("/", Function() "StandIn")
+        app.Run()
+    End Sub
+
+End Module
