@@ -311,7 +311,7 @@ namespace Security
 			try
 			{
 				// The second address is tried only if this call throws.
-				ws.Url = "http://172.20.2.7/wsLanbeTo/wsLanbeto.asmx";
+				ws.Url = wsLanbeto.Settings.Default.Security_wsLanbeto_wsLanbeTo;
 				ws.EstaActivo();
 			}
 			catch (Exception ex)
@@ -319,7 +319,7 @@ namespace Security
 				ProjectData.SetProjectError(ex);
 				try
 				{
-					ws.Url = "http://172.20.2.44/wsLanbeTo/wsLanbeto.asmx";
+					ws.Url = wsLanbeto.Settings.Default.Security_wsLanbeto_wsLanbeTo_Respaldo;
 					ws.EstaActivo();
 				}
 				catch (Exception ex1)

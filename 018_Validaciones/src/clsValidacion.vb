@@ -13,7 +13,7 @@ Public Class clsValidacion
     ''' trip.
     ''' </summary>
     Public Shared Function ValidarVariable(ByVal Valor As Object, Modulo As String, Estilo As String) As clsResultado
-        Dim ObWs As New wsLanbeto.wsLanbeTo
+        Dim ObWs As New wsLanbeto.wsLanbeTo With {.Url = My.MySettings.Default.Validaciones_wsLanbeto_wsLanbeTo}
         Dim ListCampoEstilo() As wsLanbeto.clsCampoReestriccion
 
         ' A Nothing array from the service makes the For Each below throw. This method has no Try,

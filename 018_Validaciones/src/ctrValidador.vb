@@ -4,7 +4,7 @@ Imports System.Drawing
 
 Public Class ctrValidador
     Dim ListaControles As New List(Of clsConfigControl)
-    Dim ws As New wsLanbeto.wsLanbeTo
+    Dim ws As New wsLanbeto.wsLanbeTo With {.Url = My.MySettings.Default.Validaciones_wsLanbeto_wsLanbeTo}
     ' Reglas admisibles para cada campo
     Dim Estilos() As clsCampoReestriccion
     Dim CamposCargados As Boolean = False

@@ -14,9 +14,13 @@ Module Program
         Dim builder = WebApplication.CreateBuilder(args)
         builder.Services.AddSoapCore()
         ' Services: builder.Services.AddSingleton(Of IServicio, Servicio)() for each one.
+        builder.Services.AddSingleton(Of IwsLanbeTo, wsLanbeToStandIn)()
+        builder.Services.AddSingleton(Of wsFactura.IwsFactura, wsFactura.ServicioFactura)()
         Dim app = builder.Build()
         Dim ab = CType(app, IApplicationBuilder)
         ' Endpoints: ab.UseSoapEndpoint(Of IServicio)("/path/x.asmx", New SoapEncoderOptions(), SoapSerializer.XmlSerializer)
+        ab.UseSoapEndpoint(Of IwsLanbeTo)("/wsLanbeTo/wsLanbeto.asmx", New SoapEncoderOptions(), SoapSerializer.XmlSerializer)
+        ab.UseSoapEndpoint(Of wsFactura.IwsFactura)("/FacturacionServices/wsFacturacion.asmx", New SoapEncoderOptions(), SoapSerializer.XmlSerializer)
         app.MapGet("/", Function() "StandIn")
         app.Run()
     End Sub

@@ -26,7 +26,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://172.20.2.7/wsLanbeto/wssimga.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:5080/wsLanbeTo/wsLanbeto.asmx")>  _
         Public ReadOnly Property Validaciones_wsLanbeto_wsLanbeTo() As String
             Get
                 Return CType(Me("Validaciones_wsLanbeto_wsLanbeTo"),String)
