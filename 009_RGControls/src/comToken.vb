@@ -34,10 +34,15 @@ Public Class comToken : Inherits SerialPort
         With Me
             .Handshake = Handshake.None
             .ReadBufferSize = 24
-            .DiscardNull = False
             .WriteBufferSize = 4
-            ' DataReceived fires once two bytes are waiting.
-            .ReceivedBytesThreshold = 2
+            ' Mono's SerialPort does not implement these two settings; there their defaults
+            ' (False and 1) stand.
+            Try
+                .DiscardNull = False
+                ' DataReceived fires once two bytes are waiting.
+                .ReceivedBytesThreshold = 2
+            Catch ex As NotImplementedException
+            End Try
             .RtsEnable = True
             .BaudRate = 57600
             .DataBits = 8

@@ -19,6 +19,7 @@ Public Class ctrBarraMenusDinamico
         InitializeComponent()
         ' Menu items are built once here. The *Visible properties only show or hide them.
         CargaOpcionesMenu()
+        AddHandler btn1.ClickBoton, AddressOf ClickBtn1
     End Sub
     Event ClickBoton(Nombre As String)
     Private Sub ClickOpcion(sender As Object, e As EventArgs)
@@ -219,7 +220,6 @@ Public Class ctrBarraMenusDinamico
                     btn1.Imagen = Nothing
                     btn1.Color = Me.BackColor
                     btn1.ColorLetras = _colorletras
-                    AddHandler btn1.ClickBoton, AddressOf ClickBtn1
                     TableLayoutPanel1.Controls.Add(btn1, 0, 0)
                     bandera = True
                     Dim Opcion As New ToolStripMenuItem

@@ -93,8 +93,8 @@ Public Class ctrGrid
                 _DataSource = New Data.DataTable
 
                 ' The table is copied so that adding the Index column does not change the caller's
-                ' table.
-                _DataSource = Value.Copy
+                ' table. Nothing clears the grid (an empty table).
+                _DataSource = If(Value Is Nothing, New Data.DataTable, Value.Copy)
 
                 ' The grid is unbound and its columns cleared, so the old image column and
                 ' generated columns do not stay after a rebind.

@@ -199,6 +199,15 @@ Public Class frmPlantilla
     Public Sub QuitarBotones()
         CtrBarraMenus1.QuitarBotones()
     End Sub
+    ''' <summary>
+    ''' The backdrop left by ModShared.MostrarPopUp, which the window disposes when it is done. As a
+    ''' member of the window it is found before ModGeneral's Fondo enum.
+    ''' </summary>
+    Protected ReadOnly Property fondo As Form
+        Get
+            Return ModShared.FondoPopUp
+        End Get
+    End Property
     Public Property Conexion As clsConexion Implements intForm.Conexion
         Get
             Return _Conexion
