@@ -22,6 +22,17 @@ Public Interface IwsLanbeTo
     <OperationContract> Sub MarcarError(MD5 As String, Maquina As String, Tipo As String, DescErrores As String)
     <OperationContract> Sub QuitarProcesando(MD5 As String, Maquina As String, Tipo As String)
     <OperationContract> Sub MarcarReinstalar(MD5 As String, Maquina As String, Tipo As String)
+    ' Users, modules and special permissions (006 SIO8Permisos)
+    <OperationContract> Function BuscarUsuario(Tipo As Integer, Valor As String) As Usuario()
+    <OperationContract> Function ObtenerTodosModulosLike(Nombre As String) As Modulos()
+    <OperationContract> Function ValidaModulo(Modulo As String) As Boolean
+    <OperationContract> Function ObtenerTiposPermisosEspeciales(Modulo As String) As TipoPermisoEspecial()
+    <OperationContract> Sub GuardarTiposPermisosEspeciales(Tipos As TipoPermisoEspecial())
+    <OperationContract> Sub GuardarPermisosEspeciales(Permisos As PermisosEspeciales)
+    ' Sign-in, the user's modules and header (LanbeTo launcher)
+    <OperationContract> Function ObtenerLogin(Usuario As String, Password As String) As Usuario
+    <OperationContract> Function ObtenerModulos(Usuario As String) As Modulos()
+    <OperationContract> Function Datos(Usuario As String) As Dato
 End Interface
 
 ''' <summary>The contents of Datos\wsLanbeTo.xml: one list per table (add a table here and in the file).</summary>
@@ -136,17 +147,17 @@ Public Class wsLanbeToStandIn
         Return D.RutasActualizaciones.ToArray()
     End Function
 
-    ''' <summary>Every published update.</summary>
+    ''' <summary>What the calling machine still has to install. The stand-in listens on 127.0.0.1 only,
+    ''' so the caller is this machine.</summary>
     Public Function ObtenerActualizaciones() As Actualizacion() Implements IwsLanbeTo.ObtenerActualizaciones
-        SyncLock Candado
-            Return D.Actualizaciones.Select(Function(a) ConEstado(a.Actualizacion, "")).ToArray()
-        End SyncLock
+        Return ObtenerActualizacionesV2(Environment.MachineName)
     End Function
 
-    ''' <summary>What the machine still has to install (not installed, or marked for reinstall).</summary>
+    ''' <summary>What the machine still has to install: neither installed nor failed (MarcarReinstalar
+    ''' lists an item again).</summary>
     Public Function ObtenerActualizacionesV2(Maquina As String) As Actualizacion() Implements IwsLanbeTo.ObtenerActualizacionesV2
         SyncLock Candado
-            Return DeLaMaquina(Maquina).Where(Function(a) Not a.Instalado).ToArray()
+            Return DeLaMaquina(Maquina).Where(Function(a) Not a.Instalado AndAlso Not a.Errores).ToArray()
         End SyncLock
     End Function
 
@@ -203,6 +214,88 @@ Public Class wsLanbeToStandIn
             e.Instalado = False : e.Descargado = False : e.Procesando = False : e.Errores = False : e.DescErrores = Nothing
         End SyncLock
     End Sub
+
+    ' --- Users, modules and special permissions (006 SIO8Permisos) ---
+
+    ''' <summary>Tipo 0: users whose user name or full name contains Valor; any other Tipo: the user named Valor.</summary>
+    Public Function BuscarUsuario(Tipo As Integer, Valor As String) As Usuario() Implements IwsLanbeTo.BuscarUsuario
+        Dim v = If(Valor, "")
+        SyncLock Candado
+            If Tipo = 0 Then
+                Return D.Usuarios.Where(Function(u) (u.Usuario1 & " " & u.Nombre & " " & u.AppPat & " " & u.AppMat).
+                    IndexOf(v, StringComparison.OrdinalIgnoreCase) >= 0).ToArray()
+            End If
+            Return D.Usuarios.Where(Function(u) String.Equals(u.Usuario1, v, StringComparison.OrdinalIgnoreCase)).ToArray()
+        End SyncLock
+    End Function
+
+    Public Function ObtenerTodosModulosLike(Nombre As String) As Modulos() Implements IwsLanbeTo.ObtenerTodosModulosLike
+        SyncLock Candado
+            Return D.ListaModulos.Where(Function(m) m.Nombre.IndexOf(If(Nombre, ""), StringComparison.OrdinalIgnoreCase) >= 0).ToArray()
+        End SyncLock
+    End Function
+
+    Public Function ValidaModulo(Modulo As String) As Boolean Implements IwsLanbeTo.ValidaModulo
+        SyncLock Candado
+            Return D.ListaModulos.Any(Function(m) String.Equals(m.Nombre, Modulo, StringComparison.OrdinalIgnoreCase))
+        End SyncLock
+    End Function
+
+    Public Function ObtenerTiposPermisosEspeciales(Modulo As String) As TipoPermisoEspecial() Implements IwsLanbeTo.ObtenerTiposPermisosEspeciales
+        SyncLock Candado
+            Return D.TiposPermisosEspeciales.Where(Function(t) t.Modulo = Modulo).ToArray()
+        End SyncLock
+    End Function
+
+    ''' <summary>The types sent replace the whole catalogue of each module they name.</summary>
+    Public Sub GuardarTiposPermisosEspeciales(Tipos As TipoPermisoEspecial()) Implements IwsLanbeTo.GuardarTiposPermisosEspeciales
+        Dim lista = If(Tipos, New TipoPermisoEspecial() {})
+        SyncLock Candado
+            Dim modulos = lista.Select(Function(t) t.Modulo).Distinct().ToList()
+            D.TiposPermisosEspeciales.RemoveAll(Function(t) modulos.Contains(t.Modulo))
+            D.TiposPermisosEspeciales.AddRange(lista)
+        End SyncLock
+    End Sub
+
+    ''' <summary>Replaces the user's set in the module; each permission takes its type's Descripcion.</summary>
+    Public Sub GuardarPermisosEspeciales(Permisos As PermisosEspeciales) Implements IwsLanbeTo.GuardarPermisosEspeciales
+        SyncLock Candado
+            D.ListaPermisosEspeciales.RemoveAll(Function(x) x.Modulo = Permisos.Modulo AndAlso x.Usuario = Permisos.Usuario)
+            Dim lista = If(Permisos.Permisos, New TipoPermiso() {})
+            For Each p In lista
+                Dim t = D.TiposPermisosEspeciales.FirstOrDefault(Function(x) x.Modulo = Permisos.Modulo AndAlso x.ID = p.Id)
+                If t IsNot Nothing Then p.Descripcion = t.Descripcion
+            Next
+            Permisos.Permisos = lista
+            D.ListaPermisosEspeciales.Add(Permisos)
+        End SyncLock
+    End Sub
+
+    ' --- Sign-in, the user's modules and header (LanbeTo launcher) ---
+
+    ''' <summary>The active user with that name and password; Nothing refuses the sign-in.</summary>
+    Public Function ObtenerLogin(Usuario As String, Password As String) As Usuario Implements IwsLanbeTo.ObtenerLogin
+        SyncLock Candado
+            Return D.Usuarios.FirstOrDefault(Function(u) u.Usuario1 = Usuario AndAlso u.Password = Password AndAlso u.Activo)
+        End SyncLock
+    End Function
+
+    ''' <summary>The active modules given to the user in ModulosUsuario, by Orden.</summary>
+    Public Function ObtenerModulos(Usuario As String) As Modulos() Implements IwsLanbeTo.ObtenerModulos
+        SyncLock Candado
+            Dim suyos = D.ModulosUsuario.Where(Function(x) x.Usuario = Usuario).Select(Function(x) x.Modulo).ToList()
+            Return D.ListaModulos.Where(Function(m) m.Activo AndAlso suyos.Contains(m.Nombre)).OrderBy(Function(m) m.Orden).ToArray()
+        End SyncLock
+    End Function
+
+    ''' <summary>The header of the user's shell: full name, user name, mail and photo.</summary>
+    Public Function Datos(Usuario As String) As Dato Implements IwsLanbeTo.Datos
+        SyncLock Candado
+            Dim u = D.Usuarios.FirstOrDefault(Function(x) x.Usuario1 = Usuario)
+            If u Is Nothing Then Return Nothing
+            Return New Dato With {.Dato1 = u.Nombre & " " & u.AppPat & " " & u.AppMat, .Dato2 = u.Usuario1, .Dato3 = u.Correo, .Imagen = u.Foto}
+        End SyncLock
+    End Function
 
     Private Function Estado(MD5 As String, Maquina As String, Tipo As String, Crear As Boolean) As EstadoActualizacion
         Dim e = D.Estados.FirstOrDefault(Function(x) x.MD5 = MD5 AndAlso x.Maquina = Maquina AndAlso x.Tipo = Tipo)
