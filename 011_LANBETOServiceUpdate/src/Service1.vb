@@ -88,11 +88,11 @@ Public Class Service1
 
     Private Sub DetectaServicio()
         Try
-            ws.Url = "http://172.20.2.7/wsLanbeTo/wsLanbeto.asmx"
+            ws.Url = My.Settings.LANBETO_Service_Update_ServicioWeb_wsLanbeTo
             ws.EstaActivo()
         Catch ex As Exception
             Try
-                ws.Url = "http://172.20.2.44/wsLanbeTo/wsLanbeto.asmx"
+                ws.Url = My.Settings.LANBETO_Service_Update_ServicioWeb_wsLanbeTo_Respaldo
                 ws.EstaActivo()
             Catch ex2 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web")
@@ -102,7 +102,8 @@ Public Class Service1
 
     Public Sub CargarConfiguracion()
 
-        Segundos = leerXml(AppDomain.CurrentDomain.BaseDirectory & "Config.xml", "/Configuracion/Segundos")
+        ' Under mono-service the base directory has no closing separator, so the path is combined.
+        Segundos = leerXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Config.xml"), "/Configuracion/Segundos")
 
         ListaRutas = New List(Of Archivos)
         Dim obj As Archivos

@@ -2,7 +2,6 @@ Imports System.Threading
 Imports RG.Functions
 
 Public Class Form1
-    Dim ws As New ServicioWeb.wsLanbeTo
 
     Private TotalActualizaciones As Integer
     Private ActualizacionesProcesadas As Integer
@@ -12,11 +11,11 @@ Public Class Form1
         ' EstaActivo only probes the server. Any exception switches ws to the backup URL, and if
         ' that also fails the exception leaves Load before anything below runs.
         Try
-            ws.Url = "http://172.20.2.7/wsLanbeTo/wsLanbeto.asmx"
+            ws.Url = My.Settings.UpdateSystem_ServicioWeb_wsLanbeTo
             ws.EstaActivo()
         Catch ex As Exception
             Try
-                ws.Url = "http://172.20.2.44/wsLanbeTo/wsLanbeto.asmx"
+                ws.Url = My.Settings.UpdateSystem_ServicioWeb_wsLanbeTo_Respaldo
                 ws.EstaActivo()
             Catch ex1 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web")
@@ -35,12 +34,21 @@ Public Class Form1
                 archivo.Internet = ruta.Internet
                 rutas.Add(archivo)
             Next
+            ListaRutas = rutas
 
             Dim i As Integer = 0
-            ' Each pending update adds one auto-sized row and one to TotalActualizaciones, and
-            ' holds the UI thread for 500 ms, so 4 updates delay the panel by 2 seconds.
+            ' Each pending update adds one auto-sized row, with a usrArchivo that installs it, and
+            ' one to TotalActualizaciones, and holds the UI thread for 500 ms, so 4 updates delay
+            ' the panel by 2 seconds.
             For Each act As ServicioWeb.Actualizacion In ws.ObtenerActualizaciones
                 panelArchivos.RowStyles.Add(New RowStyle(SizeType.AutoSize))
+                Dim usr As New usrArchivo
+                usr.ListaActualizaciones = New ServicioWeb.Actualizacion() {act}
+                usr.Anchor = AnchorStyles.Left Or AnchorStyles.Right
+                AddHandler usr.Completa, AddressOf ActCompleta
+                AddHandler usr.MarcoError, AddressOf ErrArchivo
+                panelArchivos.Controls.Add(usr, 0, i)
+                usr.Iniciar()
                 i += 1
                 TotalActualizaciones += 1
                 System.Threading.Thread.Sleep(500)

@@ -19,6 +19,11 @@ Public Class usrArchivo
         Property Critica As Boolean
     End Structure
 
+    ''' <summary>An update of the list installed, for the window that holds this panel.</summary>
+    Public Event Completa(ByVal sender As Object)
+    ''' <summary>An update of the list that failed, with the reason.</summary>
+    Public Event MarcoError(ByVal sender As Object, ByVal err As String)
+
     Private ActualizacionesProcesadas As Integer
     Private ActualizacionesProcesando As Integer
     Private CantidadActualizaciones As Integer
@@ -162,11 +167,13 @@ Public Class usrArchivo
         ws.MarcarError(sender.md5, sender.maquina, sender.tipo, err)
         ws.QuitarProcesando(sender.md5, sender.maquina, sender.tipo)
         FLogs.Escribe("Error #600:" & err, FLogs.TipoLogEnum.Errores)
+        RaiseEvent MarcoError(sender, err)
     End Sub
 
     Private Sub ActCompleta(Sender As Object)
         ActualizacionesProcesadas += 1
         FLogs.Escribe("Actualizacion Correcta: " & Sender.nombre, FLogs.TipoLogEnum.Info)
+        RaiseEvent Completa(Sender)
     End Sub
 
     Private Sub ActProcesando(Sender As Object)

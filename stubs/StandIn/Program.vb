@@ -16,11 +16,15 @@ Module Program
         ' Services: builder.Services.AddSingleton(Of IServicio, Servicio)() for each one.
         builder.Services.AddSingleton(Of IwsLanbeTo, wsLanbeToStandIn)()
         builder.Services.AddSingleton(Of wsFactura.IwsFactura, wsFactura.ServicioFactura)()
+        builder.Services.AddSingleton(Of wsMonitorInternet.IService1, wsMonitorInternet.Service1StandIn)()
         Dim app = builder.Build()
         Dim ab = CType(app, IApplicationBuilder)
         ' Endpoints: ab.UseSoapEndpoint(Of IServicio)("/path/x.asmx", New SoapEncoderOptions(), SoapSerializer.XmlSerializer)
         ab.UseSoapEndpoint(Of IwsLanbeTo)("/wsLanbeTo/wsLanbeto.asmx", New SoapEncoderOptions(), SoapSerializer.XmlSerializer)
         ab.UseSoapEndpoint(Of wsFactura.IwsFactura)("/FacturacionServices/wsFacturacion.asmx", New SoapEncoderOptions(), SoapSerializer.XmlSerializer)
+        ab.UseSoapEndpoint(Of wsMonitorInternet.IService1)("/wsMonitorInternet/Service1.asmx", New SoapEncoderOptions(), SoapSerializer.XmlSerializer)
+        ' wsLanbeTo's update files (its download route), from Datos\Actualizaciones
+        ab.UseStaticFiles(New StaticFileOptions With {.FileProvider = New Microsoft.Extensions.FileProviders.PhysicalFileProvider(IO.Path.Combine(CarpetaDatos, "Actualizaciones")), .RequestPath = "/Actualizaciones", .ServeUnknownFileTypes = True})
         app.MapGet("/", Function() "StandIn")
         app.Run()
     End Sub
