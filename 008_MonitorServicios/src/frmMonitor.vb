@@ -48,7 +48,7 @@ Public Class frmMonitor
         obj.StartPosition = FormStartPosition.CenterParent
         ' The service is authenticated and the panels are loaded only after an OK login with a
         ' non-empty Usuario. Otherwise the form stays open but inert.
-        If obj.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If obj.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             If Usuario <> "" Then
                 Dim au As New wsMonitorInternet.Authentication
                 au.User = "admin"

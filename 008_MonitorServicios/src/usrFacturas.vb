@@ -100,7 +100,7 @@ Public Class usrFacturas
         LinkTotal.Name = RazonSocial
         LinkTotal.Text = Total
         LinkTotal.Anchor = AnchorStyles.Left Or AnchorStyles.Right
-        LinkTotal.TextAlign = ContentAlignment.MiddleCenter
+        ' No centred TextAlign: Mono's LinkLabel draws nothing when its text is centred in a wider box.
         LinkTotal.Font = New Font("Arial Rounded MT Bold", 18)
         LinkTotal.Margin = New Padding(0)
         LinkTotal.Padding = New Padding(0)

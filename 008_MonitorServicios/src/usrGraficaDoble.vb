@@ -7,12 +7,27 @@ Public Class usrGraficaDoble
     Dim dt2 As DataTable
     Dim dt3 As DataTable
     ''' <summary>
+    ''' Mono's System.Windows.Forms.DataVisualization does not implement the Chart (its BeginInit throws
+    ''' NotImplementedException). There the control shows its titles in a label instead of the chart.
+    ''' </summary>
+    Dim SinGrafica As Label
+
+    Public Sub New()
+        Try
+            InitializeComponent()
+        Catch ex As NotImplementedException
+            SinGrafica = New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter, .Text = "Gráfica no disponible en Mono"}
+            Controls.Add(SinGrafica)
+        End Try
+    End Sub
+    ''' <summary>
     ''' Expects at least four tables. Tables 0 to 2 feed the three pies by row, column 0 as the
     ''' legend text and column 1 as the count. Table 3 feeds Series4 through its TIPO and CANT
     ''' columns.
     ''' </summary>
     Public WriteOnly Property Datos() As DataSet
         Set(ByVal value As DataSet)
+            If SinGrafica IsNot Nothing Then Exit Property
             Call CargaDatos(value.Tables(0))
             Call CargaDatos2(value.Tables(1))
             Call CargaDatos3(value.Tables(2))
@@ -69,15 +84,18 @@ Public Class usrGraficaDoble
     End Sub
     Public WriteOnly Property Titulo() As String
         Set(ByVal value As String)
+            If SinGrafica IsNot Nothing Then SinGrafica.Text = value & vbCrLf & "(Gráfica no disponible en Mono)" : Exit Property
             Chart1.Titles("Title1").Text = value
         End Set
     End Property
     Public WriteOnly Property Titulo2() As String
         Set(ByVal value As String)
+            If SinGrafica IsNot Nothing Then SinGrafica.Text = SinGrafica.Text.Replace("(Gráfica", value & vbCrLf & "(Gráfica") : Exit Property
             Chart1.Titles("Title2").Text = value
         End Set
     End Property
     Private Sub usrGrafica_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If SinGrafica IsNot Nothing Then Exit Sub
         Chart1.Series("Series1")("PieLabelStyle") = "Outside"
     End Sub
 

@@ -102,6 +102,10 @@ Public Class usrServiceV2
     ''' waiting for the next poll. Any Servers value other than Server1 updates the second server.
     ''' </summary>
     Private Sub CambioEstado(Estado As wsMonitorInternet.Estados, Server As wsMonitorInternet.Servers)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of wsMonitorInternet.Estados, wsMonitorInternet.Servers)(AddressOf CambioEstado), Estado, Server)
+            Exit Sub
+        End If
         If Server = wsMonitorInternet.Servers.Server1 Then
             _Estado1 = Estado
         Else
