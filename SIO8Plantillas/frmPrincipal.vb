@@ -115,7 +115,9 @@ Public Class frmPrincipal
         Boton.Seleccionado = Seleccionado
         Boton.Visible = Visible
         Control.Dock = DockStyle.Fill
-        Control.Visible = False
+        ' La opción marcada como seleccionada se muestra desde que se agrega.
+        Control.Visible = Seleccionado
+        If Seleccionado Then OpcionActual = Opciones.Count
         PanelOpciones.Controls.Add(Control)
         Opciones.Add(Control)
         BotonesOpcion.Add(Boton)

@@ -71,11 +71,11 @@ Module ModGlobal
     ''' </summary>
     Public Sub ValidaServicio()
         Try
-            ws.Url = "http://172.20.2.7/FidelidadServices/wsFidelidad.asmx"
+            ws.Url = My.Settings.SIO8Fidelidad_wsFidelidad_wsFidelidad
             ws.EstaActivo()
         Catch ex As Exception
             Try
-                ws.Url = "http://172.20.2.44/FidelidadServices/wsFidelidad.asmx"
+                ws.Url = My.Settings.SIO8Fidelidad_wsFidelidad_wsFidelidad_Respaldo
                 ws.EstaActivo()
             Catch ex2 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web Facturacion")

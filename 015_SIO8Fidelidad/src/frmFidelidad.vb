@@ -225,6 +225,7 @@ Public Class frmFidelidad
 
             If Permiso1 = True Then
                 Me.AgregarOpcion(Saldo, True, "", My.Resources.animation1, My.Resources.animation, True)
+                AddHandler RS232.DatoRecibido, AddressOf Saldo.RS232_DatoRecibido
             Else
                 Me.AgregarOpcion(Saldo, False, "", Nothing, Nothing, False)
             End If
@@ -240,6 +241,9 @@ Public Class frmFidelidad
                 Me.AgregarOpcion(NuevoCanje, False, "", Nothing, Nothing, False)
                 AddHandler NuevoCanje.Mensaje, AddressOf MuestraMensaje
                 AddHandler NuevoCanje.Imprime, AddressOf Imprime
+                AddHandler RS232.DatoRecibido, AddressOf NuevoCanje.RS232_DatoRecibido
+            Else
+                Me.AgregarOpcion(NuevoCanje, False, "", Nothing, Nothing, False)
             End If
 
             If Permiso4 = True Then
@@ -394,11 +398,22 @@ Public Class frmFidelidad
 #End Region
 
 #Region " Metodos Personalizados "
+    Public Sub EstadoInicio1()
+        QuitarBotones()
+        AgregarBoton("Cancelar", My.Resources.close, Nothing)
+        Saldo.Inicio()
+    End Sub
     Public Sub EstadoInicio2()
         QuitarBotones()
         AgregarBoton("Consultar", My.Resources.zoom__2_, Nothing)
         AgregarBoton("Nuevo", My.Resources.document, Nothing)
         Canjes.Inicio()
+    End Sub
+    Public Sub EstadoInicio3()
+        QuitarBotones()
+        AgregarBoton("Cancelar", My.Resources.close, Nothing)
+        AgregarBoton("Guardar", My.Resources.save__2_, Nothing)
+        NuevoCanje.Inicio()
     End Sub
     Public Sub EstadoInicio4()
         QuitarBotones()
