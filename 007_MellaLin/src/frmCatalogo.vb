@@ -107,7 +107,7 @@ Public Class frmCatalogo
       obtener_archivos_konesh("pdf")
       ' This path must match the name written by obtener_archivos_konesh, serie followed by note
       ' number, e.g. serie "A" and note "15" give A15.pdf.
-      System.Diagnostics.Process.Start("explorer.exe", "C:\GalnodorSystem\Temporales\" & serieNota & NumeroNota & "." & LCase("pdf"))
+      AbrirDocumento(IO.Path.Combine(CarpetaTemporales(), serieNota & NumeroNota & "." & LCase("pdf")))
       Return True
 
     Catch ex As Exception
@@ -122,17 +122,17 @@ Public Class frmCatalogo
   ''' Returns True once at least one byte was saved; network errors are thrown to the caller.
   ''' </summary>
   Public Function obtener_archivos_konesh(tipo As String)
-    Dim direccion As String = String.Format("http://203.0.113.10:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}", empresa.RFCEmpresa, serieNota, NumeroNota, UCase(tipo))
+    Dim direccion As String = String.Format(My.Settings.MellaLin_PortalDocumentos & "?rfcemisor={0}&serie={1}&folio={2}&tipo={3}", empresa.RFCEmpresa, serieNota, NumeroNota, UCase(tipo))
     Dim wReqNC As System.Net.HttpWebRequest = System.Net.WebRequest.Create(direccion)
     wReqNC.Method = "GET" '"POST/GET" 
     wReqNC.Timeout = 3600000 'El Timeout de la petición de una hora
-    direccion = String.Format("http://203.0.113.10:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}", empresa.RFCEmpresa, serieNota, NumeroNota, UCase(tipo))
+    direccion = String.Format(My.Settings.MellaLin_PortalDocumentos & "?rfcemisor={0}&serie={1}&folio={2}&tipo={3}", empresa.RFCEmpresa, serieNota, NumeroNota, UCase(tipo))
     wReqNC = System.Net.WebRequest.Create(direccion)
     wReqNC.Method = "GET" '"POST/GET" 
     wReqNC.Timeout = 3600000 'El Timeout de la petición de una hora
     Using wRespNC As System.Net.HttpWebResponse = wReqNC.GetResponse()
       Using sWRNC As System.IO.Stream = wRespNC.GetResponseStream()
-        Using fs As FileStream = New FileStream("C:\GalnodorSystem\Temporales\" & serieNota & NumeroNota & "." & LCase(tipo), FileMode.Create)
+        Using fs As FileStream = New FileStream(IO.Path.Combine(CarpetaTemporales(), serieNota & NumeroNota & "." & LCase(tipo)), FileMode.Create)
           ' The buffer holds a single byte, so every Read call copies at most one byte into the
           ' file.
           Dim bytes As Byte() = New Byte() {CByte(255)}

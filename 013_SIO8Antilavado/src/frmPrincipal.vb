@@ -38,7 +38,7 @@ Public Class frmPrincipal
           ' Config must already be non-null here, or this throws and only the log below records
           ' it.
           Config.Paths = New clsPaths
-          Config.Paths.PathReportes = "C:\GalnodorSystem\Reportes\"
+          Config.Paths.PathReportes = My.Settings.RutaReportes
           If GuardarConfiguracion(Of Configuracion)(RutaXml, Config) Then
             Config = ObtieneConfiguracion(Of Configuracion)(RutaXml)
           End If

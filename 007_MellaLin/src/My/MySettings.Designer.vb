@@ -21,7 +21,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://172.20.2.44/wsWelridor/Service1.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:5080/wsWelridor/Service1.asmx")>  _
         Public ReadOnly Property MellaLin_wsWelridor_Service1() As String
             Get
                 Return CType(Me("MellaLin_wsWelridor_Service1"),String)
@@ -31,7 +31,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://172.20.2.44/FacturacionServices/wsFacturacion.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:5080/FacturacionServices/wsFacturacion.asmx")>  _
         Public ReadOnly Property MellaLin_wsFactura_wsFactura() As String
             Get
                 Return CType(Me("MellaLin_wsFactura_wsFactura"),String)
