@@ -290,4 +290,27 @@ Namespace wsFactura
         Public Property Excepcion As String
     End Class
 
+    ' --- Credit invoices of 005 DalmeVel ---
+
+    ''' <summary>A line of the Envios list (ListaFacturaCreditos).</summary>
+    <System.Serializable(), XmlType([Namespace]:="http://tempuri.org/")>
+    Partial Public Class FacturaCredito
+        Public Property LetraFolio As String
+        Public Property NoFactura As Integer
+        Public Property Fecha As Date
+        Public Property RFC As String
+        Public Property NombreFiscal As String
+        Public Property Total As Decimal
+        Public Property RFCEmpresa As String
+    End Class
+
+    ''' <summary>A saved invoice as printed (ObtieneDatosFacturaImp).</summary>
+    <System.Serializable(), XmlType([Namespace]:="http://tempuri.org/")>
+    Partial Public Class FacturaImpresion
+        Public Property NoFactura As Integer
+        Public Property Fecha As Date
+        Public Property Encabezado As FacturaEnc
+        Public Property Detalle As FacturaDet()
+    End Class
+
 End Namespace

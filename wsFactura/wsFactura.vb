@@ -104,6 +104,18 @@ Namespace wsFactura
             Return CType(Me.Invoke("ListaCiudades", New Object() {})(0), Ciudad())
         End Function
 
+        ''' <summary>Payment types (Clave = ID, Valor = name), for 012's frmPopUpGuardaFactura.</summary>
+        <SoapDocumentMethod("http://tempuri.org/ListaTipos", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ListaTipos() As CatalogoGenerico()
+            Return CType(Me.Invoke("ListaTipos", New Object() {})(0), CatalogoGenerico())
+        End Function
+
+        ''' <summary>Banks (Clave = ID, Valor = name), for 012's frmPopUpGuardaFactura.</summary>
+        <SoapDocumentMethod("http://tempuri.org/ObtenerBancos", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ObtenerBancos() As CatalogoGenerico()
+            Return CType(Me.Invoke("ObtenerBancos", New Object() {})(0), CatalogoGenerico())
+        End Function
+
         <SoapDocumentMethod("http://tempuri.org/ObtenerAviso", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
         Public Function ObtenerAviso() As String
             Return CType(Me.Invoke("ObtenerAviso", New Object() {})(0), String)
@@ -278,6 +290,18 @@ Namespace wsFactura
         Public Sub RegistrarMovimientos(ByVal usuario As String, ByVal movimiento As String, ByVal xml As String)
             Me.Invoke("RegistrarMovimientos", New Object() {usuario, movimiento, xml})
         End Sub
+
+        ' --- Credit invoices of 005 DalmeVel: the Envios list and the print data ---
+
+        <SoapDocumentMethod("http://tempuri.org/ListaFacturaCreditos", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ListaFacturaCreditos(ByVal noEstacion As Integer, ByVal fechaInicial As Date, ByVal fechaFinal As Date, ByVal folioInicial As Integer, ByVal folioFinal As Integer, ByVal serie As String, ByVal rfc As String) As FacturaCredito()
+            Return CType(Me.Invoke("ListaFacturaCreditos", New Object() {noEstacion, fechaInicial, fechaFinal, folioInicial, folioFinal, serie, rfc})(0), FacturaCredito())
+        End Function
+
+        <SoapDocumentMethod("http://tempuri.org/ObtieneDatosFacturaImp", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ObtieneDatosFacturaImp(ByVal noFactura As Integer, ByVal letraFolio As String, ByVal rfcEmpresa As String) As FacturaImpresion
+            Return CType(Me.Invoke("ObtieneDatosFacturaImp", New Object() {noFactura, letraFolio, rfcEmpresa})(0), FacturaImpresion)
+        End Function
 
     End Class
 

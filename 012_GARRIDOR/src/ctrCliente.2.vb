@@ -163,6 +163,7 @@ Partial Public Class ctrCliente
         ' the extra data and shows the service's message and exception text.
         If r.Codigo = 0 Then
             NumeroFactura = CInt(r.NoFactura)
+            NCliente.ID = r.NoFactura
             If dgDirecciones.Rows.Count > 2 Then
                 ' The upper bound Count - 3 gives one slot per grid row from 1 to Count - 2. For
                 ' example, with 5 rows, rows 1 to 3 fill slots 0 to 2, row 0 was already sent with

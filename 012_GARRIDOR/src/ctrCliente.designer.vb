@@ -356,13 +356,14 @@ Partial Class ctrCliente
         'dgDirecciones
         '
         Me.dgDirecciones.AllowUserToDeleteRows = False
-        Me.dgDirecciones.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgDirecciones.BackgroundColor = System.Drawing.Color.White
         Me.dgDirecciones.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.dgDirecciones.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.None
         Me.dgDirecciones.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
         Me.dgDirecciones.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgDirecciones.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colCalle, Me.colNoExt, Me.colNoInt, Me.colColonia, Me.colCP, Me.colID, Me.colCiudad, Me.colBuscar, Me.colIDDIR})
+        ' Set after the columns: Mono's grid sizes the new row's missing cells while columns are added.
+        Me.dgDirecciones.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgDirecciones.Dock = System.Windows.Forms.DockStyle.Top
         Me.dgDirecciones.Location = New System.Drawing.Point(4, 24)
         Me.dgDirecciones.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)

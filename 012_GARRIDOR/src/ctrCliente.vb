@@ -33,7 +33,6 @@ Partial Public Class ctrCliente
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button6 As System.Windows.Forms.Button
 
-    Private Property ws As wsFactura.wsFactura
     Private CollapsePanel3 As RG.Controls.usrCollapsePanel
     Private CollapsePanel5 As RG.Controls.usrCollapsePanel
 
@@ -61,42 +60,13 @@ Partial Public Class ctrCliente
     Private NuevoCliente As Boolean
 
     ''' <summary>
-    ''' These Boolean auto-properties all default to False. A host that never sets them gets False
-    ''' for every permission and switch.
+    ''' The backdrop that ModShared.MostrarPopUp left behind, which the pop-up handlers dispose.
     ''' </summary>
-    Public Property PermisoAgregarCliente As Boolean
-
-    Public Property PermisoBuscarCliente As Boolean
-
-    Public Property HabilitaDatosCliente As Boolean
-
-    Public Property HabilitaDatosVales As Boolean
-
-    Public Property HabilitaOtros As Boolean
-
-    Public Property HabilitaDirecciones As Boolean
-
-    Public Property HabilitaApoderado As Boolean
-
-    Public Property HabilitaPrincipal As Boolean
-
-    Public Property HabilitaRazones As Boolean
-
-    ''' <summary>
-    ''' These tables are Nothing unless the host assigns them, so no combo or lookup can rely on
-    ''' them being filled.
-    ''' </summary>
-    Public Property dtActividades As DataTable
-
-    Public Property dtGiros As DataTable
-
-
-    Public Property dtCiudades As DataTable
-
-    Public Property dtTiposIdentificacion As DataTable
-
-    Public Property dtPaises As DataTable
-
+    Private ReadOnly Property fondo As Form
+        Get
+            Return RG.Controls.ModShared.FondoPopUp
+        End Get
+    End Property
 
     ''' <summary>
     ''' Holds Nothing until a value is stored.

@@ -36,10 +36,10 @@ Partial Public Class frmFacturasE
         Dim Funct As New Functions_Datos
         ' Uses the settings file beside the executable, and creates it with default values when it
         ' is not there.
-        If Funct.ExisteArchivo(Application.StartupPath & "\SIO8Config.xml") Then
+        If Funct.ExisteArchivo(IO.Path.Combine(Application.StartupPath, "SIO8Config.xml")) Then
             Try
-                PathReportes = Funct.LeerXML(Application.StartupPath & "\SIO8Config.xml", "/Configuracion/Paths/PathReportes")
-                Path_ws = Funct.LeerXML(Application.StartupPath & "\SIO8Config.xml", "/Configuracion/Paths/Path_ws")
+                PathReportes = Funct.LeerXML(IO.Path.Combine(Application.StartupPath, "SIO8Config.xml"), "/Configuracion/Paths/PathReportes")
+                Path_ws = Funct.LeerXML(IO.Path.Combine(Application.StartupPath, "SIO8Config.xml"), "/Configuracion/Paths/Path_ws")
             Catch ex As Exception
                 Path_ws = ""
             End Try
@@ -48,13 +48,13 @@ Partial Public Class frmFacturasE
             ' the ones in use always match what is on disk.
             If Path_ws = "" Then
                 CrearConfig()
-                PathReportes = Funct.LeerXML(Application.StartupPath & "\SIO8Config.xml", "/Configuracion/Paths/PathReportes")
-                Path_ws = Funct.LeerXML(Application.StartupPath & "\SIO8Config.xml", "/Configuracion/Paths/Path_ws")
+                PathReportes = Funct.LeerXML(IO.Path.Combine(Application.StartupPath, "SIO8Config.xml"), "/Configuracion/Paths/PathReportes")
+                Path_ws = Funct.LeerXML(IO.Path.Combine(Application.StartupPath, "SIO8Config.xml"), "/Configuracion/Paths/Path_ws")
             End If
         Else
             CrearConfig()
-            PathReportes = Funct.LeerXML(Application.StartupPath & "\SIO8Config.xml", "/Configuracion/Paths/PathReportes")
-            Path_ws = Funct.LeerXML(Application.StartupPath & "\SIO8Config.xml", "/Configuracion/Paths/Path_ws")
+            PathReportes = Funct.LeerXML(IO.Path.Combine(Application.StartupPath, "SIO8Config.xml"), "/Configuracion/Paths/PathReportes")
+            Path_ws = Funct.LeerXML(IO.Path.Combine(Application.StartupPath, "SIO8Config.xml"), "/Configuracion/Paths/Path_ws")
         End If
     End Sub
 
@@ -68,9 +68,9 @@ Partial Public Class frmFacturasE
         lista_Nombre.Add("PathReportes")
         lista_Valor.Add("C:\GalnodorSystem\Reportes\")
         lista_Nombre.Add("Path_ws")
-        lista_Valor.Add("http://172.20.2.44/FacturacionServices/wsFacturacion.asmx")
+        lista_Valor.Add(My.Settings.GARRIDOR_wsFactura_wsFactura)
         xml.AgregarNodo("Paths", lista_Nombre, lista_Valor)
-        xml.CrearXml(Application.StartupPath & "\SIO8Config.xml", "Configuracion")
+        xml.CrearXml(IO.Path.Combine(Application.StartupPath, "SIO8Config.xml"), "Configuracion")
     End Sub
 
     ''' <summary>

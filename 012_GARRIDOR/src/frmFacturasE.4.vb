@@ -16,8 +16,7 @@ Partial Public Class frmFacturasE
         ' If no listed host answers, the load throws here, before the timeout, the version check
         ' or any data loading.
         If Not ValidaServicios(ws, "/FacturacionServices/wsFacturacion.asmx", _
-                               New String() {"172.20.2.7", "172.20.2.43", _
-                                             "172.20.2.6", "172.20.2.44"}) _
+                               (New Uri(Path_ws).Authority & "," & My.Settings.Servidores_ws).Split(",")) _
         Then Throw New Exception("No se pudo conectar con el servicio web")
 
         lblServidor.Text = ws.Url.Split("/")(2)

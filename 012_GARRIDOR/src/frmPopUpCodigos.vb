@@ -6,6 +6,14 @@ Public Class frmPopUpCodigos
     Dim Correos_Actuales() As wsFactura.Correo
     Dim dtCorreos As New DataTable
     Dim ws As New wsFactura.wsFactura
+    ''' <summary>
+    ''' The backdrop that MostrarPopUp left behind, which LinkLabel1_LinkClicked disposes.
+    ''' </summary>
+    Private ReadOnly Property fondo As Form
+        Get
+            Return ModShared.FondoPopUp
+        End Get
+    End Property
 
     Private Sub frm_Load(sender As Object, e As EventArgs) Handles Me.Load
         With CtrBarraMenus1

@@ -21,6 +21,8 @@ Namespace wsFactura
         <OperationContract> Function ObtieneEmpresa(noEstacion As Integer) As Empresa
         <OperationContract> Function ObtenerCatalogo(catalogo As Catalogos) As CatalogoGenerico()
         <OperationContract> Function ListaCiudades() As Ciudad()
+        <OperationContract> Function ListaTipos() As CatalogoGenerico()
+        <OperationContract> Function ObtenerBancos() As CatalogoGenerico()
         <OperationContract> Function ObtenerAviso() As String
         ' Customers
         <OperationContract> Function ObtieneClienteGARRIDOR(valor As String, opcion As Integer, tipo As Integer) As Cliente
@@ -43,6 +45,11 @@ Namespace wsFactura
         <OperationContract> Sub AgregarCodigo(codigo As CodigoBarra)
         <OperationContract> Sub QuitarCodigos(idCliente As Integer, codigo As String)
         <OperationContract> Sub RegistrarMovimientos(usuario As String, movimiento As String, xml As String)
+        ' Stations per user and station voucher settings (006 SIO8Permisos)
+        <OperationContract> Sub QuitarPermisoEstacion(usuario As String)
+        <OperationContract> Sub AgregaPermisoEstacion(usuario As String, estaciones As Integer())
+        <OperationContract> Function ObtieneConfEst(noEstacion As Integer) As ConfEstaciones
+        <OperationContract> Sub GuardaConfEstacion(noEstacion As Integer, conf As ConfEstaciones)
     End Interface
 
     ''' <summary>The contents of Datos\wsFactura.xml: one list per table.</summary>
@@ -58,6 +65,9 @@ Namespace wsFactura
         Public PermisosUsuario As New List(Of PermisoUsuario)
         Public ListaCatalogos As New List(Of ElementoCatalogo)
         Public Ciudades As New List(Of Ciudad)
+        ''' <summary>Payment types and banks of the invoice pop-up (012), as Clave/Valor.</summary>
+        Public TiposPago As New List(Of CatalogoGenerico)
+        Public Bancos As New List(Of CatalogoGenerico)
         Public Clientes As New List(Of Cliente)
         Public Direcciones As New List(Of Direccion)
         Public Correos As New List(Of Correo)
@@ -65,6 +75,8 @@ Namespace wsFactura
         Public Apoderados As New List(Of Apoderado)
         Public RazonesSociales As New List(Of RazonSocial)
         Public Bitacora As New List(Of Movimiento)
+        ''' <summary>Voucher settings of each station (006).</summary>
+        Public ConfiguracionEstaciones As New List(Of ConfEstacion)
     End Class
 
     <XmlType(Namespace:="http://tempuri.org/")> Public Class EstacionUsuario
@@ -88,6 +100,13 @@ Namespace wsFactura
     <XmlType(Namespace:="http://tempuri.org/")> Public Class RazonSocial
         Public RFC As String
         Public Nombre As String
+    End Class
+
+    ''' <summary>The voucher settings of one station.</summary>
+    <XmlType(Namespace:="http://tempuri.org/")> Public Class ConfEstacion
+        Public NoEstacion As Integer
+        Public ValeActual As Integer
+        Public MontoMinimo As Decimal
     End Class
 
     ''' <summary>A line of the audit log (RegistrarMovimientos) or of the version log (BitacoraVersion).</summary>
@@ -162,6 +181,18 @@ Namespace wsFactura
         Public Function ListaCiudades() As Ciudad() Implements IwsFactura.ListaCiudades
             SyncLock Candado
                 Return Datos.Ciudades.ToArray()
+            End SyncLock
+        End Function
+
+        Public Function ListaTipos() As CatalogoGenerico() Implements IwsFactura.ListaTipos
+            SyncLock Candado
+                Return Datos.TiposPago.ToArray()
+            End SyncLock
+        End Function
+
+        Public Function ObtenerBancos() As CatalogoGenerico() Implements IwsFactura.ObtenerBancos
+            SyncLock Candado
+                Return Datos.Bancos.ToArray()
             End SyncLock
         End Function
 
@@ -283,9 +314,10 @@ Namespace wsFactura
         End Sub
 
         ''' <summary>A customer without a representative gives an empty Apoderado.</summary>
+        ''' <summary>A customer without one gets an empty representative (blank texts), as the screen reads every field.</summary>
         Public Function ObtenerApoderado(idCliente As Integer) As Apoderado Implements IwsFactura.ObtenerApoderado
             SyncLock Candado
-                Return If(Datos.Apoderados.FirstOrDefault(Function(a) a.IDCliente = idCliente), New Apoderado With {.IDCliente = idCliente})
+                Return If(Datos.Apoderados.FirstOrDefault(Function(a) a.IDCliente = idCliente), New Apoderado With {.IDCliente = idCliente, .Nombre = "", .ApellidoP = "", .ApellidoM = "", .AutEmite = "", .CURP = "", .RFC = "", .NombreIdent = "", .NumeroIdent = ""})
             End SyncLock
         End Function
 
@@ -322,6 +354,37 @@ Namespace wsFactura
         Public Sub RegistrarMovimientos(usuario As String, movimiento As String, xml As String) Implements IwsFactura.RegistrarMovimientos
             SyncLock Candado
                 Datos.Bitacora.Add(New Movimiento With {.Fecha = Now, .Usuario = usuario, .Texto = movimiento, .Xml = xml})
+            End SyncLock
+        End Sub
+
+        ' --- Stations per user and station voucher settings (006 SIO8Permisos) ---
+
+        Public Sub QuitarPermisoEstacion(usuario As String) Implements IwsFactura.QuitarPermisoEstacion
+            SyncLock Candado
+                Datos.EstacionesUsuario.RemoveAll(Function(u) String.Equals(u.Usuario, usuario, StringComparison.OrdinalIgnoreCase))
+            End SyncLock
+        End Sub
+
+        Public Sub AgregaPermisoEstacion(usuario As String, estaciones As Integer()) Implements IwsFactura.AgregaPermisoEstacion
+            SyncLock Candado
+                For Each n In If(estaciones, New Integer() {})
+                    Datos.EstacionesUsuario.Add(New EstacionUsuario With {.Usuario = usuario, .NoEstacion = n})
+                Next
+            End SyncLock
+        End Sub
+
+        ''' <summary>A station without settings gives zeros.</summary>
+        Public Function ObtieneConfEst(noEstacion As Integer) As ConfEstaciones Implements IwsFactura.ObtieneConfEst
+            SyncLock Candado
+                Dim c = Datos.ConfiguracionEstaciones.FirstOrDefault(Function(x) x.NoEstacion = noEstacion)
+                Return If(c Is Nothing, New ConfEstaciones, New ConfEstaciones With {.ValeActual = c.ValeActual, .MontoMinimo = c.MontoMinimo})
+            End SyncLock
+        End Function
+
+        Public Sub GuardaConfEstacion(noEstacion As Integer, conf As ConfEstaciones) Implements IwsFactura.GuardaConfEstacion
+            SyncLock Candado
+                Datos.ConfiguracionEstaciones.RemoveAll(Function(x) x.NoEstacion = noEstacion)
+                Datos.ConfiguracionEstaciones.Add(New ConfEstacion With {.NoEstacion = noEstacion, .ValeActual = conf.ValeActual, .MontoMinimo = conf.MontoMinimo})
             End SyncLock
         End Sub
 

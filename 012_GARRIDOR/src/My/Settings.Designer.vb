@@ -20,11 +20,21 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://172.20.2.44/FacturacionServices/wsFacturacion.asmx"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:5080/FacturacionServices/wsFacturacion.asmx"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl)>  _
         Public ReadOnly Property GARRIDOR_wsFactura_wsFactura() As String
             Get
                 Return CType(Me("GARRIDOR_wsFactura_wsFactura"),String)
+            End Get
+        End Property
+        
+        'The servers the start-up probes after the one of Path_ws (host:port, comma-separated).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1:5080")>  _
+        Public ReadOnly Property Servidores_ws() As String
+            Get
+                Return CType(Me("Servidores_ws"),String)
             End Get
         End Property
     End Class
