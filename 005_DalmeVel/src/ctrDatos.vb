@@ -204,7 +204,7 @@ Public Class ctrDatos
             Try
                 ctrDireccion.Direccion = f.DireccionSeleccionada
                 _Cliente.Direccion = ctrDireccion.TextoDireccion
-                RaiseEvent DireccionSeleccionada(ctrDireccion.Direccion.ID - 1)
+                RaiseEvent DireccionSeleccionada(Array.FindIndex(Direcciones_Actuales, Function(d) d.ID = ctrDireccion.Direccion.ID))
             Catch ex As Exception
             End Try
         End If
@@ -354,6 +354,7 @@ Public Class ctrDatos
         If btn.SelectedItems.Count > 0 Then
             If btn.SelectedItems(0) <> "" Then
                 _Cliente.NombreFiscal = btn.SelectedItems(0)
+                _ClienteCredito.NombreFiscal = btn.SelectedItems(0)
                 txtNombreCliente.Text = btn.SelectedItems(0)
             End If
         End If
@@ -361,6 +362,7 @@ Public Class ctrDatos
     End Sub
 
     Private Sub btn_LostFocus(sender As Object, e As EventArgs)
-        frm.Dispose()
+        ' Disposing the pop-up takes the focus from its list, which raises this again (Mono).
+        If Not frm.Disposing Then frm.Dispose()
     End Sub
 End Class

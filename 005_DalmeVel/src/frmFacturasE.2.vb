@@ -23,26 +23,27 @@ Partial Public Class frmFacturasE
         txtCuenta_Renta.Clear()
     End Sub
 
-    Private Sub CtrDatos1_Busqueda_Correcta()
+    Private Sub CtrDatos1_Busqueda_Correcta() Handles CtrDatos1.Busqueda_Correcta
         ' After a search, the first payment type and account are used until an address is picked.
         txtTipo_Rentas.Text = CtrDatos1.TipoPago(0)
         txtCuenta_Renta.Text = CtrDatos1.CuentaPago(0)
         dgrentas.Enabled = True
         clientecredito_actual = CtrDatos1.ClienteCredito
+        cliente_actual = CtrDatos1.Cliente
     End Sub
 
-    Private Sub CtrDatos1_Busqueda_Permitida()
+    Private Sub CtrDatos1_Busqueda_Permitida() Handles CtrDatos1.Busqueda_Permitida
         Empresa_Actual = CtrDatos1.Empresa
         ' Empresa_Actual must be set before rows are edited, because the IVA defaults read from
         ' it.
         EstadoNuevo3()
     End Sub
 
-    Private Sub CtrDatos1_Error_Datos(Mensaje1 As String)
+    Private Sub CtrDatos1_Error_Datos(Mensaje1 As String) Handles CtrDatos1.Error_Datos
         Mensaje(Mensaje1)
     End Sub
 
-    Private Sub CtrDatos1_DireccionSeleccionada(ID As Integer)
+    Private Sub CtrDatos1_DireccionSeleccionada(ID As Integer) Handles CtrDatos1.DireccionSeleccionada
         txtTipo_Rentas.Text = CtrDatos1.TipoPago(ID)
         txtCuenta_Renta.Text = CtrDatos1.CuentaPago(ID)
     End Sub
@@ -55,7 +56,7 @@ Partial Public Class frmFacturasE
         dgrentas.Enabled = False
     End Sub
 
-    Private Sub dgrentas_CellBeginEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub dgrentas_CellBeginEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgrentas.CellBeginEdit
 
         With dgrentas
             ' A blank IVA cell marks a row whose defaults are not set yet. Defaults are applied
@@ -71,14 +72,14 @@ Partial Public Class frmFacturasE
         End With
     End Sub
 
-    Private Sub dgrentas_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgrentas_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrentas.CellContentClick
         If dgrentas.Columns(e.ColumnIndex).Name = "colFecha_Rentas" Then
             ' The calendar opens 200 pixels above the pointer.
             MuestraEtiqueta_rentas(New Point(MousePosition.X, MousePosition.Y - 200), e.ColumnIndex, e.RowIndex)
         End If
     End Sub
 
-    Private Sub dgrentas_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgrentas_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrentas.CellEndEdit
         ' Any error while computing the row or the totals is swallowed. The row keeps its earlier
         ' derived values.
         Try
@@ -132,7 +133,7 @@ Partial Public Class frmFacturasE
         End With
     End Sub
 
-    Private Sub dgrentas_CellValueChanged(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgrentas_CellValueChanged(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrentas.CellValueChanged
 
         Try
             With dgrentas

@@ -66,7 +66,7 @@ Partial Class frmFacturasE
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents cmbEstacionesCM As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents ctrDireccion As DalmeVel.ctrDireccion
+    Friend WithEvents ctrDireccion As GARRIDOR.ctrDireccion
     Friend WithEvents gbDatosCliente As System.Windows.Forms.GroupBox
     Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
@@ -119,7 +119,7 @@ Partial Class frmFacturasE
     Friend WithEvents colTotal_Rentas As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ColPrecio_Rentas2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colPredial As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents CtrDatos1 As DalmeVel.ctrDatos
+    Friend WithEvents CtrDatos1 As GARRIDOR.ctrDatos
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
     Friend WithEvents CtrPoliza1 As DalmeVel.ctrPoliza
 

@@ -34,7 +34,7 @@ Partial Public Class frmFacturasE
                 ' service.
                 If Transacciones.Count > 0 Then
                     '=== Agregando encabezado
-                    Dim firena As New DalmeVel.wsFactura.FacturaEnc
+                    Dim firena As New wsFactura.FacturaEnc
                     With firena
                         .LetraFolio = Empresa_Actual.LetraEfectivo
                         .NoEmpresa = Empresa_Actual.NoEmpresa
@@ -101,9 +101,9 @@ Partial Public Class frmFacturasE
 
                     Dim partida As Integer = 1
                     Dim i As Integer = 0
-                    Dim fact(0 To Transacciones.Count - 1) As DalmeVel.wsFactura.FacturaDet
-                    For Each t As DalmeVel.wsFactura.Ticket In Transacciones
-                        Dim det As New DalmeVel.wsFactura.FacturaDet
+                    Dim fact(0 To Transacciones.Count - 1) As wsFactura.FacturaDet
+                    For Each t As wsFactura.Ticket In Transacciones
+                        Dim det As New wsFactura.FacturaDet
                         With det
                             .Cantidad = t.Cantidad
                             .Descripcion = t.Producto
@@ -136,7 +136,7 @@ Partial Public Class frmFacturasE
                     firena.Total = Total
 
                     '=== Guardar
-                    Dim resp As DalmeVel.wsFactura.Resultado = New DalmeVel.wsFactura.Resultado
+                    Dim resp As wsFactura.Resultado = New wsFactura.Resultado
                     ' This logs the same four values that are passed to the save call, before the
                     ' call is made.
                     FLogs.Escribe(clientecredito_actual.ClienteWelridor & "-" & Area & "-" & Empresa_Actual.IntEstacion & "-" & clientecredito_actual.DiasDeCredito, FLogs.TipoLogEnum.DEBUG)
@@ -257,6 +257,7 @@ Partial Public Class frmFacturasE
 
         ' A station whose RFCEmpresa is empty is rejected, and the form stays as it was.
         If emp.RFCEmpresa <> "" Then
+            Lugar = 1
             QuitarBotones()
             AgregarBoton("Cancelar", My.Resources.close, Nothing)
             AgregarBoton("Guardar e Imprimir", My.Resources.print_diskette, Nothing)
@@ -451,7 +452,7 @@ Partial Public Class frmFacturasE
             ' IDProducto and TipoProducto are always 0 and Unidad is always 1, whatever the grid
             ' shows.
             If CStr(r.Cells("colNumero1").Value) <> "" Then
-                Dim t As New DalmeVel.wsFactura.Ticket
+                Dim t As New wsFactura.Ticket
                 With t
                     .Transaccion = r.Cells("colNumero1").Value
                     .Fecha = r.Cells("colFecha1").Value
@@ -532,7 +533,7 @@ Partial Public Class frmFacturasE
 
         If e.KeyData = Keys.Enter Or e.KeyData = Keys.F2 Then
             If PermisoAgregarFactura Then
-                emp = New DalmeVel.wsFactura.Empresa
+                emp = New wsFactura.Empresa
                 emp = ws.ObtieneEmpresa(cmbEstacionesCM.SelectedValue)
                 EstadoNuevo1()
             Else
