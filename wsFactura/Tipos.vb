@@ -313,4 +313,39 @@ Namespace wsFactura
         Public Property Detalle As FacturaDet()
     End Class
 
+    ' Consultas, cancelacion, reimpresion, vales y configuracion (012 GARRIDOR)
+
+    ''' <summary>A voucher sold on an invoice: its code, amount and, once used, where and when.</summary>
+    <System.Serializable(), XmlType([Namespace]:="http://tempuri.org/")>
+    Partial Public Class Vale
+        Public Property Codigo As String
+        Public Property Importe As Decimal
+        Public Property Producto As String
+        Public Property RFCEmpresa As String
+        Public Property LetraFolio As String
+        Public Property NoFactura As Integer
+        Public Property NoEstacion As Integer
+        Public Property Fecha As Date
+        Public Property RFC As String
+        Public Property NombreFiscal As String
+        Public Property Consumido As Boolean
+        Public Property FechaConsumo As Date
+        Public Property EstacionConsumo As Integer
+        Public Property UsuarioConsumo As String
+    End Class
+
+    ''' <summary>A line of the customer-vouchers report: what one customer bought from one company and what is left.</summary>
+    <System.Serializable(), XmlType([Namespace]:="http://tempuri.org/")>
+    Partial Public Class ClienteVales
+        Public Property RFCEmpresa As String
+        Public Property RFC As String
+        Public Property NombreFiscal As String
+        Public Property Vendidos As Integer
+        Public Property ImporteVendido As Decimal
+        Public Property Consumidos As Integer
+        Public Property ImporteConsumido As Decimal
+        Public Property Pendientes As Integer
+        Public Property ImportePendiente As Decimal
+    End Class
+
 End Namespace

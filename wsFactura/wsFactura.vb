@@ -303,6 +303,62 @@ Namespace wsFactura
             Return CType(Me.Invoke("ObtieneDatosFacturaImp", New Object() {noFactura, letraFolio, rfcEmpresa})(0), FacturaImpresion)
         End Function
 
+        ' Facturacion de tickets, aditivos, vales y manuales (012 GARRIDOR)
+
+        ''' <summary>The vouchers a station sells (Producto = description, Total = face value).</summary>
+        <SoapDocumentMethod("http://tempuri.org/ObtenerValesXEstacion", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ObtenerValesXEstacion(ByVal noEstacion As Integer) As Ticket()
+            Return CType(Me.Invoke("ObtenerValesXEstacion", New Object() {noEstacion})(0), Ticket())
+        End Function
+
+        ''' <summary>Saves an invoice with its lines and the payment chosen; Resultado gives its folio.</summary>
+        <SoapDocumentMethod("http://tempuri.org/GuardaFactura", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function GuardaFactura(ByVal encabezado As FacturaEnc, ByVal detalle As FacturaDet(), ByVal idTipoPago As Integer, ByVal banco As Integer, ByVal referencia As String) As Resultado
+            Return CType(Me.Invoke("GuardaFactura", New Object() {encabezado, detalle, idTipoPago, banco, referencia})(0), Resultado)
+        End Function
+
+        ' Consultas, cancelacion, reimpresion, vales y configuracion (012 GARRIDOR)
+
+        <SoapDocumentMethod("http://tempuri.org/ObtieneDetalleHistorialFactura", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ObtieneDetalleHistorialFactura(ByVal rfcEmpresa As String, ByVal letraFolio As String, ByVal noFactura As Integer) As FacturaImpresion
+            Return CType(Me.Invoke("ObtieneDetalleHistorialFactura", New Object() {rfcEmpresa, letraFolio, noFactura})(0), FacturaImpresion)
+        End Function
+
+        <SoapDocumentMethod("http://tempuri.org/ReenviarFactura", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ReenviarFactura(ByVal rfcEmpresa As String, ByVal letraFolio As String, ByVal noFactura As Integer, ByVal correo As String) As Resultado
+            Return CType(Me.Invoke("ReenviarFactura", New Object() {rfcEmpresa, letraFolio, noFactura, correo})(0), Resultado)
+        End Function
+
+        <SoapDocumentMethod("http://tempuri.org/ReemiteFactura", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ReemiteFactura(ByVal rfcEmpresa As String, ByVal letraFolio As String, ByVal noFactura As Integer) As String
+            Return CType(Me.Invoke("ReemiteFactura", New Object() {rfcEmpresa, letraFolio, noFactura})(0), String)
+        End Function
+
+        <SoapDocumentMethod("http://tempuri.org/ObtieneValesDatosImp", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ObtieneValesDatosImp(ByVal rfcEmpresa As String, ByVal letraFolio As String, ByVal noFactura As Integer) As Vale()
+            Return CType(Me.Invoke("ObtieneValesDatosImp", New Object() {rfcEmpresa, letraFolio, noFactura})(0), Vale())
+        End Function
+
+        <SoapDocumentMethod("http://tempuri.org/ReportesVales", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ReportesVales(ByVal zona As Integer, ByVal anio As Integer, ByVal mes As Integer) As Vale()
+            Return CType(Me.Invoke("ReportesVales", New Object() {zona, anio, mes})(0), Vale())
+        End Function
+
+        <SoapDocumentMethod("http://tempuri.org/ReporteClientesVales", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ReporteClientesVales(ByVal rfcEmpresa As String) As ClienteVales()
+            Return CType(Me.Invoke("ReporteClientesVales", New Object() {rfcEmpresa})(0), ClienteVales())
+        End Function
+
+        <SoapDocumentMethod("http://tempuri.org/ConsumirVales", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ConsumirVales(ByVal codigo As String, ByVal noEstacion As Integer, ByVal fecha As Date, ByVal usuario As String) As Resultado
+            Return CType(Me.Invoke("ConsumirVales", New Object() {codigo, noEstacion, fecha, usuario})(0), Resultado)
+        End Function
+
+        <SoapDocumentMethod("http://tempuri.org/ObtenerAnexo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=SoapBindingUse.Literal, ParameterStyle:=SoapParameterStyle.Wrapped)>
+        Public Function ObtenerAnexo(ByVal idCliente As Integer) As ClienteAnexo
+            Return CType(Me.Invoke("ObtenerAnexo", New Object() {idCliente})(0), ClienteAnexo)
+        End Function
+
     End Class
 
 End Namespace

@@ -175,6 +175,8 @@ Partial Public Class frmFacturasE
                 Case "Facturacion Vales Manual"
                     PantallaValesManual = True
                     PermisoAgregarValesManual = p.Valor
+                Case "Configuracion"
+                    PantallaConfig = True
             End Select
         Next
     End Sub

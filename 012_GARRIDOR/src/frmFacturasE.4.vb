@@ -478,10 +478,10 @@ Partial Public Class frmFacturasE
                     Case "Nuevo"
                         EstadoNuevo7()
                     Case "Guardar"
-                        ' Manual vouchers use their own total label but the same ComboBox1 product
-                        ' check as screen 6. Plain "Guardar" here prints nothing.
+                        ' Manual vouchers use their own total label and product box (ComboBox2),
+                        ' with the same checks as screen 6. Plain "Guardar" here prints nothing.
                         If lblTotalVManual.Text > ConfEst.MontoMinimo Then
-                            If ComboBox1.Text <> "" Then
+                            If ComboBox2.Text <> "" Then
                                 ObtenerTransaccionesVManual()
                                 If Guardar() Then
                                     Limpiar7()
@@ -497,7 +497,7 @@ Partial Public Class frmFacturasE
 
                     Case "Guardar e Imprimir"
                         If lblTotalVManual.Text > ConfEst.MontoMinimo Then
-                            If ComboBox1.Text <> "" Then
+                            If ComboBox2.Text <> "" Then
                                 ObtenerTransaccionesVManual()
                                 If Guardar() Then
                                     ImprimirDirecto()

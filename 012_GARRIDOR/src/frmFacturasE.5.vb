@@ -147,6 +147,8 @@ Partial Public Class frmFacturasE
         AgregarBoton("Cancelar", My.Resources.close, Nothing)
         If PermisoModificarCliente Then
             AgregarBoton("Guardar Cambios", My.Resources.diskette, Nothing)
+            AgregarBoton("Apoderado", My.Resources.couple, Nothing)
+            AgregarBoton("Anexo", My.Resources.contract2, Nothing)
         End If
     End Sub
     Private Sub DatosCliente_Mensaje(ByVal msg As String) Handles DatosCliente.Mensaje

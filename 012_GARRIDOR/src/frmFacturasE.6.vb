@@ -178,7 +178,6 @@ Partial Public Class frmFacturasE
         RFCEmpresa = ""
         lblTotalV.Text = "0.00"
         lblTotalComision.Text = "0.00"
-        ComboBox1.SelectedIndex = -1
         CtrDatos3.Limpiar()
     End Sub
 
@@ -213,7 +212,6 @@ Partial Public Class frmFacturasE
         RFCEmpresa = ""
         lblTotalVManual.Text = "0.00"
         lblTotalComisionManual.Text = "0.00"
-        ComboBox2.SelectedIndex = -1
         CtrDatos5.Limpiar()
     End Sub
 
@@ -339,46 +337,6 @@ Partial Public Class frmFacturasE
             End Using
             Mensaje("Reporte Exportado Correctamente")
         End If
-    End Sub
-#End Region
-
-#Region "Pendientes"
-    ' Jobs whose web methods (invoice save, history, re-send, re-issue, print data, voucher report)
-    ' neither the client nor the stand-in has yet: they say so instead of doing nothing.
-    Private Function Guardar() As Boolean
-        Throw New NotImplementedException("Guardar factura: pendiente (ws GuardaFactura)")
-    End Function
-
-    Private Sub ImprimirDirecto()
-        Throw New NotImplementedException("Imprimir factura: pendiente (ws ObtieneDatosFacturaImp)")
-    End Sub
-
-    Private Sub Imprimir()
-        Throw New NotImplementedException("Imprimir factura: pendiente (ws ObtieneDatosFacturaImp)")
-    End Sub
-
-    Private Sub ImprimirVales()
-        Throw New NotImplementedException("Imprimir vales: pendiente (ws ObtieneValesDatosImp)")
-    End Sub
-
-    Private Sub ImprimirTodas()
-        Throw New NotImplementedException("Imprimir todas: pendiente (ws ObtieneDatosFacturaImp)")
-    End Sub
-
-    Private Sub BuscarHistorial()
-        Throw New NotImplementedException("Buscar facturas: pendiente (ws ObtieneHistorialFactura)")
-    End Sub
-
-    Private Sub ReenviarFactura(ByVal rfc As String, ByVal letra As String, ByVal no As Integer, ByVal correo As String)
-        Throw New NotImplementedException("Reenviar factura: pendiente (ws ReenviarFactura)")
-    End Sub
-
-    Private Function ReEmiteFactura(ByVal rfc As String, ByVal letra As String, ByVal no As Integer) As String
-        Throw New NotImplementedException("Reemitir factura: pendiente (ws ReemiteFactura)")
-    End Function
-
-    Private Sub ConsultaReporteClientesVales()
-        Throw New NotImplementedException("Reporte clientes vales: pendiente (ws ReporteClientesVales)")
     End Sub
 #End Region
 

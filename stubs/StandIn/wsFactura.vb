@@ -4,6 +4,9 @@
 ' catalogues, cities, customers with addresses, e-mails, barcodes, business names and representatives, the
 ' minimum version) is loaded from Datos\wsFactura.xml and kept in memory. The data types are the client's
 ' (wsFactura/Tipos.vb, linked in StandIn.vbproj).
+' The credit-invoice methods that 005 DalmeVel calls (ObtieneCliente, ValidaClienteCredito, ObtieneClienteCredito,
+' ConsultaFolioFactura, PrecioProducto, PrecioUnitario, ObtieneAddenda, GuardaFactura*, AgregarEnvio, ListaFacturaCreditos,
+' ObtieneDatosFacturaImp) are in wsFacturaCredito.vb: Partial parts of this interface and class.
 Imports System.ServiceModel
 Imports System.Xml.Serialization
 
@@ -77,6 +80,14 @@ Namespace wsFactura
         Public Bitacora As New List(Of Movimiento)
         ''' <summary>Voucher settings of each station (006).</summary>
         Public ConfiguracionEstaciones As New List(Of ConfEstacion)
+        ' Consultas, cancelacion, reimpresion, vales y configuracion (012 GARRIDOR; methods in wsFacturaConsultas.vb)
+        ''' <summary>012's invoices: seeded here, and each invoice saved is added (searched, cancelled, re-sent, printed).</summary>
+        Public Facturas As New List(Of FacturaEmitida)
+        ''' <summary>The vouchers used (ConsumirVales); the vouchers sold are the numbers of the invoices' voucher lines.</summary>
+        Public ValesConsumidos As New List(Of Vale)
+        Public Anexos As New List(Of ClienteAnexo)
+        ''' <summary>The e-mails of ReenviarFactura.</summary>
+        Public Reenvios As New List(Of Reenvio)
     End Class
 
     <XmlType(Namespace:="http://tempuri.org/")> Public Class EstacionUsuario
@@ -115,6 +126,25 @@ Namespace wsFactura
         Public Usuario As String
         Public Texto As String
         Public Xml As String
+    End Class
+
+    ' Consultas, cancelacion, reimpresion, vales y configuracion (012 GARRIDOR)
+    ''' <summary>An invoice of 012: Estatus "Emitida", "Cancelada" or "Error Timbre"; Correo, where it was sent.</summary>
+    <XmlType(Namespace:="http://tempuri.org/")> Public Class FacturaEmitida
+        Public NoFactura As Integer
+        Public Fecha As Date
+        Public Estatus As String
+        Public Correo As String
+        Public Encabezado As FacturaEnc
+        Public Detalle As FacturaDet()
+    End Class
+
+    <XmlType(Namespace:="http://tempuri.org/")> Public Class Reenvio
+        Public Fecha As Date
+        Public RFCEmpresa As String
+        Public LetraFolio As String
+        Public NoFactura As Integer
+        Public Correo As String
     End Class
 
     Public Class ServicioFactura

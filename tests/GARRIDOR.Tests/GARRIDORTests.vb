@@ -67,8 +67,8 @@ Public Class GARRIDORTests
             Assert.Equal(0, tab.SelectedIndex)
             Assert.Equal(0, Campo(Of Integer)(frm, "Lugar"))
             Dim menuD = Campo(Of RG.Controls.ctrBarraMenusDesplegable)(frm, "_MenuD")
-            ' Every screen but Configuracion, which no permission turns on.
-            Assert.Equal(10, menuD.Controls.OfType(Of RG.Controls.ctrBotonFijo).Count)
+            ' Every screen of the side menu.
+            Assert.Equal(11, menuD.Controls.OfType(Of RG.Controls.ctrBotonFijo).Count)
             Assert.Equal(3, CType(Campo(Of ComboBox)(frm, "_cmbEstaciones").DataSource, DataTable).Rows.Count)
             Assert.Equal(2, Campo(Of DataTable)(frm, "dtPaises").Rows.Count)
             Assert.Equal(4, Campo(Of DataTable)(frm, "dtciudades").Rows.Count)
@@ -117,8 +117,8 @@ End Class
             Assert.Equal(0, tab.SelectedIndex)
             Assert.Equal(0, Campo(Of Integer)(frm, "Lugar"))
             Dim menuD = Campo(Of RG.Controls.ctrBarraMenusDesplegable)(frm, "_MenuD")
-            ' Every screen but Configuracion, which no permission turns on.
-            Assert.Equal(10, menuD.Controls.OfType(Of RG.Controls.ctrBotonFijo).Count)
+            ' Every screen of the side menu.
+            Assert.Equal(11, menuD.Controls.OfType(Of RG.Controls.ctrBotonFijo).Count)
             Assert.Equal(3, CType(Campo(Of ComboBox)(frm, "_cmbEstaciones").DataSource, DataTable).Rows.Count)
             Assert.Equal(2, Campo(Of DataTable)(frm, "dtPaises").Rows.Count)
             Assert.Equal(4, Campo(Of DataTable)(frm, "dtciudades").Rows.Count)
