@@ -396,17 +396,17 @@ Public Class Form1
         If R = Windows.Forms.DialogResult.OK Then
             If NombreArchivo <> "" Then
               
-                ' The log is fetched into C:\Temp\, which must already exist, and an existing file
+                ' The log is fetched into the RutaTemporal folder, which must already exist, and an existing file
                 ' of the same name is overwritten.
-                ConstruyeArchivo("C:\Temp\", NombreArchivo, ws.ObtenerArchivo(NombreArchivo, Nombre))
+                ConstruyeArchivo(My.Settings.RutaTemporal, NombreArchivo, ws.ObtenerArchivo(NombreArchivo, Nombre))
                 Dim frmLeer As New frmLector
-                frmLeer.NombreArchivo = "C:\Temp\" & NombreArchivo
+                frmLeer.NombreArchivo = My.Settings.RutaTemporal & NombreArchivo
                 Dim fsArchivos As New RG.Functions.FArchivos
-                frmLeer.Archivo = fsArchivos.Leer_Archivo("C:\Temp\" & NombreArchivo)
+                frmLeer.Archivo = fsArchivos.Leer_Archivo(My.Settings.RutaTemporal & NombreArchivo)
                 frmLeer.Show()
                 frmLeer.TopMost = True
                 ' The local copy is deleted right after the reader window opens.
-                System.IO.File.Delete("C:\Temp\" & NombreArchivo)
+                System.IO.File.Delete(My.Settings.RutaTemporal & NombreArchivo)
 
 
             End If

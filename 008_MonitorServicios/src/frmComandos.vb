@@ -96,11 +96,11 @@ Public Class frmComandos
             Case 6
                 Cambio = False
                 Archivo = ws.ObtenerArchivoV2(Rutafilen, Me.Servicio, Me.Server)
-                ' The file is written to C:\Temp and read back as lines; UsrService_Logs creates
-                ' that folder before queuing this job.
-                ConstruyeArchivo("C:\Temp\", Rutafilen, Archivo)
+                ' The file is written to the RutaTemporal folder and read back as lines;
+                ' UsrService_Logs creates that folder before queuing this job.
+                ConstruyeArchivo(My.Settings.RutaTemporal, Rutafilen, Archivo)
                 Dim FB As New FArchivos
-                listaLineas = FB.Leer_Archivo("C:\Temp\" & Rutafilen)
+                listaLineas = FB.Leer_Archivo(My.Settings.RutaTemporal & Rutafilen)
         End Select
 
         If Cambio Then
@@ -206,21 +206,21 @@ Public Class frmComandos
             Dim Nomarchivo As String = fr.Filename
             If resp = Windows.Forms.DialogResult.OK Then
                 If Not Nomarchivo = "" Then
-                    If Not Directory.Exists("C:\Temp") Then
-                        Directory.CreateDirectory("C:\Temp")
+                    If Not Directory.Exists(My.Settings.RutaTemporal) Then
+                        Directory.CreateDirectory(My.Settings.RutaTemporal)
                     End If
                     Rutafilen = Nomarchivo
                     Me.Tipo = 6
                     Me.BackgroundWorker1.RunWorkerAsync()
                     If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Dim f As New frmLector
-                        f.NombreArchivo = "C:\Temp\" & Nomarchivo
+                        f.NombreArchivo = My.Settings.RutaTemporal & Nomarchivo
                         f.Archivo = listaLineas
                         f.Show()
                         f.StartPosition = FormStartPosition.CenterParent
                         ' The viewer already holds the lines in memory, so the local copy is
                         ' deleted right after it is shown.
-                        IO.File.Delete("C:\Temp\" & Nomarchivo)
+                        IO.File.Delete(My.Settings.RutaTemporal & Nomarchivo)
                     End If
                 End If
             End If

@@ -39,6 +39,14 @@ Namespace My
                 Return CType(Me("TiempoActDatos"), Integer)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("Temp/")>
+        Public ReadOnly Property RutaTemporal() As String
+            Get
+                Return CType(Me("RutaTemporal"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
