@@ -33,16 +33,16 @@ Public Class frmSeguridad
         Modulos = 1
     End Enum
     ''' <summary>
-    ''' Each service is probed with EstaActivo at a first URL and then at a second one. The two
-    ''' services try their hosts in opposite order. If both fail, the exception aborts the load.
+    ''' Each service is probed with EstaActivo at its address setting and then at its _Respaldo one.
+    ''' If both fail, the exception aborts the load.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ws.Url = ("http://172.20.2.44/FacturacionServices/wsFacturacion.asmx")
+            ws.Url = My.Settings.SIO8Permisos_wsFactura_wsFactura
             ws.EstaActivo()
         Catch ex As Exception
             Try
-                ws.Url = ("http://172.20.2.7/FacturacionServices/wsFacturacion.asmx")
+                ws.Url = My.Settings.SIO8Permisos_wsFactura_wsFactura_Respaldo
                 ws.EstaActivo()
             Catch ex1 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web Facturacion")
@@ -50,11 +50,11 @@ Public Class frmSeguridad
 
         End Try
         Try
-            ws1.Url = ("http://172.20.2.7/wsLanbeTo/wsLanbeto.asmx")
+            ws1.Url = My.Settings.SIO8Permisos_wsLanbeto_wsLanbeTo
             ws1.EstaActivo()
         Catch ex As Exception
             Try
-                ws1.Url = ("http://172.20.2.44/wsLanbeTo/wsLanbeto.asmx")
+                ws1.Url = My.Settings.SIO8Permisos_wsLanbeto_wsLanbeTo_Respaldo
                 ws1.EstaActivo()
             Catch ex1 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web Principal")
