@@ -257,6 +257,10 @@ Public Class ConsultasTests
             Assert.True(Campo(Of Boolean)(frm, "PermisoImprimeFactura"))
             Assert.False(Campo(Of Boolean)(frm, "PermisoCancelaFactura"))
             Assert.Equal(2, CType(Ctl(Of ComboBox)(frm, "cmbEstaciones").DataSource, DataTable).Rows.Count)
+            ' The stand-in is shared by the other test projects: cajero keeps his one station.
+            Dim ws = Campo(Of wsFactura.wsFactura)(frm, "ws")
+            ws.QuitarPermisoEstacion("cajero")
+            ws.AgregaPermisoEstacion("cajero", {301})
         End Using
     End Sub
 

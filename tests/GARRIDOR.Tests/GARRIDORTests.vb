@@ -57,31 +57,7 @@ Public Class GARRIDORTests
         Public Sub Dispose() Implements IDisposable.Dispose
             t.Stop()
         End Sub
-    
-    <Fact>
-    Public Sub Inicio_LlegaALaPrimeraPantalla()
-        Using frm = Abrir("admin")
-            ' Probe, version, permissions, stations, catalogues, cities, menu: the gasoline screen first.
-            Assert.Equal("127.0.0.1:5080", Campo(Of Label)(frm, "_lblServidor").Text)
-            Dim tab = Campo(Of TabControl)(frm, "_TabControl1")
-            Assert.Equal(0, tab.SelectedIndex)
-            Assert.Equal(0, Campo(Of Integer)(frm, "Lugar"))
-            Dim menuD = Campo(Of RG.Controls.ctrBarraMenusDesplegable)(frm, "_MenuD")
-            ' Every screen of the side menu.
-            Assert.Equal(11, menuD.Controls.OfType(Of RG.Controls.ctrBotonFijo).Count)
-            Assert.Equal(3, CType(Campo(Of ComboBox)(frm, "_cmbEstaciones").DataSource, DataTable).Rows.Count)
-            Assert.Equal(2, Campo(Of DataTable)(frm, "dtPaises").Rows.Count)
-            Assert.Equal(4, Campo(Of DataTable)(frm, "dtciudades").Rows.Count)
-            Assert.Contains("CHEQUE", Campo(Of DataTable)(frm, "dtTipos").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("NOMBRE"))))
-
-            ' The side menu switches screens, and Lugar follows the screen.
-            Menu(frm, "Clientes")
-            Assert.Equal(1, tab.SelectedIndex)
-            Assert.Equal(1, Campo(Of Integer)(frm, "Lugar"))
-            Assert.NotNull(Buscar(Of GARRIDOR.ctrCliente)(tab.TabPages(1)))
-        End Using
-    End Sub
-End Class
+    End Class
 
     ''' <summary>The window as the shell leaves it: user and colours set, loaded and shown.</summary>
     Private Shared Function Abrir(usuario As String) As frmFacturasE

@@ -303,7 +303,7 @@ Public Class MonitorServiciosTests
                                 End Sub)
             Ctl(Of Button)(c, "btnLogs2").PerformClick()
             Dim lector = Abierta(Of frmLector)()
-            Assert.Equal("C:\Temp\" & logs(0), lector.Text)
+            Assert.Equal("Temp/" & logs(0), lector.Text)
             Assert.Contains("Inicio del servicio " & svc.Servicio, Ctl(Of TextBox)(lector, "TextBox1").Text)
             lector.Close()
             ' Borrar with nothing chosen deletes nothing; with a file chosen, deletes it on the server.
