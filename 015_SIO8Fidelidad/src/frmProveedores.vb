@@ -2,11 +2,16 @@
 ''' Datos del proveedor de una compra, leídos de y devueltos en los campos de ModGlobal
 ''' (intProveedor, strProveedor, strRFCProveedor...). Aceptar registra o actualiza el proveedor con
 ''' InsertaProveedor y deja en intProveedor el número que da el servicio; Desmarcar deja 999999
-''' (usrNuevaCompra lo toma como "quitar el proveedor"); Cancelar cierra sin cambios.
+''' (usrNuevaCompra lo toma como "quitar el proveedor"); Cancelar cierra sin cambios. Abierta con "Agregar"
+''' desde el catálogo (frmCatalogo abierto) empieza vacía y da de alta un proveedor nuevo.
 ''' </summary>
 Public Class frmProveedores
+    Private Nuevo As Boolean
 
     Private Sub frmProveedores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Nuevo = Application.OpenForms.OfType(Of frmCatalogo).Any()
+        btnDesmarcar.Visible = Not Nuevo And intProveedor <> 0
+        If Nuevo Then Exit Sub
         txtProveedor.Text = strProveedor
         txtRFC.Text = strRFCProveedor
         txtDireccion.Text = strDireccionProveedor
@@ -17,7 +22,6 @@ Public Class frmProveedores
         txtEstado.Text = strEstadoProveedor
         txtTelefono.Text = strTelefonoProveedor
         txtTelefono2.Text = strTelefono2Proveedor
-        btnDesmarcar.Visible = intProveedor <> 0
     End Sub
 
     Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
@@ -33,7 +37,7 @@ Public Class frmProveedores
         strTelefonoProveedor = txtTelefono.Text
         strTelefono2Proveedor = txtTelefono2.Text
         Try
-            intProveedor = CInt(Val(ws.InsertaProveedor(intProveedor, zona, strProveedor, strRFCProveedor, strDireccionProveedor, strNoInteriorProveedor, strNoExteriorProveedor, strColoniaProveedor, strMunicipioProveedor, strEstadoProveedor, strTelefonoProveedor, strTelefono2Proveedor, 1, IDUsuario, My.Computer.Name)))
+            intProveedor = CInt(Val(ws.InsertaProveedor(If(Nuevo, 0, intProveedor), zona, strProveedor, strRFCProveedor, strDireccionProveedor, strNoInteriorProveedor, strNoExteriorProveedor, strColoniaProveedor, strMunicipioProveedor, strEstadoProveedor, strTelefonoProveedor, strTelefono2Proveedor, 1, IDUsuario, My.Computer.Name)))
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

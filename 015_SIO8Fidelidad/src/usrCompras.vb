@@ -147,6 +147,7 @@ Public Class usrCompras
 
     Private Sub btnProveedor_Click_1(sender As System.Object, e As System.EventArgs) Handles btnProveedor.Click
         formulario_origen = "Proveedor:"
+        zona = cmbZonas.SelectedValue
         Dim obj As New frmCatalogo
         obj.ShowDialog()
         txtProveedor.Text = strProveedor

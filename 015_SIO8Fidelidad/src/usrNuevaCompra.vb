@@ -256,7 +256,7 @@ Public Class usrNuevaCompra
 
         ' An unknown supplier is inserted before the purchase header, which receives intProveedor.
         If intProveedor = 0 Then
-            ws.InsertaProveedor(intProveedor, zona, strProveedor, strRFCProveedor, strDireccionProveedor, strNoInteriorProveedor, strNoExteriorProveedor, strColoniaProveedor, strMunicipioProveedor, strEstadoProveedor, strTelefonoProveedor, strTelefono2Proveedor, 1, IDUsuario, My.Computer.Name)
+            intProveedor = ws.InsertaProveedor(intProveedor, zona, strProveedor, strRFCProveedor, strDireccionProveedor, strNoInteriorProveedor, strNoExteriorProveedor, strColoniaProveedor, strMunicipioProveedor, strEstadoProveedor, strTelefonoProveedor, strTelefono2Proveedor, 1, IDUsuario, My.Computer.Name)
         End If
 
         ' The header must be inserted first, because the returned NumeroCompra keys every detail
@@ -458,6 +458,7 @@ Public Class usrNuevaCompra
                 RaiseEvent Mensaje(strMensaje)
                 btnXML.Focus()
                 dtFacturas.Rows.Clear()
+                dgFactura.DataSource = dtFacturas
                 dgFactura.Columns("DBLSUBTOTAL").Visible = False
                 dgFactura.Columns("DBLIVA").Visible = False
                 dgFactura.Columns("DBLTOTAL").Visible = False

@@ -8,11 +8,11 @@ Imports SIO8Fidelidad
 
 Public Class FidelidadTests
 
-    Private Const Todo = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
-    Private Shared ReadOnly ModGlobal As Type = GetType(frmFidelidad).Assembly.GetType("SIO8Fidelidad.ModGlobal")
+    Friend Const Todo = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+    Friend Shared ReadOnly ModGlobal As Type = GetType(frmFidelidad).Assembly.GetType("SIO8Fidelidad.ModGlobal")
 
     ''' <summary>A member of o (a control of a screen, also a private or Friend one), by name.</summary>
-    Private Shared Function M(o As Object, nombre As String) As Object
+    Friend Shared Function M(o As Object, nombre As String) As Object
         Dim t = o.GetType()
         Do While t IsNot Nothing
             Dim p = t.GetProperty(nombre, Todo Or BindingFlags.DeclaredOnly)
@@ -24,21 +24,21 @@ Public Class FidelidadTests
         Throw New MissingMemberException(nombre)
     End Function
 
-    Private Shared Sub Invocar(o As Object, metodo As String, ParamArray args() As Object)
+    Friend Shared Sub Invocar(o As Object, metodo As String, ParamArray args() As Object)
         o.GetType().GetMethod(metodo, Todo).Invoke(o, args)
     End Sub
 
-    Private Shared Sub Enter(c As Control)
+    Friend Shared Sub Enter(c As Control)
         Invocar(c, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
-    Private Shared ReadOnly Property Ws As SIO8Fidelidad.wsFidelidad.wsFidelidad
+    Friend Shared ReadOnly Property Ws As SIO8Fidelidad.wsFidelidad.wsFidelidad
         Get
             Return CType(ModGlobal.GetField("ws").GetValue(Nothing), SIO8Fidelidad.wsFidelidad.wsFidelidad)
         End Get
     End Property
 
-    Private Shared Sub Esperar(cumple As Func(Of Boolean), Optional segundos As Double = 10)
+    Friend Shared Sub Esperar(cumple As Func(Of Boolean), Optional segundos As Double = 10)
         Dim fin = Date.Now.AddSeconds(segundos)
         Do Until cumple() OrElse Date.Now > fin
             Application.DoEvents()
@@ -46,7 +46,7 @@ Public Class FidelidadTests
         Loop
     End Sub
 
-    Private Shared Function Buscar(Of T As Control)(raiz As Control, Optional cumple As Func(Of T, Boolean) = Nothing) As T
+    Friend Shared Function Buscar(Of T As Control)(raiz As Control, Optional cumple As Func(Of T, Boolean) = Nothing) As T
         For Each c As Control In raiz.Controls
             Dim x = TryCast(c, T)
             If x IsNot Nothing AndAlso (cumple Is Nothing OrElse cumple(x)) Then Return x
@@ -57,7 +57,7 @@ Public Class FidelidadTests
     End Function
 
     ''' <summary>Opens the program's main window for the user, as the program's start does.</summary>
-    Private Shared Function Abrir(usuario As String) As frmFidelidad
+    Friend Shared Function Abrir(usuario As String) As frmFidelidad
         ' The permission flags are module-wide and only ever raised: each window starts from none.
         For i = 1 To 8
             ModGlobal.GetField("Permiso" & i).SetValue(Nothing, False)
@@ -69,25 +69,29 @@ Public Class FidelidadTests
     End Function
 
     ''' <summary>A button of the title bar (the buttons of the active option).</summary>
-    Private Shared Function Boton(frm As Form, texto As String) As Button
+    Friend Shared Function Boton(frm As Form, texto As String) As Button
         Return Buscar(Of Button)(CType(M(frm, "BarraMenus"), Control), Function(b) b.Text = texto)
     End Function
 
     ''' <summary>Clicks the option's button of the side menu.</summary>
-    Private Shared Sub Opcion(frm As Form, texto As String)
+    Friend Shared Sub Opcion(frm As Form, texto As String)
         Dim lateral = Buscar(Of RG.Controls.ctrBotonFijo)(frm, Function(b) b.Texto = texto)
         Buscar(Of Button)(lateral).PerformClick()
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Runs the action and closes each message box it opens; returns their texts.</summary>
-    Private Shared Function Mensajes(accion As Action) As List(Of String)
+    ''' <summary>Runs the action and closes each message box it opens (answering Yes where it asks); returns their texts.</summary>
+    Friend Shared Function Mensajes(accion As Action) As List(Of String)
         Dim textos As New List(Of String)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
                                        textos.Add(CStr(f.GetType().GetField("msgbox_text", Todo).GetValue(f)))
-                                       f.Close()
+                                       If CType(M(f, "msgbox_buttons"), MessageBoxButtons) = MessageBoxButtons.YesNo Then
+                                           Invocar(f, "YesClick", f, EventArgs.Empty)
+                                       Else
+                                           f.Close()
+                                       End If
                                    Next
                                End Sub
             t.Start()
@@ -97,7 +101,7 @@ Public Class FidelidadTests
     End Function
 
     ''' <summary>The report previews opened (and closes them).</summary>
-    Private Shared Function Vistas() As List(Of RG.Reports.frmViewer)
+    Friend Shared Function Vistas() As List(Of RG.Reports.frmViewer)
         Dim v = Application.OpenForms.OfType(Of RG.Reports.frmViewer).ToList()
         v.ForEach(Sub(x) x.Close())
         Return v
