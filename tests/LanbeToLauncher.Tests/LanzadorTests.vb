@@ -26,7 +26,7 @@ Public Class LanzadorTests
     <Fact>
     Public Sub ModulosDelUsuario_SoloLosSuyosComoLosAbreElMenu()
         Dim admin = Lanzador.ModulosDelUsuario(ws, "admin")
-        Assert.Equal({"SIO8Permisos", "GARRIDOR", "SIO8Antilavado", "Plantilla", "DalmeVel"}, admin.Select(Function(m) m.Nombre))
+        Assert.Equal({"SIO8Permisos", "GARRIDOR", "SIO8Antilavado", "Plantilla", "DalmeVel", "MonitorServicios"}, admin.Select(Function(m) m.Nombre))
         Dim p = admin(3)
         Assert.Equal(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RG.Controls.dll"), p.NombreAplicacion)
         Assert.Equal("RG.Controls.frmPlantilla", p.DatoAplicacion)
