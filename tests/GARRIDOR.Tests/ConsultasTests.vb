@@ -8,20 +8,6 @@ Imports GARRIDOR
 Public Class ConsultasTests
 
 #Region "Ayudas"
-    Private Shared Function Buscar(Of T As Control)(raiz As Control, Optional cumple As Func(Of T, Boolean) = Nothing) As T
-        For Each c As Control In raiz.Controls
-            Dim x = TryCast(c, T)
-            If x IsNot Nothing AndAlso (cumple Is Nothing OrElse cumple(x)) Then Return x
-            Dim y = Buscar(c, cumple)
-            If y IsNot Nothing Then Return y
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Function Campo(Of T)(obj As Object, nombre As String) As T
-        Return CType(obj.GetType().GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(obj), T)
-    End Function
-
     Private Shared Function Ctl(Of T As Control)(frm As frmFacturasE, nombre As String) As T
         Return Campo(Of T)(frm, "_" & nombre)
     End Function
@@ -49,18 +35,6 @@ Public Class ConsultasTests
             t.Stop()
         End Sub
     End Class
-
-    Private Shared Function Abrir(usuario As String) As frmFacturasE
-        Dim frm As New frmFacturasE
-        frm.Text = "GARRIDOR"
-        frm.ColorFondo = RG.Controls.Fondo.Azul
-        frm.ColorLetra = RG.Controls.ColorLetras.Blanco
-        frm.Usuario = usuario
-        frm.Size = New Size(1280, 800)
-        frm.Show()
-        Application.DoEvents()
-        Return frm
-    End Function
 
     ''' <summary>A button of the window's toolbar, or the item of its "..." menu when it does not fit.</summary>
     Private Shared Function BotonBarra(frm As frmFacturasE, texto As String) As Action

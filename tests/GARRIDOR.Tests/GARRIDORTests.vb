@@ -9,20 +9,6 @@ Imports GARRIDOR
 ''' </summary>
 Public Class GARRIDORTests
 
-    Private Shared Function Buscar(Of T As Control)(raiz As Control, Optional cumple As Func(Of T, Boolean) = Nothing) As T
-        For Each c As Control In raiz.Controls
-            Dim x = TryCast(c, T)
-            If x IsNot Nothing AndAlso (cumple Is Nothing OrElse cumple(x)) Then Return x
-            Dim y = Buscar(c, cumple)
-            If y IsNot Nothing Then Return y
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Function Campo(Of T)(obj As Object, nombre As String) As T
-        Return CType(obj.GetType().GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(obj), T)
-    End Function
-
     Private Shared Sub Esperar(ms As Integer, Optional hasta As Func(Of Boolean) = Nothing)
         Dim fin = Date.Now.AddMilliseconds(ms)
         Do While Date.Now < fin AndAlso (hasta Is Nothing OrElse Not hasta())
@@ -58,19 +44,6 @@ Public Class GARRIDORTests
             t.Stop()
         End Sub
     End Class
-
-    ''' <summary>The window as the shell leaves it: user and colours set, loaded and shown.</summary>
-    Private Shared Function Abrir(usuario As String) As frmFacturasE
-        Dim frm As New frmFacturasE
-        frm.Text = "GARRIDOR"
-        frm.ColorFondo = RG.Controls.Fondo.Azul
-        frm.ColorLetra = RG.Controls.ColorLetras.Blanco
-        frm.Usuario = usuario
-        frm.Size = New Size(1280, 800)
-        frm.Show()
-        Application.DoEvents()
-        Return frm
-    End Function
 
     Private Shared Sub Boton(frm As frmFacturasE, texto As String)
         Buscar(Of Button)(frm, Function(b) b.Text = texto).PerformClick()
