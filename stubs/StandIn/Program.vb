@@ -10,6 +10,13 @@ Module Program
     ''' <summary>The folder of the data files the services load at start.</summary>
     Public ReadOnly Property CarpetaDatos As String = IO.Path.Combine(AppContext.BaseDirectory, "Datos")
 
+    ''' <summary>The data a service keeps in memory, read from its file in Datos\.</summary>
+    Public Function CargaDatos(Of T)(archivo As String) As T
+        Using f = IO.File.OpenRead(IO.Path.Combine(CarpetaDatos, archivo))
+            Return CType(New Xml.Serialization.XmlSerializer(GetType(T)).Deserialize(f), T)
+        End Using
+    End Function
+
     Sub Main(args As String())
         Dim builder = WebApplication.CreateBuilder(args)
         builder.Services.AddSoapCore()

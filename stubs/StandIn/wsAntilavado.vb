@@ -28,9 +28,7 @@ Namespace wsAntilavado
         Private ReadOnly D As DatosAntilavado
 
         Public Sub New()
-            Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsAntilavado.xml"))
-                D = CType(New XmlSerializer(GetType(DatosAntilavado)).Deserialize(f), DatosAntilavado)
-            End Using
+            D = Program.CargaDatos(Of DatosAntilavado)("wsAntilavado.xml")
         End Sub
 
         Public Function EstaActivo() As Boolean Implements IwsAntilavado.EstaActivo

@@ -43,9 +43,7 @@ Namespace wsCreditos
         Private ReadOnly Candado As New Object
 
         Public Sub New()
-            Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsCreditos.xml"))
-                Datos = CType(New XmlSerializer(GetType(DatosCreditos)).Deserialize(f), DatosCreditos)
-            End Using
+            Datos = Program.CargaDatos(Of DatosCreditos)("wsCreditos.xml")
         End Sub
 
         Public Function Consulta_Poliza_VentaCombustible(strEstacion As String, datFecha As Date) As clsVentaCombustible() Implements IwsCreditos.Consulta_Poliza_VentaCombustible

@@ -154,9 +154,7 @@ Namespace wsFactura
         Private ReadOnly Candado As New Object
 
         Public Sub New()
-            Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsFactura.xml"))
-                Datos = CType(New XmlSerializer(GetType(DatosFactura)).Deserialize(f), DatosFactura)
-            End Using
+            Datos = Program.CargaDatos(Of DatosFactura)("wsFactura.xml")
         End Sub
 
         Public Function EstaActivo() As Boolean Implements IwsFactura.EstaActivo
@@ -343,7 +341,6 @@ Namespace wsFactura
             End SyncLock
         End Sub
 
-        ''' <summary>A customer without a representative gives an empty Apoderado.</summary>
         ''' <summary>A customer without one gets an empty representative (blank texts), as the screen reads every field.</summary>
         Public Function ObtenerApoderado(idCliente As Integer) As Apoderado Implements IwsFactura.ObtenerApoderado
             SyncLock Candado

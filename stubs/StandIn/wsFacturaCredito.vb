@@ -87,9 +87,7 @@ Namespace wsFactura
         Private ReadOnly Credito As DatosCredito = CargaCredito()
 
         Private Shared Function CargaCredito() As DatosCredito
-            Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsFacturaCredito.xml"))
-                Return CType(New XmlSerializer(GetType(DatosCredito)).Deserialize(f), DatosCredito)
-            End Using
+            Return Program.CargaDatos(Of DatosCredito)("wsFacturaCredito.xml")
         End Function
 
         ''' <summary>By RFC (tipo 0) or by ClienteUnico (tipo 1); an unknown customer comes back with an empty RFC.</summary>

@@ -42,9 +42,7 @@ Namespace wsFactura
         Private ReadOnly DatosTk As DatosTickets = CargaTickets()
 
         Private Shared Function CargaTickets() As DatosTickets
-            Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsFacturaTickets.xml"))
-                Return CType(New XmlSerializer(GetType(DatosTickets)).Deserialize(f), DatosTickets)
-            End Using
+            Return Program.CargaDatos(Of DatosTickets)("wsFacturaTickets.xml")
         End Function
 
         ''' <summary>

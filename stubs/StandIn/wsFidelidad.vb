@@ -194,9 +194,7 @@ Namespace wsFidelidad
         Private ReadOnly Candado As New Object
 
         Public Sub New()
-            Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsFidelidad.xml"))
-                D = CType(New XmlSerializer(GetType(DatosFidelidad)).Deserialize(f), DatosFidelidad)
-            End Using
+            D = Program.CargaDatos(Of DatosFidelidad)("wsFidelidad.xml")
         End Sub
 
         Public Function EstaActivo() As Boolean Implements IwsFidelidad.EstaActivo

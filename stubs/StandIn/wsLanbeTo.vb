@@ -101,9 +101,7 @@ Public Class wsLanbeToStandIn
     Private ReadOnly Candado As New Object
 
     Public Sub New()
-        Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsLanbeTo.xml"))
-            D = CType(New XmlSerializer(GetType(DatosLanbeTo)).Deserialize(f), DatosLanbeTo)
-        End Using
+        D = Program.CargaDatos(Of DatosLanbeTo)("wsLanbeTo.xml")
         ' A rule's lists are always sent (empty where the file leaves them out).
         For Each r In D.Reestricciones
             For Each c In r.Campos

@@ -171,9 +171,7 @@ Namespace wsMonitorInternet
             {1, "Por Timbrar"}, {2, "Error de Timbre"}, {3, "Por Enviar"}, {4, "Error de Envio"}, {5, "Enviadas"}, {8, "En Revision"}}
 
         Public Sub New()
-            Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsMonitorInternet.xml"))
-                D = CType(New XmlSerializer(GetType(DatosMonitor)).Deserialize(f), DatosMonitor)
-            End Using
+            D = Program.CargaDatos(Of DatosMonitor)("wsMonitorInternet.xml")
         End Sub
 
         ''' <summary>Refuses the call unless the Authentication header names a known user.</summary>

@@ -106,9 +106,7 @@ Namespace wsWelridor
         Friend Shared ReadOnly Candado As New Object
 
         Private Shared Function Cargar() As DatosWelridor
-            Using f = IO.File.OpenRead(IO.Path.Combine(Program.CarpetaDatos, "wsWelridor.xml"))
-                Return CType(New XmlSerializer(GetType(DatosWelridor)).Deserialize(f), DatosWelridor)
-            End Using
+            Return Program.CargaDatos(Of DatosWelridor)("wsWelridor.xml")
         End Function
 
         Private Shared Function Resultado(registros As Integer, Optional mensaje As String = "") As clsqryEXCC2020_ValidacionRegistro()
