@@ -802,25 +802,35 @@ Public Class frmSeguridad
             busqueda.Campo_Retorno = "Modulo"
             If busqueda.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 txtModuloConfig.Text = busqueda.Valor
-                ' Clearing DataSource first lets the grid rebuild its columns from the new table.
-                DataGridView1.DataSource = Nothing
-                DataGridView1.DataSource = ObtenerTiposPermisos(busqueda.Valor)
-                AcomodaColumnas()
+                MuestraTiposPermisos(busqueda.Valor)
             End If
         End If
         If e.KeyData = Keys.Return Then
             If ValidaModulo(txtModuloConfig.Text) Then
-                DataGridView1.DataSource = Nothing
-                DataGridView1.DataSource = ObtenerTiposPermisos(txtModuloConfig.Text)
-                AcomodaColumnas()
+                MuestraTiposPermisos(txtModuloConfig.Text)
             Else
                 Mensaje("El Modulo No Existe")
             End If
         End If
     End Sub
+    ''' <summary>
+    ''' The grid is filled unbound, one row per type: Mono's data-bound DataGridView throws when a
+    ''' row is typed into its new-row placeholder.
+    ''' </summary>
+    Private Sub MuestraTiposPermisos(ByVal Modulo As String)
+        If DataGridView1.Columns.Count = 0 Then
+            DataGridView1.Columns.Add("ID", "ID")
+            DataGridView1.Columns.Add("DESCRIPCION", "DESCRIPCION")
+        End If
+        DataGridView1.Rows.Clear()
+        For Each fila As DataRow In ObtenerTiposPermisos(Modulo).Rows
+            DataGridView1.Rows.Add(fila.ItemArray)
+        Next
+        AcomodaColumnas()
+    End Sub
     Private Sub Limpiar4()
         txtModuloConfig.Text = ""
-        DataGridView1.DataSource = Nothing
+        DataGridView1.Rows.Clear()
     End Sub
     Private Sub EstadoInicio4()
         TabControl1.SelectedIndex = 2

@@ -123,7 +123,8 @@ Public Class usrFacturas
 
     Private Sub LinkClick(sender As Object, e As EventArgs)
 
-        RaiseEvent ClickTotal(sender.name, Tipo)
+        ' Raised once the click has finished: a refresh while the list is open disposes this label.
+        BeginInvoke(Sub() RaiseEvent ClickTotal(sender.name, Tipo))
 
     End Sub
 #End Region

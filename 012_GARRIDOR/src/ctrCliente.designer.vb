@@ -617,7 +617,7 @@ Partial Class ctrCliente
         Me.tlpPrincipal.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.tlpPrincipal.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.tlpPrincipal.RowStyles.Add(New System.Windows.Forms.RowStyle())
-        Me.tlpPrincipal.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 31.0!))
+        Me.tlpPrincipal.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.tlpPrincipal.Size = New System.Drawing.Size(1289, 313)
         Me.tlpPrincipal.TabIndex = 6
         '

@@ -226,7 +226,7 @@ Public Class usrNuevaCompra
         Try
             fila = dgResultados.CurrentCell.RowIndex
             total -= CDbl(dgResultados.Rows(fila).Cells("TOTAL").Value.ToString)
-            dgResultados.Rows.RemoveAt(fila)
+            DataTable.Rows.RemoveAt(fila)
             sumatorias()
             txtCantidad.Focus()
         Catch ex As Exception

@@ -241,7 +241,7 @@ Public Class usrTransferencias
         lblSumaProductos.Text = FormatNumber(suma_productos, 2)
         cmbProducto.SelectedValue = dgResultados.Rows(fila).Cells(0).Value.ToString
         txtCantidad.Text = dgResultados.Rows(fila).Cells(2).Value.ToString
-        dgResultados.Rows.RemoveAt(fila)
+        DataTable.Rows.RemoveAt(fila)
         txtCantidad.Focus()
 
     End Sub

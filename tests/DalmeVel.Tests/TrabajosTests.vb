@@ -112,6 +112,8 @@ Public Class TrabajosTests
             Tecla(Campo(Of ComboBox)(a.Frm, "cboEstacion"), Keys.Enter)
             Dim dt = Campo(Of DataTable)(a.Frm, "dtFacturas")
             Assert.Equal({"120", "121"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Factura"))).ToArray())
+            ' The list takes the tab's spare height: both invoices are seen, to be checked one by one.
+            Assert.Equal(2, Campo(Of DataGridView)(a.Frm, "dgListaFacturaCreditos").DisplayedRowCount(False))
 
             Dim todos = Campo(Of Button)(a.Frm, "btnSeleccionaTodos")
             todos.PerformClick()

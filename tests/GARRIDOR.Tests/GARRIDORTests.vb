@@ -161,6 +161,8 @@ Public Class GARRIDORTests
         Dim rfc = RFCNuevo("N", 3)
         Using frm = Abrir("admin"), c As New Cerrador
             Dim ctr = Clientes(frm)
+            ' The last row (the Datos Personales, Domicilios and Otros panels) takes the screen's spare height.
+            Assert.True(CType(Texto(ctr, "tlpPrincipal"), TableLayoutPanel).GetRowHeights().Last() > 100)
             Texto(ctr, "txtRFC_CL").Text = rfc
             Tecla(ctr, Keys.Enter)        ' not found: "Desea Registrarlo?" is answered Yes
             Assert.Contains(c.Textos, Function(x) x.Contains("Desea Registrarlo"))

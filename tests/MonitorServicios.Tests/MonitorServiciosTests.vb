@@ -159,14 +159,20 @@ Public Class MonitorServiciosTests
             Dim links = columnas.Controls.OfType(Of LinkLabel).ToList()
             Assert.Equal(esperado.Select(Function(d) d.RazonSocial & "=" & d.Total), links.Select(Function(l) l.Name & "=" & l.Text))
 
-            ' A company's total opens its invoices.
+            ' A click on a company's total opens its invoices; the list stays open over the panel's refresh,
+            ' which disposes the total clicked, and is closed after it.
             Dim filas As Integer = -1, titulo As String = Nothing
             AlAbrir(Of frmFacturasRevision)(Sub(r)
                                                 filas = Ctl(Of DataGridView)(r, "DataGridView1").Rows.Count
                                                 titulo = r.Text
+                                                Esperar(10000, Function() links(0).IsDisposed)
                                                 r.Close()
                                             End Sub)
-            Invocar(panel, "LinkClick", links(0), EventArgs.Empty)
+            For Each boton In {&H201, &H202}   ' left button down and up, as the mouse sends them
+                Invocar(links(0), "WndProc", Message.Create(links(0).Handle, boton, New IntPtr(1), New IntPtr(5 << 16 Or 5)))
+            Next
+            Esperar(15000, Function() titulo IsNot Nothing AndAlso Abierta(Of frmFacturasRevision)() Is Nothing)
+            Assert.True(links(0).IsDisposed)
             Assert.Equal(esperado(0).Total, filas)
             Assert.Equal("Facturas Efectivo " & esperado(0).RazonSocial, titulo)
         End Using

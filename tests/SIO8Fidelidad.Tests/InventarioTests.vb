@@ -95,6 +95,13 @@ Public Class InventarioTests
         Invocar(dg, "OnCellContentClick", New DataGridViewCellEventArgs(dg.CurrentCell.ColumnIndex, fila.Index))
     End Sub
 
+    ''' <summary>Clicks the product's line in the screen's detail, as a user takes it out; answers the products left.</summary>
+    Private Shared Function Quitar(pantalla As UserControl, producto As String) As String()
+        Dim dg = CType(M(pantalla, "dgResultados"), DataGridView)
+        ClicFila(dg, "ID PRODUCTO", producto)
+        Return dg.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("ID PRODUCTO").Value)).ToArray()
+    End Function
+
     <Fact>
     Public Sub Compra_ConSuXML_ProveedorNuevo_CuadraCantidades_GuardaImprimeYNoAdmiteElMismoUUID()
         Using frm = Abrir("admin")
@@ -112,7 +119,12 @@ Public Class InventarioTests
 
             CType(M(nc, "txtReferencia"), TextBox).Text = "F-2001"
             CType(M(nc, "txtComentarios"), TextBox).Text = "Compra de prueba"
+            Agregar(nc, "2", "3", "50")
             Agregar(nc, "1", "10", "80")
+            ' The clicked line goes, and the totals follow.
+            Assert.Equal({"1"}, Quitar(nc, "2"))
+            Assert.Equal(800.0, CDbl(CType(M(nc, "lblTotal"), Label).Text))
+            Assert.Equal(10.0, CDbl(CType(M(nc, "lblTotalProductos"), Label).Text))
             ' 10 of the invoice's 15 pieces: refused, nothing recorded.
             Dim compras = Ws.ObtenerCompras(1, 10, Today, Today, 0).Length
             Assert.Equal({"Existe diferencia en productos registrados y productos de Factura XML!"}, Mensajes(Sub() Boton(frm, "Guardar").PerformClick()))
@@ -228,7 +240,12 @@ Public Class InventarioTests
             Assert.Equal({"No hay existencia suficiente de Gorra en Estacion Centro (existencia: " & gorras & ")"},
                          Mensajes(Sub() Agregar(tr, "2", CStr(gorras + 1))))
             Assert.Equal(0, CType(M(tr, "dgResultados"), DataGridView).Rows.Count)
+            Agregar(tr, "1", "1")
             Agregar(tr, "2", "2")
+            ' The clicked line goes back to the editor.
+            Assert.Equal({"2"}, Quitar(tr, "1"))
+            Assert.Equal("1", CType(M(tr, "txtCantidad"), TextBox).Text)
+            Assert.Equal(2.0, CDbl(CType(M(tr, "lblSumaProductos"), Label).Text))
             Dim destino = Existencia(11, 2)
             Boton(frm, "Guardar").PerformClick()
             Assert.Equal(gorras - 2, Existencia(10, 2))
@@ -265,7 +282,10 @@ Public Class InventarioTests
             CType(M(pr, "cmbAlmacenDe"), ComboBox).SelectedValue = "10"
             CType(M(pr, "cboContacto"), ComboBox).SelectedValue = "3"   ' EVENTO
             CType(M(pr, "txtComentarios"), TextBox).Text = "Rifa de prueba"
+            Agregar(pr, "2", "1")
             Agregar(pr, "1", "2")
+            Assert.Equal({"1"}, Quitar(pr, "2"))
+            Assert.Equal("1", CType(M(pr, "txtCantidad"), TextBox).Text)
             Dim termos = Existencia(10, 1)
             Boton(frm, "Guardar").PerformClick()
             Assert.Equal(termos - 2, Existencia(10, 1))

@@ -91,6 +91,11 @@ Public Class SeguridadTests
         End Using
     End Sub
 
+    ''' <summary>A key as the grid takes it from the keyboard (its ProcessTabKey, ProcessDeleteKey).</summary>
+    Private Shared Sub Tecla(dg As DataGridView, metodo As String, tecla As Keys)
+        GetType(DataGridView).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dg, {tecla})
+    End Sub
+
     <Fact>
     Public Sub Edita_los_tipos_de_permiso_de_un_modulo_y_borra_con_PermisoEliminar()
         Using s As New Sesion
@@ -101,18 +106,22 @@ Public Class SeguridadTests
             Assert.Equal(3, dg.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
             Assert.True(dg.Rows(0).ReadOnly)
 
-            ' A new type, as the grid's new row commits it to the table (Mono's grid corrupts its current cell
-            ' when the test types into the new row or uses the Delete key on a bound row).
-            CType(dg.DataSource, DataTable).Rows.Add("13", "Reimprimir Vales")
-            dg.CurrentCell = Nothing
+            ' A new type, typed into the grid's last row: ID, Tab, description, Tab.
+            dg.CurrentCell = dg.Rows(dg.NewRowIndex).Cells(0)
+            For Each texto In {"13", "Reimprimir Vales"}
+                dg.BeginEdit(True)
+                dg.EditingControl.Text = texto
+                Tecla(dg, "ProcessTabKey", Keys.Tab)
+            Next
             Assert.Equal("Datos Guardados Correctamente", s.Boton("Guardar"))
             Assert.Equal("", s.Ctl(Of TextBox)("txtModuloConfig").Text)
             s.Escribir("txtModuloConfig", "SIO8Permisos")
             Assert.Equal("Reimprimir Vales", dg.Rows(3).Cells(1).Value)
 
-            ' The row deleted (as the grid commits a deletion to the table), saving sends the rest.
-            CType(dg.DataSource, DataTable).Rows(3).Delete()
-            dg.CurrentCell = Nothing
+            ' The row picked and deleted with the Delete key, saving sends the rest.
+            dg.CurrentCell = dg.Rows(3).Cells(0)
+            dg.Rows(3).Selected = True
+            Tecla(dg, "ProcessDeleteKey", Keys.Delete)
             Assert.Equal(3, dg.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
             Assert.Equal("Datos Guardados Correctamente", s.Boton("Guardar"))
             s.Escribir("txtModuloConfig", "SIO8Permisos")
@@ -129,7 +138,7 @@ Public Class SeguridadTests
             Assert.False(dg.AllowUserToDeleteRows)
             dg.CurrentCell = dg.Rows(0).Cells(0)
             dg.Rows(0).Selected = True
-            GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dg, {Keys.Delete})
+            Tecla(dg, "ProcessDeleteKey", Keys.Delete)
             Assert.Equal(3, dg.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
         End Using
     End Sub
