@@ -109,6 +109,7 @@ Public Class frmCatalogo
         'Forzamos a mandar inctipo = 1, para que en web se mande el nombre del tipo de cuenta
 
         listacuentas = wsCre.TiposCuentas(0, 1, "", txtDescripcion.Text)
+        dtCuentas.Clear()
 
         ' Each returned item becomes one row under the four columns created in Load.
         For Each lista As wsCreditos.clsTiposCuentas In listacuentas

@@ -167,10 +167,12 @@ Namespace wsFactura
             End SyncLock
         End Function
 
-        ''' <summary>Queues the invoice's e-mail.</summary>
+        ''' <summary>Queues the invoice's e-mail; an invoice of 012 takes that address as its Correo.</summary>
         Public Sub AgregarEnvio(letraFolio As String, noFactura As Integer, correo As String, rfcEmpresa As String) Implements IwsFactura.AgregarEnvio
             SyncLock Candado
                 Credito.Envios.Add(New EnvioCorreo With {.LetraFolio = letraFolio, .NoFactura = noFactura, .Correo = correo, .RFCEmpresa = rfcEmpresa})
+                Dim f = Factura(rfcEmpresa, letraFolio, noFactura)
+                If f IsNot Nothing Then f.Correo = correo
             End SyncLock
         End Sub
 

@@ -161,13 +161,20 @@ Public Class TrabajosTests
             Dim magna = New wsCreditos.wsCreditos().Consulta_Poliza_VentaCombustible("101", Today).Single(Function(v) v.intProducto = 2)
             Assert.Equal(22800D, magna.Total)
 
-            ' The account type picked in the catalogue.
+            ' The account type picked in the catalogue; a search there shows only what it finds.
+            Dim encontrados = 0
             a.Responder("frmCatalogo", Sub(f)
                                            Dim g = Campo(Of DataGridView)(f, "dgResultados")
+                                           Campo(Of TextBox)(f, "txtDescripcion").Text = "IVA"
+                                           Tecla(f, Keys.Enter)
+                                           encontrados = g.RowCount
+                                           Campo(Of TextBox)(f, "txtDescripcion").Text = ""
+                                           Tecla(f, Keys.Enter)
                                            g.CurrentCell = g.Rows(1).Cells("NOMBRE")
                                            Llamar(f, f.GetType(), "dgResultados_CellContentClick", g, New DataGridViewCellEventArgs(1, 1))
                                        End Sub)
             Campo(Of Button)(pol, "btnTiposCuentas").PerformClick()
+            Assert.Equal(1, encontrados)
             Assert.Equal("2 - BANCOS (1102-001)", Campo(Of Label)(pol, "lblCuenta").Text)
         End Using
     End Sub

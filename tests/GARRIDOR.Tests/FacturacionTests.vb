@@ -135,11 +135,15 @@ Public Class FacturacionTests
         grid.Rows(1).Selected = True
         Campo(Of Button)(Campo(Of RG.Controls.ctrGrid)(Frm, "CtrGrid1"), "Button3").PerformClick()
         Assert.Equal("600", Campo(Of Label)(Frm, "lblCantTotal").Text)
+        ' The invoice is sent to the customer's first address, checked.
+        Campo(Of CheckedListBox)(Campo(Of ctrDatos)(Frm, "CtrDatos1"), "chkCorreos").SetItemChecked(0, True)
 
         Boton("Guardar e Imprimir")
         Assert.Contains("Se ha Guardado Correctamente la Factura NA-" & folio, Mensajes)
         Dim f = Guardada(folio)
-        Assert.Equal("Emitida", Ws.ObtieneHistorialFactura(1, folio, "NA", "TRA990101XY2", Today, Today).Single.Estatus)
+        Dim historial = Ws.ObtieneHistorialFactura(1, folio, "NA", "TRA990101XY2", Today, Today).Single
+        Assert.Equal("Emitida", historial.Estatus)
+        Assert.Equal("facturas@transportes.example.com", historial.Correo)
         Assert.Equal({1001}, f.Detalle.Select(Function(d) d.Transaccion).ToArray())
         Assert.Equal(600D, f.Encabezado.Total)
         Assert.Equal(517.24D, f.Encabezado.Subtotal)
@@ -215,6 +219,9 @@ Public Class FacturacionTests
         Assert.Equal(400D, f.Encabezado.Total)
         Assert.Equal({conf.ValeActual + 1, conf.ValeActual + 3}, f.Detalle.Select(Function(d) d.ValesIni).ToArray())
         Assert.Equal(conf.ValeActual + 5, Ws.ObtieneConfEst(101).ValeActual)
+        ' A voucher sold is captured for its own amount: no earlier invoice holds its code.
+        Dim codigo = "101" & (conf.ValeActual + 3).ToString("000000")
+        Assert.Equal("Vale " & codigo & " consumido: 100.00", Ws.ConsumirVales(codigo, 101, Today, "admin").Mensaje)
         ' Plain Guardar prints the five vouchers sold.
         Assert.Equal(5, Application.OpenForms.OfType(Of RG.Reports.frmViewer).Single(Function(v) v.PathReporte.EndsWith("rptVales.rdlc")).Datos.Rows.Count)
     End Sub

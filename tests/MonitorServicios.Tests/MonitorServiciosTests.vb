@@ -352,6 +352,26 @@ Public Class MonitorServiciosTests
     End Sub
 
     <Fact>
+    Public Sub Form1_VerUnLog()
+        Dim ws = Servicio()
+        Dim svc = ws.Servicios().First(Function(s) ws.ArchivosLog(s).Length > 0)
+        Dim logs = ws.ArchivosLog(svc)
+        Assert.True(IO.File.Exists("Temp/README.txt"))   ' the folder of RutaTemporal, shipped with the program
+        Using f As New Form1
+            f.Show()
+            AlAbrir(Of frmlogs)(Sub(l)
+                                    Ctl(Of ListBox)(l, "ListBox1").SelectedIndex = 0
+                                    Ctl(Of Button)(l, "btnAbrir").PerformClick()
+                                End Sub)
+            Dim tile = Ctl(Of TableLayoutPanel)(f, "tlpServicios").Controls.OfType(Of usrService).Single(Function(t) t.Nombre = svc)
+            Ctl(Of Button)(tile, "btnLogs").PerformClick()
+            Dim lector = Abierta(Of frmLector)()
+            Assert.Equal("Temp/" & logs(0), lector.Text)
+            lector.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Form1_TableroYFacturasEnRevision()
         Dim ws = Servicio()
         Dim emitir = ws.ObtieneFacturasXEmitir()

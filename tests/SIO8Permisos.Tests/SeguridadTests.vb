@@ -151,7 +151,7 @@ Public Class SeguridadTests
             ' The first station is shown already chosen: its values come after choosing it anew.
             cmb.SelectedValue = "201"
             s.Tecla("cmbEstaciones", Keys.Return)
-            Assert.Equal("820", s.Ctl(Of TextBox)("txtValeActual").Text)
+            Assert.Equal("824", s.Ctl(Of TextBox)("txtValeActual").Text)
             Assert.Equal("150.50", s.Ctl(Of TextBox)("txtMonto").Text)
 
             cmb.SelectedValue = "301"
