@@ -5,6 +5,11 @@
 namespace SIO8Plantillas.wsFactura {
     using System.ComponentModel;
     
+    // The binding that SoapHttpClientProtocol requires of a proxy class (as on the wsFactura client).
+    [System.Web.Services.WebServiceBindingAttribute(Name="wsFacturacionSoap", Namespace="http://tempuri.org/")]
+    public partial class wsFactura {
+    }
+    
     public class ResultadoCompletedEventArgs : AsyncCompletedEventArgs {
         
         private object[] results;

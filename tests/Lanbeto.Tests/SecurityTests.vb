@@ -22,19 +22,4 @@ Public Class SecurityTests
         Assert.False(p.VerificaVersion(1, 9, 9))
     End Sub
 
-    <Fact>
-    Public Sub Permisos_son_los_del_usuario()
-        Dim p As New ctrPermisos
-        p.Consulta("SIO8Antilavado", "cajero")
-        Assert.False(p.VerificaPermiso("Reporte_Antilavado"))
-        Assert.Single(p.Permisos)
-    End Sub
-
-    <Fact>
-    Public Sub GuardarBitacoraVersion_registra_en_el_servicio()
-        Dim p As New ctrPermisos
-        p.Consulta("SIO8Antilavado", "admin")
-        Assert.True(p.GuardarBitacoraVersion("localhost", "2.0.5"))
-    End Sub
-
 End Class

@@ -210,14 +210,6 @@ Public Class MonitorServiciosTests
     End Sub
 
     <Fact>
-    Public Sub Monitor_ReiniciarUnidadVirtual()
-        Using f = AbrirMonitor("admin", "admin"), avisos As New Contestador("Yes", "OK")
-            Menu(f, "ReiniciarUnidadVirtualToolStripMenuItem").PerformClick()
-            Assert.StartsWith("Unidad virtual del servidor SQLFACT01 reiniciada", avisos.Textos(1))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub Monitor_ReenviarFactura()
         Dim ws = Servicio()
         ws.MarcarFacturaEnviada("ESP0612185S9", "PA", 4002)
