@@ -226,7 +226,7 @@ Public Class usrNuevaCompra
         Try
             fila = dgResultados.CurrentCell.RowIndex
             total -= CDbl(dgResultados.Rows(fila).Cells("TOTAL").Value.ToString)
-            DataTable.Rows.RemoveAt(fila)
+            DataTable.Rows.Remove(CType(dgResultados.Rows(fila).DataBoundItem, DataRowView).Row)
             sumatorias()
             txtCantidad.Focus()
         Catch ex As Exception

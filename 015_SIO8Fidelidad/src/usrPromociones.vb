@@ -201,7 +201,7 @@ Public Class usrPromociones
         ' edited.
         cmbProducto.SelectedValue = dgResultados.Rows(fila).Cells(0).Value.ToString
         txtCantidad.Text = dgResultados.Rows(fila).Cells(2).Value.ToString
-        DataTable.Rows.RemoveAt(fila)
+        DataTable.Rows.Remove(CType(dgResultados.Rows(fila).DataBoundItem, DataRowView).Row)
         txtCantidad.Focus()
     End Sub
     Private Sub cmbAlmacenDe_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAlmacenDe.SelectedValueChanged

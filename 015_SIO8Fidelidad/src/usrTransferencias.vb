@@ -241,7 +241,7 @@ Public Class usrTransferencias
         lblSumaProductos.Text = FormatNumber(suma_productos, 2)
         cmbProducto.SelectedValue = dgResultados.Rows(fila).Cells(0).Value.ToString
         txtCantidad.Text = dgResultados.Rows(fila).Cells(2).Value.ToString
-        DataTable.Rows.RemoveAt(fila)
+        DataTable.Rows.Remove(CType(dgResultados.Rows(fila).DataBoundItem, DataRowView).Row)
         txtCantidad.Focus()
 
     End Sub
