@@ -328,7 +328,8 @@ Public Class MonitorServiciosTests
             Dim tiles = Ctl(Of TableLayoutPanel)(f, "tlpServicios").Controls.OfType(Of usrService).ToList()
             Assert.Equal(ws.Servicios(), tiles.Select(Function(t) t.Nombre))
             Dim t1 = tiles.Single(Function(t) t.Nombre = "EnvioCorreos")
-            Esperar(5000, Function() t1.Estado = "Iniciado")
+            ' the first status check (Timer1's first tick) has set the tiles before any command
+            Esperar(5000, Function() CInt(Campo(f, "t1")) > 0 AndAlso Not CType(Campo(f, "_BackgroundWorker2"), ComponentModel.BackgroundWorker).IsBusy)
             Assert.Equal("Iniciado", t1.Estado)
 
             Ctl(Of Button)(t1, "btnDetener").PerformClick()
