@@ -18,7 +18,18 @@ Partial Public Class frmFacturasE
     ''' as text. An empty catalog still returns the table with both columns and no rows.
     ''' </summary>
     Private Function Catalogos(ByVal cat As wsFactura.Catalogos) As DataTable
-        Return TablaClaveValor(ws.ObtenerCatalogo(cat))
+        Dim dt As New DataTable
+        dt.Columns.Add("ID")
+        dt.Columns.Add("NOMBRE")
+
+        For Each c As wsFactura.CatalogoGenerico In ws.ObtenerCatalogo(cat)
+            Dim r As DataRow = dt.NewRow
+            r("ID") = c.Clave
+            r("NOMBRE") = c.Valor
+            dt.Rows.Add(r)
+        Next
+
+        Return dt
     End Function
 
     Private Sub LeerConfig()
