@@ -191,7 +191,7 @@ Partial Public Class frmFacturasE
     ''' <summary>Prints each checked invoice, with the progress in frmPopUpImpresion.</summary>
     Private Sub btnPrintAll_Click(sender As Object, e As EventArgs) Handles btnPrintAll.Click
         dgListaFacturaCreditos.EndEdit()
-        Dim marcadas As DataRow() = dtFacturas.Select("Seleccionar = True")
+        Dim marcadas As DataRow() = If(dtFacturas.Columns.Contains("Seleccionar"), dtFacturas.Select("Seleccionar = True"), {})
         hay_seleccionados = marcadas.Length
         If hay_seleccionados = 0 Then
             Mensaje("Seleccione al menos una factura")

@@ -107,6 +107,9 @@ Public Class TrabajosTests
     Public Sub Envios_ListaSeleccionaTodasEImprime()
         Using a As New Anfitrion
             Campo(Of TabControl)(a.Frm, "TabControl1").SelectedIndex = 0
+            ' Before any list the print asks for an invoice, as it does after one.
+            Campo(Of Button)(a.Frm, "btnPrintAll").PerformClick()
+            Assert.Contains("Seleccione al menos una factura", a.Mensajes)
             Campo(Of DateTimePicker)(a.Frm, "dtFecha_inicial").Value = #1/1/2025#
             Campo(Of DateTimePicker)(a.Frm, "dtFecha_final").Value = #1/31/2025#
             Tecla(Campo(Of ComboBox)(a.Frm, "cboEstacion"), Keys.Enter)
