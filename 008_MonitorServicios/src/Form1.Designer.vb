@@ -263,6 +263,7 @@ Partial Class Form1
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.RowTemplate.MinimumHeight = 30
         Me.DataGridView1.Size = New System.Drawing.Size(383, 167)
         Me.DataGridView1.TabIndex = 1
         '
@@ -485,7 +486,7 @@ Partial Class Form1
         'Label4
         '
         Me.Label4.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Label4.Font = New System.Drawing.Font("Arial Rounded MT Bold", 52.0!)
+        Me.Label4.Font = New System.Drawing.Font("Arial Rounded MT Bold", 44.0!)
         Me.Label4.ForeColor = System.Drawing.Color.DodgerBlue
         Me.Label4.Location = New System.Drawing.Point(3, 0)
         Me.Label4.Name = "Label4"
@@ -497,6 +498,7 @@ Partial Class Form1
         'LinkLabel1
         '
         Me.LinkLabel1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.LinkLabel1.AutoSize = True
         Me.LinkLabel1.Location = New System.Drawing.Point(5, 78)
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(96, 21)

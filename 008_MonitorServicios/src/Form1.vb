@@ -171,6 +171,7 @@ Public Class Form1
         DataGridView1.Rows(3).Cells(4).Value = 0
         DataGridView1.Rows(4).Cells(4).Value = 0
         DataGridView1.Rows(5).Cells(4).Value = 0
+        DataGridView1.AutoResizeColumns()
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

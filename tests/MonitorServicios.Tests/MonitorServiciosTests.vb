@@ -200,6 +200,9 @@ Public Class MonitorServiciosTests
         Using f = AbrirMonitor("admin", "admin"), avisos As New Contestador("Yes", "OK")
             Esperar(10000, Function() Ctl(Of Label)(f, "Label4").Text = CStr(errores))
             Assert.Equal(CStr(enviar), Ctl(Of Label)(f, "Label3").Text)
+            ' Sized to its text: Mono draws a LinkLabel's text in no shorter box, and not all of it in a wider one.
+            Dim reenviar = Ctl(Of LinkLabel)(f, "LinkLabel1")
+            Assert.Equal(reenviar.PreferredSize, reenviar.Size)
             Invocar(f, "LinkLabel1_LinkClicked", Nothing, Nothing)
             Assert.Equal(2, avisos.Textos.Count)
             Assert.Equal(0, ws.ObtieneErrores())
@@ -378,6 +381,15 @@ Public Class MonitorServiciosTests
             Dim fila = 1 + Array.IndexOf({"ONO9507278T4", "ESE930624B79", "ESA930602UV1", "ESP0612185S9", "ECN7809184IA"}, "ONO9507278T4")
             Dim efectivo = emitir.Where(Function(x) x.RFC = "ONO9507278T4" AndAlso x.Tipo = 0).Sum(Function(x) x.Cantidad)
             Assert.Equal(efectivo, CInt(grid.Rows(fila).Cells(1).Value))
+            ' Mono draws no text line taller than its box: the rows and the error count hold their font's line, the
+            ' RFC column its RFC, and the Reenviar link is sized to its text (Mono cuts an aligned link's text).
+            Dim fuente = grid.DefaultCellStyle.Font
+            Assert.True(grid.Rows(fila).Height >= fuente.GetHeight())
+            Assert.True(grid.Columns(0).Width >= TextRenderer.MeasureText("ONO9507278T4", fuente).Width)
+            Dim cuenta = Ctl(Of Label)(f, "Label4")
+            Assert.True(cuenta.ClientSize.Height >= cuenta.Font.GetHeight())
+            Dim reenviar = Ctl(Of LinkLabel)(f, "LinkLabel1")
+            Assert.Equal(reenviar.PreferredSize, reenviar.Size)
 
             Invocar(f, "lblEfectivo_Click", lbl, EventArgs.Empty)
             Dim r = Abierta(Of frmFacturasRevision)()
