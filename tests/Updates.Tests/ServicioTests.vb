@@ -47,12 +47,13 @@ Public Class ServicioTests
         Reinstalar("Parametros.xml")
         Dim lanzado = Path.Combine(Path.GetTempPath(), "LanbeTo_lanzado_" & Guid.NewGuid().ToString("N"))
         Dim exe = Path.Combine(Application.StartupPath, "LanbeTo.exe")
+        ' The window first: under Mono a compile (a child process) just before the first X connection can make it fail.
+        Dim f As New UpdateSystem.Form1
         Dim compilado = New Microsoft.CSharp.CSharpCodeProvider().CompileAssemblyFromSource(
             New CodeDom.Compiler.CompilerParameters With {.GenerateExecutable = True, .OutputAssembly = exe},
             "class P { static void Main() { System.IO.File.WriteAllText(@""" & lanzado & """, ""si""); } }")
         Assert.Empty(compilado.Errors)
         Try
-            Dim f As New UpdateSystem.Form1
             f.Show()
             Dim limite = Date.Now.AddSeconds(30)
             While Not f.IsDisposed AndAlso Date.Now < limite
