@@ -8,6 +8,12 @@ Imports Monitor_Servicios.wsMonitorInternet
 
 Public Class MonitorServiciosTests
 
+    ' Under Mono a process's first X connection can fail when descriptors were just closed (web calls, a child
+    ' process): the window system is started before any test calls the service.
+    Shared Sub New()
+        Application.DoEvents()
+    End Sub
+
     ' --- Helpers: the windows' own controls and handlers, and answering their dialogs ---
 
     Private Shared Function Servicio() As Service1
@@ -335,14 +341,16 @@ Public Class MonitorServiciosTests
             Esperar(5000, Function() CInt(Campo(f, "t1")) > 0 AndAlso Not CType(Campo(f, "_BackgroundWorker2"), ComponentModel.BackgroundWorker).IsBusy)
             Assert.Equal("Iniciado", t1.Estado)
 
+            ' Each command once the one before has finished: a click while one runs is not queued.
+            Dim libre = Function() Not CType(Campo(f, "_BackgroundWorker3"), ComponentModel.BackgroundWorker).IsBusy
             Ctl(Of Button)(t1, "btnDetener").PerformClick()
-            Esperar(5000, Function() t1.Estado = "Detenido")
+            Esperar(5000, Function() t1.Estado = "Detenido" AndAlso libre())
             Assert.Equal(Estados.Detenido, ws.EstadoServicio("EnvioCorreos"))
             Ctl(Of Button)(t1, "btnIniciar").PerformClick()
-            Esperar(5000, Function() t1.Estado = "Iniciado")
+            Esperar(5000, Function() t1.Estado = "Iniciado" AndAlso libre())
             Assert.Equal(Estados.Iniciado, ws.EstadoServicio("EnvioCorreos"))
             Ctl(Of Button)(t1, "btnReiniciar").PerformClick()
-            Esperar(3000, Function() Not CType(Campo(f, "_BackgroundWorker3"), ComponentModel.BackgroundWorker).IsBusy)
+            Esperar(3000, libre)
             Assert.Equal("Iniciado", t1.Estado)
         End Using
     End Sub
