@@ -8,8 +8,8 @@ Imports Monitor_Servicios.wsMonitorInternet
 
 Public Class MonitorServiciosTests
 
-    ' Under Mono a process's first X connection can fail when descriptors were just closed (web calls, a child
-    ' process): the window system is started before any test calls the service.
+    ' Under Mono a process's first X connection made after web calls or a child process fails now and then (about
+    ' one run in ten here): the window system is started before any test calls the service.
     Shared Sub New()
         Application.DoEvents()
     End Sub
