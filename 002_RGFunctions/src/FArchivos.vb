@@ -159,7 +159,7 @@ Public Class FArchivos
         Dim x As XmlNode
         For Each x In items
             If x.HasChildNodes Then
-                For Each t As String In leerXml_all(nodo & "/" & x.Name)
+                For Each t As String In leerXml_all(nodo & "/" & x.Name & "[" & (x.SelectNodes("preceding-sibling::" & x.Name).Count + 1) & "]")
                     valores.Add(t)
                 Next
             Else
@@ -175,7 +175,7 @@ Public Class FArchivos
         Dim x As XmlNode
         For Each x In items
             If x.HasChildNodes Then
-                For Each t As String In leerXml_all_DATA(nodo & "/" & x.Name)
+                For Each t As String In leerXml_all_DATA(nodo & "/" & x.Name & "[" & (x.SelectNodes("preceding-sibling::" & x.Name).Count + 1) & "]")
                     valores.Add(t)
                 Next
             Else
@@ -196,7 +196,7 @@ Public Class FArchivos
         Dim x As XmlNode
         For Each x In items
             If x.HasChildNodes Then
-                For Each t As String In leerXml_all_VALUE(nodo & "/" & x.Name)
+                For Each t As String In leerXml_all_VALUE(nodo & "/" & x.Name & "[" & (x.SelectNodes("preceding-sibling::" & x.Name).Count + 1) & "]")
                     valores.Add(t)
                 Next
             Else
@@ -230,20 +230,23 @@ Public Class FArchivos
     ''' </summary>
     Public Sub CrearXML(ByVal Ruta As String, ByVal Principal As String, ByVal NodoP As String, ByVal Campos As ArrayList, ByVal Valores As ArrayList)
         Dim xmlDoc As New XmlTextWriter(Ruta, System.Text.Encoding.UTF8)
-        xmlDoc.Formatting = Formatting.Indented
-        xmlDoc.WriteStartDocument(False)
-        xmlDoc.WriteStartElement(Principal)
-        xmlDoc.WriteStartElement(NodoP)
-        For i = 0 To Campos.Count - 1
-            xmlDoc.WriteStartElement(CStr(Campos(i)))
-            ' WriteString escapes characters such as < and &.
-            xmlDoc.WriteString(CStr(Valores(i)))
+        Try
+            xmlDoc.Formatting = Formatting.Indented
+            xmlDoc.WriteStartDocument(False)
+            xmlDoc.WriteStartElement(Principal)
+            xmlDoc.WriteStartElement(NodoP)
+            For i = 0 To Campos.Count - 1
+                xmlDoc.WriteStartElement(CStr(Campos(i)))
+                ' WriteString escapes characters such as < and &.
+                xmlDoc.WriteString(CStr(Valores(i)))
+                xmlDoc.WriteEndElement()
+            Next
             xmlDoc.WriteEndElement()
-        Next
-        xmlDoc.WriteEndElement()
-        xmlDoc.WriteEndElement()
-        xmlDoc.Flush()
-        xmlDoc.Close()
+            xmlDoc.WriteEndElement()
+            xmlDoc.Flush()
+        Finally
+            xmlDoc.Close()
+        End Try
 
     End Sub
     ''' <summary>
@@ -252,21 +255,24 @@ Public Class FArchivos
     ''' </summary>
     Public Sub CrearXML(ByVal Ruta As String, ByVal Principal As String, ByVal Nodos As List(Of NodoXML))
         Dim xmlDoc As New XmlTextWriter(Ruta, System.Text.Encoding.UTF8)
-        xmlDoc.Formatting = Formatting.Indented
-        xmlDoc.WriteStartDocument(False)
-        xmlDoc.WriteStartElement(Principal)
-        For Each item As NodoXML In Nodos
-            xmlDoc.WriteStartElement(item.Nombre)
-            For i = 0 To item.Campos.Count - 1
-                xmlDoc.WriteStartElement(CStr(item.Campos(i)))
-                xmlDoc.WriteString(CStr(item.Valores(i)))
+        Try
+            xmlDoc.Formatting = Formatting.Indented
+            xmlDoc.WriteStartDocument(False)
+            xmlDoc.WriteStartElement(Principal)
+            For Each item As NodoXML In Nodos
+                xmlDoc.WriteStartElement(item.Nombre)
+                For i = 0 To item.Campos.Count - 1
+                    xmlDoc.WriteStartElement(CStr(item.Campos(i)))
+                    xmlDoc.WriteString(CStr(item.Valores(i)))
+                    xmlDoc.WriteEndElement()
+                Next
                 xmlDoc.WriteEndElement()
             Next
             xmlDoc.WriteEndElement()
-        Next
-        xmlDoc.WriteEndElement()
-        xmlDoc.Flush()
-        xmlDoc.Close()
+            xmlDoc.Flush()
+        Finally
+            xmlDoc.Close()
+        End Try
 
     End Sub
 End Class
