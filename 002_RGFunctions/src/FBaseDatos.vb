@@ -348,8 +348,13 @@ Public Class FBaseDatos
         End While
 
         ' With no columns found (for example, an unknown table) campos is empty, Substring(0, -1)
-        ' throws ArgumentOutOfRangeException, and DesconectarODBC below is not reached.
-        campos = campos.Substring(0, campos.Length - 1)
+        ' throws ArgumentOutOfRangeException, and the connection is closed before it propagates.
+        Try
+            campos = campos.Substring(0, campos.Length - 1)
+        Catch
+            Me.DesconectarODBC()
+            Throw
+        End Try
 
         Dim consulta As String = "Select " + campos + " from " + tabla + " where " + condicion
 
@@ -390,8 +395,13 @@ Public Class FBaseDatos
             End If
         End While
 
-        campos = campos.Substring(0, campos.Length - 1)
-        values = values.Substring(0, values.Length - 1)
+        Try
+            campos = campos.Substring(0, campos.Length - 1)
+            values = values.Substring(0, values.Length - 1)
+        Catch
+            Me.DesconectarODBC()
+            Throw
+        End Try
 
         ' Only the placeholder list is upper-cased; column names keep the case stored in
         ' syscolumns.
@@ -411,6 +421,7 @@ Public Class FBaseDatos
         ' returns Nothing and the next line throws.
         Clave = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ODBC\ODBC.INI")
         Dim subclaves() As String = Clave.GetSubKeyNames
+        Clave.Close()
 
         Dim listaodbc As New ArrayList
 
@@ -446,6 +457,7 @@ Public Class FBaseDatos
             End If
         Next
 
+        Clave.Close()
         Return logonid
 
     End Function
