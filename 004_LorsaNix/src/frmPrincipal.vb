@@ -27,7 +27,7 @@ Public Class frmPrincipal
             Next
             EstadoInicio1()
         Catch ex As Exception
-
+            MuestraMensaje(ex.Message)
         End Try
     End Sub
 

@@ -122,7 +122,8 @@ Public Class frmFidelidad
     End Sub
 
     Private Sub frmPrincipal_Inicio() Handles Me.Inicio
-        ' Any exception here ends setup silently, so options after the failing step are not added.
+        ' Any exception here ends setup with its message, so options after the failing step are not
+        ' added.
         Try
             Me.Icono = My.Resources.testimonials_32
             Me.Titulo = "Fidelidad"
@@ -311,7 +312,7 @@ Public Class frmFidelidad
             EstadoInicio1()
 
         Catch ex As Exception
-
+            MuestraMensaje(ex.Message)
         End Try
     End Sub
     ''' <summary>
