@@ -98,6 +98,8 @@ Public Class ctrDatos
     End Sub
     Private Sub BuscaCliente(ByVal Valor As Object, ByVal Tipo As TipoBusqueda)
         Me.Limpiar()
+        Me.LinkLabel1.Enabled = False
+        Me.LinkLabel2.Enabled = False
         _Cliente = New wsFactura.Cliente
         _Cliente = ws.ObtieneCliente(Valor, 0, Tipo)
         ' An empty RFC means the customer was not found. The fields stay cleared by Limpiar.
@@ -312,7 +314,7 @@ Public Class ctrDatos
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         ' The popup opens 200 pixels above the pointer position.
-        MuestraEtiqueta(New Point(MousePosition.X, MousePosition.Y - 200))
+        MuestraEtiqueta(Me.ParentForm.PointToClient(New Point(MousePosition.X, MousePosition.Y - 200)))
     End Sub
     ''' <summary>
     ''' Shows a borderless list of legal names for the current RFC, hosted inside the parent form.

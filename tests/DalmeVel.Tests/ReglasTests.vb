@@ -23,6 +23,12 @@ Public Class ReglasTests
             Tecla(rfc3, Keys.Enter)
             Assert.Equal(2, a.Mensajes.Where(Function(m) m = "El Cliente No puede facturar credito en esta estacion").Count())
             Assert.False(Campo(Of DataGridView)(a.Frm, "dgrentas").Enabled)
+            ' After a customer with credit, whose address links went on, they go off again.
+            rfc3.Text = "TRA990101XY2"
+            Tecla(rfc3, Keys.Enter)
+            rfc3.Text = "GOMJ800101AB1"
+            Tecla(rfc3, Keys.Enter)
+            Assert.False(Campo(Of LinkLabel)(datos, "LinkLabel1").Enabled)
         End Using
     End Sub
 
