@@ -120,18 +120,19 @@ Public Class ctrDireccion
         Set(ByVal value As wsFactura.Direccion)
             ' Assigning Nothing is ignored, so the previous address and its labels stay on screen.
             If Not value Is Nothing Then
-                lblCalle.Text = value.Calle
+                Calle = value.Calle
                 ' In Visual Basic a Nothing string also equals "", so a missing city is shown as
                 ' "SIN CIUDAD" too.
+                _Ciudad = value.Ciudad
                 If value.Ciudad = "" Then
                     lblCiudad.Text = "SIN CIUDAD"
                 Else
                     lblCiudad.Text = value.Ciudad
                 End If
-                lblColonia.Text = value.Colonia
-                lblCP.Text = value.CP
-                lblNe.Text = value.NoExterior
-                lblNI.Text = value.NoInterior
+                Colonia = value.Colonia
+                CodigoPostal = value.CP
+                NoExt = value.NoExterior
+                NoInt = value.NoInterior
                 ' The ID comes from the address, replacing any value set through the ID property.
                 _ID = value.ID
                 _Direccion = value
@@ -140,12 +141,13 @@ Public Class ctrDireccion
     End Property
 
     Public Sub Limpiar()
-        _Calle = ""
-        _Ciudad = ""
-        _NoExt = ""
-        _NoInt = ""
+        Calle = ""
+        Ciudad = ""
+        Colonia = ""
+        NoExt = ""
+        NoInt = ""
         _Direccion = Nothing
-        _CP = ""
+        CodigoPostal = ""
         _Ciudad = ""
         _ID = 0
     End Sub
