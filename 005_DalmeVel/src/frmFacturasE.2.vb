@@ -63,7 +63,7 @@ Partial Public Class frmFacturasE
             ' once per row, and an existing date is kept.
             If CStr(.Rows(e.RowIndex).Cells("colIVA_Rentas").Value) = "" Then
                 If CStr(.Rows(e.RowIndex).Cells("colFecha_Rentas").Value) = "" Then
-                    .Rows(e.RowIndex).Cells("colFecha_Rentas").Value = Format(Now, "yyyy-MM-dd hh:mm:ss")
+                    .Rows(e.RowIndex).Cells("colFecha_Rentas").Value = Format(Now, "yyyy-MM-dd HH:mm:ss")
                 End If
 
                 .Rows(e.RowIndex).Cells("colUnidad_Rentas").Value = "Servicio"
@@ -75,13 +75,13 @@ Partial Public Class frmFacturasE
     Private Sub dgrentas_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrentas.CellContentClick
         If dgrentas.Columns(e.ColumnIndex).Name = "colFecha_Rentas" Then
             ' The calendar opens 200 pixels above the pointer.
-            MuestraEtiqueta_rentas(New Point(MousePosition.X, MousePosition.Y - 200), e.ColumnIndex, e.RowIndex)
+            MuestraEtiqueta_rentas(Me.ParentForm.PointToClient(New Point(MousePosition.X, MousePosition.Y - 200)), e.ColumnIndex, e.RowIndex)
         End If
     End Sub
 
     Private Sub dgrentas_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrentas.CellEndEdit
-        ' Any error while computing the row or the totals is swallowed. The row keeps its earlier
-        ' derived values.
+        ' Any error while computing the row or the totals is shown to the user. The row keeps its
+        ' earlier derived values.
         Try
             With dgrentas
                 If .Columns(e.ColumnIndex).Name = "colCantidad_Rentas" Or .Columns(e.ColumnIndex).Name = "colTotal_Rentas" Then
@@ -108,13 +108,17 @@ Partial Public Class frmFacturasE
                         ' price 50. IVA is a fraction, not a percentage.
                         .Cells("colSubtotal_Rentas").Value = .Cells("colTotal_Rentas").Value / (1 + Empresa_Actual.IVA)
                         .Cells("colMontoIVA_Rentas").Value = .Cells("colTotal_Rentas").Value - .Cells("colSubtotal_Rentas").Value
-                        .Cells("colPrecio_Rentas").Value = .Cells("colSubtotal_Rentas").Value / .Cells("colCantidad_Rentas").Value
+                        If .Cells("colCantidad_Rentas").Value <> 0 Then
+                            .Cells("colPrecio_Rentas").Value = .Cells("colSubtotal_Rentas").Value / .Cells("colCantidad_Rentas").Value
+                        Else
+                            .Cells("colPrecio_Rentas").Value = 0
+                        End If
                     End With
                     SumaTotales_Rentas()
                 End If
             End With
         Catch ex As Exception
-
+            Mensaje(ex.Message)
         End Try
 
     End Sub

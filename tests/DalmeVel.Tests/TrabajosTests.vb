@@ -81,6 +81,9 @@ Public Class TrabajosTests
             ' Total with IVA 116 for 2: subtotal 100, IVA 16, unit price 50.
             Dim g = Campo(Of DataGridView)(a.Frm, "dgrentas")
             Editar(g, 0, "colProducto_Rentas", "RENTA BODEGA")
+            ' A total before the quantity gives no unit price yet.
+            Editar(g, 0, "colTotal_Rentas", "116")
+            Assert.Equal(0D, CDec(g.Rows(0).Cells("colPrecio_Rentas").Value))
             Editar(g, 0, "colCantidad_Rentas", "2")
             Editar(g, 0, "colPredial", "P-77")
             Editar(g, 0, "colTotal_Rentas", "116")
