@@ -326,7 +326,7 @@ Partial Public Class frmFacturasE
             ' written only once. A date already in the row is kept.
             If CStr(.Rows(e.RowIndex).Cells("colIVA1").Value) = "" Then
                 'Esta al crear un nuevo renglon
-                If CStr(.Rows(e.RowIndex).Cells("colFecha1").Value) = "" Then .Rows(e.RowIndex).Cells("colFecha1").Value = Format(Now, "yyyy-MM-dd hh:mm:ss")
+                If CStr(.Rows(e.RowIndex).Cells("colFecha1").Value) = "" Then .Rows(e.RowIndex).Cells("colFecha1").Value = Format(Now, "yyyy-MM-dd HH:mm:ss")
                 .Rows(e.RowIndex).Cells("colUnidad1").Value = "Litro"
                 .Rows(e.RowIndex).Cells("colIVA1").Value = Empresa_Actual.IVA
             End If
@@ -337,7 +337,7 @@ Partial Public Class frmFacturasE
     Private Sub dgManual_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgManual.CellContentClick
 
         If dgManual.Columns(e.ColumnIndex).Name = "colFecha1" Then
-            MuestraEtiqueta(New Drawing.Point(MousePosition.X, MousePosition.Y - 200), e.ColumnIndex, e.RowIndex)
+            MuestraEtiqueta(Me.ParentForm.PointToClient(New Drawing.Point(MousePosition.X, MousePosition.Y - 200)), e.ColumnIndex, e.RowIndex)
         End If
 
     End Sub
@@ -383,7 +383,7 @@ Partial Public Class frmFacturasE
                 End If
             End With
         Catch ex As Exception
-
+            Mensaje("Error: " & ex.Message)
         End Try
     End Sub
 
@@ -440,7 +440,11 @@ Partial Public Class frmFacturasE
             End With
 
         Catch ex As Exception
-
+            If e.RowIndex >= 0 Then
+                dgManual.Rows(e.RowIndex).Cells("colPrecio2").Value = Nothing
+                dgManual.Rows(e.RowIndex).Cells("colPrecio1").Value = 0
+            End If
+            Mensaje("Error: " & ex.Message)
         End Try
 
     End Sub
@@ -550,7 +554,7 @@ Partial Public Class frmFacturasE
             ' The credit answer is a pipe-separated string. A first field of 1 allows credit at
             ' this station, and the second field becomes Area.
             credito = ws.ValidaClienteCredito(cliente.ClienteUnico, emp.IntZona, emp.IntEstacion).Split("|"c)
-            If Not cliente.RFC Is Nothing Or cliente.RFC <> "" Then
+            If Not cliente.RFC Is Nothing AndAlso cliente.RFC <> "" Then
                 If credito(0) = 1 Then
                     Area = credito(1)
                     BuscaClienteCredito()
@@ -575,7 +579,7 @@ Partial Public Class frmFacturasE
             If busqueda.ShowDialog = Windows.Forms.DialogResult.OK Then
                 cliente = ws.ObtieneCliente(busqueda.Valor, 0, 0)
                 credito = ws.ValidaClienteCredito(cliente.ClienteUnico, emp.IntZona, emp.IntEstacion).Split("|"c)
-                If Not cliente.RFC Is Nothing Or cliente.RFC <> "" Then
+                If Not cliente.RFC Is Nothing AndAlso cliente.RFC <> "" Then
                     If credito(0) = 1 Then
                         Area = credito(1)
                         BuscaClienteCredito()
