@@ -284,11 +284,13 @@ Public Class ctrDatos
     End Sub
 
     ''' <summary>
-    ''' If DoWork failed, dtB is still the empty table created there, so the search shows no rows.
+    ''' If DoWork failed, dtB is still the empty table created there, so the search shows no rows,
+    ''' and the error goes out through Error_Datos.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         busqueda.Datos = dtB
         busqueda.Cargando = False
+        If e.Error IsNot Nothing Then RaiseEvent Error_Datos("Error al Buscar " & e.Error.Message)
     End Sub
     ''' <summary>
     ''' Type 0 maps to service mode 1 and any other type to mode 0. The RFC and NOMBRE columns must

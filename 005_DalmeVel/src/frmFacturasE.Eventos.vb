@@ -126,6 +126,7 @@ Partial Public Class frmFacturasE
     Private Sub BackgroundWorker3_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker3.RunWorkerCompleted
         busqueda.Datos = dtb
         busqueda.Cargando = False
+        If e.Error IsNot Nothing Then Mensaje("Error al Buscar " & e.Error.Message)
     End Sub
 
 #End Region

@@ -215,6 +215,7 @@ Public Class frmSeguridad
                 EstadoInicio4()
             Case 3
                 Limpiar()
+                If cmbEstaciones.SelectedIndex >= 0 Then cmb_SelectedValueChanged(cmbEstaciones, EventArgs.Empty)
         End Select
     End Sub
     ''' <summary>
@@ -288,6 +289,7 @@ Public Class frmSeguridad
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         busqueda.Datos = dtB
         busqueda.Cargando = False
+        If e.Error IsNot Nothing Then Mensaje("Error al Buscar " & e.Error.Message)
     End Sub
     ''' <summary>
     ''' Tipo is ignored. The search type comes from _TipoBusqueda, which the key handler that opened
@@ -569,8 +571,8 @@ Public Class frmSeguridad
     End Sub
     ''' <summary>
     ''' A new ConfEstaciones is sent, so only ValeActual and MontoMinimo carry values, whatever
-    ''' ObtieneConfEst returned. If both boxes are empty nothing is sent, yet the success message
-    ''' still shows. Conversion and service errors end in the Catch.
+    ''' ObtieneConfEst returned. If both boxes are empty nothing is sent, and the success message
+    ''' is only shown after a send. Conversion and service errors end in the Catch.
     ''' </summary>
     Private Sub GuardarConfiguracion()
         Try
@@ -580,10 +582,10 @@ Public Class frmSeguridad
                     confEstacion.ValeActual = txtValeActual.Text
                     confEstacion.MontoMinimo = txtMonto.Text
                     ws.GuardaConfEstacion(estacionactual.NoEstacion, confEstacion)
+                    Mensaje("Configuracion Guardada Correctamente")
                 End If
             End If
 
-            Mensaje("Configuracion Guardada Correctamente")
         Catch ex As Exception
             Mensaje("Error al Guardar Configuracion " & ex.Message)
         End Try

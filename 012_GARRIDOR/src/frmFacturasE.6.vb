@@ -108,6 +108,7 @@ Partial Public Class frmFacturasE
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         busqueda.Datos = dtB
         busqueda.Cargando = False
+        If e.Error IsNot Nothing Then Mensaje("Error al Buscar " & e.Error.Message)
     End Sub
 #End Region
 

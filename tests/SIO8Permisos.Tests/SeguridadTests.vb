@@ -148,7 +148,9 @@ Public Class SeguridadTests
         Using s As New Sesion
             s.MenuLateral("Configuracion")
             Dim cmb = s.Ctl(Of ComboBox)("cmbEstaciones")
-            ' The first station is shown already chosen: its values come after choosing it anew.
+            ' Enter reads the station shown when the tab opens.
+            s.Tecla("cmbEstaciones", Keys.Return)
+            Assert.Equal("200", s.Ctl(Of TextBox)("txtMonto").Text)
             cmb.SelectedValue = "201"
             s.Tecla("cmbEstaciones", Keys.Return)
             Assert.Equal("824", s.Ctl(Of TextBox)("txtValeActual").Text)
