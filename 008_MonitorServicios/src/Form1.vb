@@ -284,13 +284,13 @@ Public Class Form1
             Next
             titulogr2 = String.Format("Total de Facturas: {0}", total)
             ' The tables go into the set only after all four loops succeed, in index order 0 to 3.
-            ' On an exception the set stays empty and the title keeps its previous value.
+            ' On an exception the set stays empty and the title carries the failure message.
             ds.Tables.Add(dtrfc)
             ds.Tables.Add(dtrfc2)
             ds.Tables.Add(dtrfc3)
             ds.Tables.Add(dtrfc4)
         Catch ex As Exception
-
+            titulogr2 = ex.Message
         End Try
         
     End Sub
@@ -438,38 +438,38 @@ Public Class Form1
 
 
     Private Sub UsrService1_Detener(ByRef sender As Object, ByVal Nombre As String)
-        SenderServicio = sender
-        TipoMovimiento = 0
-        NombreServicio = Nombre
         ' While an action is running the request is not queued. Re-assigning the control's state
         ' to itself leaves the display showing the current value.
         If BackgroundWorker3.IsBusy Then
             sender.estado = sender.estado
         Else
+            SenderServicio = sender
+            TipoMovimiento = 0
+            NombreServicio = Nombre
             BackgroundWorker3.RunWorkerAsync()
         End If
 
     End Sub
 
     Private Sub UsrService1_Iniciar(ByRef sender As Object, ByVal Nombre As String)
-        SenderServicio = sender
-        TipoMovimiento = 1
-        NombreServicio = Nombre
         If BackgroundWorker3.IsBusy Then
             sender.estado = sender.estado
         Else
+            SenderServicio = sender
+            TipoMovimiento = 1
+            NombreServicio = Nombre
             BackgroundWorker3.RunWorkerAsync()
         End If
 
     End Sub
 
     Private Sub UsrService1_Reiniciar(ByRef sender As Object, ByVal Nombre As String)
-        SenderServicio = sender
-        TipoMovimiento = 2
-        NombreServicio = Nombre
         If BackgroundWorker3.IsBusy Then
             sender.estado = sender.estado
         Else
+            SenderServicio = sender
+            TipoMovimiento = 2
+            NombreServicio = Nombre
             BackgroundWorker3.RunWorkerAsync()
         End If
 
@@ -563,6 +563,9 @@ Public Class Form1
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            Exit Sub
+        End If
         Try
             ' Every count cell is zeroed before the list is applied. Without this, type-3 totals
             ' would keep growing on each refresh, and issuers missing from the new list would keep

@@ -332,6 +332,8 @@ Public Class MonitorServiciosTests
     Public Sub Form1_TilesDeServiciosYSusComandos()
         Dim ws = Servicio()
         ws.IniciarServicio("EnvioCorreos")
+        Dim otro = ws.Servicios().First(Function(s) s <> "EnvioCorreos")
+        ws.DetenerServicio(otro)
         Using f As New Form1
             f.Show()
             Dim tiles = Ctl(Of TableLayoutPanel)(f, "tlpServicios").Controls.OfType(Of usrService).ToList()
@@ -349,9 +351,13 @@ Public Class MonitorServiciosTests
             Ctl(Of Button)(t1, "btnIniciar").PerformClick()
             Esperar(5000, Function() t1.Estado = "Iniciado" AndAlso libre())
             Assert.Equal(Estados.Iniciado, ws.EstadoServicio("EnvioCorreos"))
+            ' Another tile's command while the restart runs leaves the restart on its own service.
             Ctl(Of Button)(t1, "btnReiniciar").PerformClick()
+            Ctl(Of Button)(tiles.Single(Function(t) t.Nombre = otro), "btnIniciar").PerformClick()
             Esperar(3000, libre)
             Assert.Equal("Iniciado", t1.Estado)
+            Assert.Equal(Estados.Iniciado, ws.EstadoServicio("EnvioCorreos"))
+            Assert.Equal(Estados.Detenido, ws.EstadoServicio(otro))
         End Using
     End Sub
 
@@ -415,7 +421,7 @@ Public Class MonitorServiciosTests
             Dim grid = Ctl(Of DataGridView)(f, "DataGridView1")
             Dim refrescar = Sub(entradas As String())
                                 lista.Clear() : lista.AddRange(entradas)
-                                Invocar(f, "BackgroundWorker1_RunWorkerCompleted", Nothing, Nothing)
+                                Invocar(f, "BackgroundWorker1_RunWorkerCompleted", Nothing, New ComponentModel.RunWorkerCompletedEventArgs(Nothing, Nothing, False))
                             End Sub
             ' Types 0-2 overwrite their cell, type 3 adds up; unknown RFCs and the empty notice change nothing.
             refrescar({"ONO9507278T4-4-0", "ONO9507278T4-9-1", "ONO9507278T4-2-2", "ONO9507278T4-2-3", "ONO9507278T4-5-3", "ECN7809184IA-3-1", "XAXX010101000-8-0"})
