@@ -49,6 +49,9 @@ Public Class VerticalLabel
             labelText, _
             Font, _
             Brush, 0, 0)
+        labelPen.Dispose()
+        labelBrush.Dispose()
+        Brush.Dispose()
 
     End Sub
 
