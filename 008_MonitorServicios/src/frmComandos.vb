@@ -136,7 +136,12 @@ Public Class frmComandos
         End Select
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        frm.Cerrar()
+        If e.Error IsNot Nothing Then
+            frm.DialogResult = Windows.Forms.DialogResult.Cancel
+            MessageBox.Show(e.Error.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            frm.Cerrar()
+        End If
     End Sub
 
     ''' <summary>
@@ -216,8 +221,8 @@ Public Class frmComandos
                         Dim f As New frmLector
                         f.NombreArchivo = My.Settings.RutaTemporal & Nomarchivo
                         f.Archivo = listaLineas
-                        f.Show()
                         f.StartPosition = FormStartPosition.CenterParent
+                        f.Show(Me)
                         ' The viewer already holds the lines in memory, so the local copy is
                         ' deleted right after it is shown.
                         IO.File.Delete(My.Settings.RutaTemporal & Nomarchivo)
