@@ -30,16 +30,16 @@ Public Class frmDatosServicio
     Private Sub BindingData()
         ' Each name must match a public property of clsServicio exactly; a misspelled one raises
         ' an exception instead of binding.
-        txtServicio.DataBindings.Add("Text", _Servicio, "Servicio")
-        txtUsuario1.DataBindings.Add("Text", _Servicio, "Usuario1")
-        txtPassword1.DataBindings.Add("Text", _Servicio, "Password1")
-        txtServer1.DataBindings.Add("Text", _Servicio, "Server1")
-        txtLogs1.DataBindings.Add("Text", _Servicio, "RutaLog1")
-        txtUsuario2.DataBindings.Add("Text", _Servicio, "Usuario2")
-        txtPassword2.DataBindings.Add("Text", _Servicio, "Password2")
-        txtServer2.DataBindings.Add("Text", _Servicio, "Server2")
-        txtLogs2.DataBindings.Add("Text", _Servicio, "RutaLog2")
-        chkActivo.DataBindings.Add("Checked", _Servicio, "Activo")
+        txtServicio.DataBindings.Add("Text", _Servicio, "Servicio", False, DataSourceUpdateMode.Never)
+        txtUsuario1.DataBindings.Add("Text", _Servicio, "Usuario1", False, DataSourceUpdateMode.Never)
+        txtPassword1.DataBindings.Add("Text", _Servicio, "Password1", False, DataSourceUpdateMode.Never)
+        txtServer1.DataBindings.Add("Text", _Servicio, "Server1", False, DataSourceUpdateMode.Never)
+        txtLogs1.DataBindings.Add("Text", _Servicio, "RutaLog1", False, DataSourceUpdateMode.Never)
+        txtUsuario2.DataBindings.Add("Text", _Servicio, "Usuario2", False, DataSourceUpdateMode.Never)
+        txtPassword2.DataBindings.Add("Text", _Servicio, "Password2", False, DataSourceUpdateMode.Never)
+        txtServer2.DataBindings.Add("Text", _Servicio, "Server2", False, DataSourceUpdateMode.Never)
+        txtLogs2.DataBindings.Add("Text", _Servicio, "RutaLog2", False, DataSourceUpdateMode.Never)
+        chkActivo.DataBindings.Add("Checked", _Servicio, "Activo", False, DataSourceUpdateMode.Never)
     End Sub
 
     Private Sub UnBindingData()
@@ -56,8 +56,14 @@ Public Class frmDatosServicio
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' Setting DialogResult closes a form shown with ShowDialog. Edits have already reached the
-        ' object through the bindings as each field was validated.
+        ' Setting DialogResult closes a form shown with ShowDialog. Edits reach the object through
+        ' the bindings only here, when they are written explicitly.
+        For Each ctl As Control In New Control() {txtServicio, txtUsuario1, txtPassword1, txtServer1, txtLogs1,
+                                                  txtUsuario2, txtPassword2, txtServer2, txtLogs2, chkActivo}
+            For Each b As Binding In ctl.DataBindings
+                b.WriteValue()
+            Next
+        Next
         DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
