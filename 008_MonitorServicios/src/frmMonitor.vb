@@ -81,7 +81,7 @@ Public Class frmMonitor
 #Region " FACTURAS "
     ''' <summary>
     ''' Shared by all five panels. Any service failure, including a Nothing Facturas array, is
-    ''' swallowed, and the dialog still opens with whatever rows were added, possibly none.
+    ''' shown in a message box, and the dialog is not opened.
     ''' </summary>
     Private Sub UsrFacturas1_ClickTotal(ByVal RazonSocial As String, ByVal Tipo As String) Handles UsrFacturas1.ClickTotal, UsrFacturas2.ClickTotal, UsrFacturas3.ClickTotal, UsrFacturas4.ClickTotal, UsrFacturas5.ClickTotal
         Dim dt As New DataTable
@@ -102,6 +102,9 @@ Public Class frmMonitor
                 dt.Rows.Add(dr)
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
+            dt.Dispose()
+            Return
         End Try
         Dim obj As New frmFacturasRevision
         obj.TopMost = True
@@ -114,6 +117,7 @@ Public Class frmMonitor
         ' The table is disposed once the dialog closes, so frmFacturasRevision must not keep using
         ' Datos after ShowDialog returns.
         dt.Dispose()
+        obj.Dispose()
     End Sub
 
     Private Sub CargaInformacionServiciosV2()
@@ -281,7 +285,7 @@ Public Class frmMonitor
         Dim fecha As String = Format(Now, "yyyy-MM-01")
         Dim cf As New clsDatosGraficas
         ' On any failure the tables stay cleared and are never re-added, so the chart receives an
-        ' empty DataSet, and titulogr2 keeps the previous total.
+        ' empty DataSet, and titulogr2 carries the failure message.
         Try
             cf = ws.ObtieneFacturasGrafica(fecha)
 
@@ -320,7 +324,7 @@ Public Class frmMonitor
             ds.Tables.Add(dtrfc3)
             ds.Tables.Add(dtrfc4)
         Catch ex As Exception
-
+            titulogr2 = ex.Message
         End Try
 
     End Sub
