@@ -16,6 +16,8 @@ Public Class usrFacturas
 
         End Set
     End Property
+    Private Shared ReadOnly FuenteEtiqueta As New Font("Arial Rounded MT Bold", 8)
+    Private Shared ReadOnly FuenteTotal As New Font("Arial Rounded MT Bold", 18)
     Dim _ColorColumnas As Color
     ''' <summary>
     ''' Only applied to company labels built after it is set; ColorLetras behaves the same for those
@@ -72,7 +74,7 @@ Public Class usrFacturas
         lbl.TextAlign = ContentAlignment.MiddleCenter
         lbl.Margin = New Padding(0)
         lbl.Padding = New Padding(0)
-        lbl.Font = New Font("Arial Rounded MT Bold", 8)
+        lbl.Font = FuenteEtiqueta
         Dim col As Integer = controles1.ColumnStyles.Count - 1
 
         controles1.Controls.Add(lbl, col, 1)
@@ -91,7 +93,7 @@ Public Class usrFacturas
         lbl.TextAlign = ContentAlignment.MiddleCenter
         lbl.Margin = New Padding(2, 0, 2, 0)
         lbl.Padding = New Padding(0)
-        lbl.Font = New Font("Arial Rounded MT Bold", 8)
+        lbl.Font = FuenteEtiqueta
         lbl.BackColor = _ColorColumnas
         lbl.ForeColor = _Colorletras
         Dim LinkTotal As New LinkLabel
@@ -101,7 +103,7 @@ Public Class usrFacturas
         LinkTotal.Text = Total
         LinkTotal.Anchor = AnchorStyles.Left Or AnchorStyles.Right
         ' No centred TextAlign: Mono's LinkLabel draws nothing when its text is centred in a wider box.
-        LinkTotal.Font = New Font("Arial Rounded MT Bold", 18)
+        LinkTotal.Font = FuenteTotal
         LinkTotal.Margin = New Padding(0)
         LinkTotal.Padding = New Padding(0)
         AddHandler LinkTotal.Click, AddressOf LinkClick
@@ -129,10 +131,10 @@ Public Class usrFacturas
     End Sub
 #End Region
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        RaiseEvent Ejecutar(Tipo, Me)
-        ' Disabling after raising means one request per data delivery; polling stops until the
+        ' Disabling before raising means one request per data delivery; polling stops until the
         ' host assigns Datos again.
         Timer1.Enabled = False
+        RaiseEvent Ejecutar(Tipo, Me)
     End Sub
 
     Private Sub usrFacturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
