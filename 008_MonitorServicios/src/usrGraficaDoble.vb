@@ -134,7 +134,7 @@ Public Class usrGraficaDoble
                         If d.LegendText = dr(0) Then
                             ' Math.Round rounds halves to even, so 90 / 4 = 22.5 gives 22.
                             d.YValues(0) = Math.Round(dr(1) / Numero(9), 0)
-                            d.Label = Math.Round(dr(1) / Numero(9), 0)
+                            d.Label = d.YValues(0)
                         End If
                     Next
                 Next
@@ -160,7 +160,7 @@ Public Class usrGraficaDoble
                     For Each d As DataPoint In Chart1.Series("Series2").Points
                         If d.LegendText = dr(0) Then
                             d.YValues(0) = Math.Round(dr(1) / Numero(9), 0)
-                            d.Label = Math.Round(dr(1) / Numero(9), 0)
+                            d.Label = d.YValues(0)
                         End If
                     Next
                 Next
@@ -186,7 +186,7 @@ Public Class usrGraficaDoble
                     For Each d As DataPoint In Chart1.Series("Series3").Points
                         If d.LegendText = dr(0) Then
                             d.YValues(0) = Math.Round(dr(1) / Numero(9), 0)
-                            d.Label = Math.Round(dr(1) / Numero(9), 0)
+                            d.Label = d.YValues(0)
                         End If
                     Next
                 Next
