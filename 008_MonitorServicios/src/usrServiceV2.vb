@@ -68,6 +68,11 @@ Public Class usrServiceV2
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' A failed poll leaves the state unknown, so both lights show red.
+        If e.Error IsNot Nothing Then
+            _Estado1 = wsMonitorInternet.Estados.Detenido
+            _Estado2 = wsMonitorInternet.Estados.Detenido
+        End If
         ' Any state other than Iniciado shows red.
         If _Estado1 = wsMonitorInternet.Estados.Iniciado Then
             PictureBox1.Image = My.Resources.circle_green
@@ -93,7 +98,8 @@ Public Class usrServiceV2
         cmd.Texto = Servicio.Servicio
         If cmd.ShowDialog() = Windows.Forms.DialogResult.OK Then
         End If
-        Timer1.Enabled = True
+        ' A poll still running re-enables the timer itself in RunWorkerCompleted.
+        If Not BackgroundWorker1.IsBusy Then Timer1.Enabled = True
         cmd.Dispose()
     End Sub
 
