@@ -104,6 +104,8 @@ Public Class Campo
             ' in.
             If value = True Then
                 Me.PictureBox1.Image = My.Resources.Lock
+            Else
+                Me.PictureBox1.Image = Nothing
             End If
             _obliga = value
         End Set
