@@ -6,7 +6,7 @@ Module Conversiones
         Dim cont As Integer
         tStr = ""
         For cont = 1 To Len(HexStr)
-            Select Case Mid(HexStr, cont, 1)
+            Select Case UCase(Mid(HexStr, cont, 1))
                 Case "0" : tStr = tStr & "0000" 'Cero
                 Case "1" : tStr = tStr & "0001" 'Uno
                 Case "2" : tStr = tStr & "0010" 'Dos
