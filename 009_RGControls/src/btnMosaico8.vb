@@ -86,6 +86,12 @@ Public Class btnMosaico8
         AddHandler pic.MouseLeave, AddressOf btnMosaico_MouseLeave
         AddHandler pic.MouseUp, AddressOf btnMosaico_MouseUp
 
+        AddHandler tlp.MouseClick, AddressOf btnMosaico_MouseClick
+        AddHandler tlp.MouseDown, AddressOf btnMosaico_MouseDown
+        AddHandler tlp.MouseHover, AddressOf btnMosaico_MouseHover
+        AddHandler tlp.MouseLeave, AddressOf btnMosaico_MouseLeave
+        AddHandler tlp.MouseUp, AddressOf btnMosaico_MouseUp
+
         tlp.Controls.Add(pic, 0, 0)
         Return tlp
 
@@ -513,6 +519,9 @@ Public Class btnMosaico8
     ''' </summary>
     Private Sub AplicarEstiloTiempo()
 
+        For i As Integer = panelbase.Controls.Count - 1 To 0 Step -1
+            panelbase.Controls(i).Dispose()
+        Next
         panelbase.Controls.Clear()
         Me.BackColor = ColorFondo(Color_Fondo)
         Select Case Estilo
