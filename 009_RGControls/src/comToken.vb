@@ -86,7 +86,7 @@ Public Class comToken : Inherits SerialPort
                     'Evento Recepción de Datos
                     RaiseEvent TokenRecibido(datToken)
                 Catch ex As Exception
-                    Throw ex
+                    Debug.WriteLine(ex.Message)
                 End Try
         End Select
     End Sub
@@ -136,7 +136,7 @@ Public Class comToken : Inherits SerialPort
             If Mid(tempHexadecimal, counter, 1) = 1 Then
                 ' For bits "0010110...", the first 1 is at position 3, so the bits from position 5
                 ' on are kept.
-                tempHexadecimal = Mid(tempHexadecimal, counter + 2, Len(tempHexadecimal) - counter - 1)
+                tempHexadecimal = Mid(tempHexadecimal, counter + 2)
                 Exit For
             End If
         Next
