@@ -112,7 +112,7 @@ Public Class ctrGrid
                 ' This runs after binding, so the generated columns are also made not sortable.
                 NoSorteableDir()
             Catch ex As Exception
-
+                Throw
             End Try
         End Set
     End Property
@@ -237,8 +237,9 @@ Public Class ctrGrid
         Next
         ' The column name goes in brackets for RowFilter, so a backslash or a closing bracket in
         ' it must be escaped with a backslash.
+        If Not _DataSource.Columns.Contains(ComboBox1.Text) Then Exit Sub
         Dim columna As String = "[" & ComboBox1.Text.Replace("\", "\\").Replace("]", "\]") & "]"
-        dv.RowFilter = columna & " like '%" & valor & "%'"
+        dv.RowFilter = "Convert(" & columna & ", 'System.String') like '%" & valor & "%'"
         lblregistrosM.Text = "Registros Mostrados: " & dv.Count
         lblFiltro.Text = "Filtro: " & ComboBox1.Text & " Contenga " & TextBox1.Text
     End Sub
