@@ -91,6 +91,7 @@ Public Class ctrGridAdv
 
             End Select
         Catch ex As Exception
+            Editando = False
         End Try
 
     End Sub
@@ -122,18 +123,19 @@ Public Class ctrGridAdv
             .lblSubTotal.Text = "$ " & SubTotal
             .lblIVA.Text = "$ " & IVA
             .lblTotal.Text = "$ " & Total
-            ' These comparisons are exact, so 3 rows of 33.33% sum to 99.99 and stay red.
-            If Cantidad <> _Monto Then
+            ' These comparisons are made at two decimals, so 3 rows of 33.33% sum to 99.99 and stay
+            ' red.
+            If Math.Round(Cantidad, 2) <> Math.Round(_Monto, 2) Then
                 .lblCantidad.ForeColor = Color.Red
             Else
                 .lblCantidad.ForeColor = Color.FromArgb(0, 193, 63)
             End If
-            If Porcentaje <> 100 Then
+            If Math.Round(Porcentaje, 2) <> 100 Then
                 .lblPorcentaje.ForeColor = Color.Red
             Else
                 .lblPorcentaje.ForeColor = Color.FromArgb(0, 193, 63)
             End If
-            If Total <> _Monto Then
+            If Math.Round(Total, 2) <> Math.Round(_Monto, 2) Then
                 .lblTotal.ForeColor = Color.Red
             Else
                 .lblTotal.ForeColor = Color.FromArgb(0, 193, 63)
@@ -160,9 +162,10 @@ Public Class ctrGridAdv
         Columnas()
     End Sub
     Public Sub Quitar(ByVal Indx As Integer)
-        ' Indx is a dtClientes row index. The totals are not recomputed here, unlike in Limpiar.
+        ' Indx is a dtClientes row index. The totals are recomputed here, as in Limpiar.
         dtClientes.Rows.RemoveAt(Indx)
         dgValores.Refresh()
+        SumaTotales()
     End Sub
     Public Sub Limpiar()
         dtClientes.Rows.Clear()
