@@ -37,11 +37,12 @@ Public Class frmPlantilla
     Private WithEvents timer As New Timer()
 
     ''' <summary>
-    ''' Each call makes a new panel and label and keeps only the newest, so the tick disposes only
-    ''' the panel from the latest call.
+    ''' Each call disposes the previous panel and makes a new panel and label, so the tick disposes
+    ''' only the panel from the latest call.
     ''' </summary>
     Public Sub Mensaje(ByVal msg As String)
 
+        panel.Dispose()
         label = New Label
         panel = New Panel
         timer.Interval = 2000
