@@ -183,7 +183,7 @@ Public Class usrMenuW8
             Dim control As New PictureBox
             ' Each dot's Name holds its page index. SeleccionaPagina compares that name with the
             ' page number.
-            control.Name = j - 1
+            control.Name = Paginas.Count - 1
             panel.Controls.Add(control)
             control.BackgroundImageLayout = ImageLayout.Stretch
             control.BackgroundImage = My.Resources.round
@@ -464,6 +464,9 @@ Public Class usrMenuW8
             Ctl.Size = New Size(Me.Size.Width, Me.Size.Height - 50)
             Ctl.Location = New Point(j * Ctl.Size.Width, 0)
         Next
+        If Paginas.Count > 0 Then
+            PaginaActiva = Paginas(0)
+        End If
         UbicarBotones()
 
         RaiseEvent PaginaSeleccionada(0)
