@@ -20,6 +20,7 @@ Public Class Service1
     Private Segundos As Integer
     Dim fn As New RG.Functions.FArchivos
     Private ConfiguracionCargada As Boolean = False
+    Private HayActualizaciones As Boolean = False
     Private ListaRutas As List(Of Archivos)
     Dim ws As New ServicioWeb.wsLanbeTo
 
@@ -130,6 +131,7 @@ Public Class Service1
         ConfiguracionCargada = False
         Try
 
+            Segundos = leerXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Config.xml"), "/Configuracion/Segundos")
             DetectaServicio()
             CargarConfiguracion()
             ConfiguracionCargada = True
@@ -169,8 +171,8 @@ Public Class Service1
 
                 If Not Trabajando Then
                     ConsultarActualizaciones()
+                    VerificaActualizaciones()
                 End If
-                VerificaActualizaciones()
             End If
 
         Catch ex As Exception
@@ -187,25 +189,28 @@ Public Class Service1
 
     Private Sub Notificacion(ByVal Mensaje As String)
 
+        Dim oMensaje As New RG.Functions.FCliente
         Try
-            Dim oMensaje As New RG.Functions.FCliente
             oMensaje.IPDelHost = "localhost"
             oMensaje.PuertoDelHost = 9005
             oMensaje.Conectar()
             oMensaje.EnviarDatos(Mensaje)
             Threading.Thread.Sleep(1000)
+        Catch ex As Exception
+        Finally
             oMensaje.Desconectar()
             oMensaje.Dispose()
-        Catch ex As Exception
         End Try
 
     End Sub
 
     Private Sub VerificaActualizaciones()
-        Notificacion("Se ha Actualizado el Sistema")
+        If HayActualizaciones Then
+            Notificacion("Se ha Actualizado el Sistema")
+            ConfiguracionCargada = False
+        End If
 
         Trabajando = False
-        ConfiguracionCargada = False
 
     End Sub
 
@@ -214,6 +219,7 @@ Public Class Service1
 
 
         Dim ListaActualizaciones = ws.ObtenerActualizacionesV2(My.Computer.Name)
+        HayActualizaciones = False
 
         If ListaActualizaciones.Length > 0 Then
             Notificacion("Se instalaran actualizaciones, podria cerrarse el sistema varias veces")
@@ -233,6 +239,7 @@ Public Class Service1
                 P.ConError = Archivo.Errores
                 P.Critica = Archivo.Critico
 
+                HayActualizaciones = True
                 ProcesaActualizacion(P)
 
             End If

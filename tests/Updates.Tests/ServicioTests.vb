@@ -26,7 +26,8 @@ Public Class ServicioTests
         Next
 
         Dim servicio As New LANBETO.Service.Update.Service1
-        GetType(LANBETO.Service.Update.Service1).GetMethod("OnTimedEvent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(servicio, {Nothing})
+        Dim pasada = GetType(LANBETO.Service.Update.Service1).GetMethod("OnTimedEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
+        pasada.Invoke(servicio, {Nothing})
 
         Assert.Empty(ws.ObtenerActualizacionesV2(Maquina))
         Dim hist = ws.ObtenerActualizacionesHist(Maquina)
@@ -40,6 +41,16 @@ Public Class ServicioTests
         Assert.False(plantillas.Instalado)
         Assert.Equal("El MD5 de Plantillas.xml no coincide, no se instalo", plantillas.DescErrores)
         Assert.False(File.Exists(RutaLocal & "Plantillas.xml"))
+
+        ' A pass with nothing to install sends the user no notice.
+        Dim avisos As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 9005)
+        avisos.Start()
+        Try
+            pasada.Invoke(servicio, {Nothing})
+            Assert.False(avisos.Pending())
+        Finally
+            avisos.Stop()
+        End Try
     End Sub
 
     <Fact>
