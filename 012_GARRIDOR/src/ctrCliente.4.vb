@@ -333,11 +333,11 @@ Partial Public Class ctrCliente
                     txtNumID_apo.Text = .NumeroIdent
                     ' DateTimePicker.Value throws ArgumentOutOfRangeException outside
                     ' MinDate..MaxDate, for example a default 0001-01-01 date. The error is
-                    ' swallowed and the picker keeps its previous value.
+                    ' swallowed and the picker is reset to today's date.
                     Try
                         dtp_apo.Value = .FechaNac
                     Catch ex As Exception
-
+                        dtp_apo.Value = Date.Today
                     End Try
                 End With
                 ' TIPO DE IDENTIFICACION
@@ -558,8 +558,9 @@ Partial Public Class ctrCliente
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         If MsgBox("Seguro que desea eliminar este codigo?", vbYesNo + vbQuestion, "Elimina Codigo") = vbYes Then
-            ' Throws if no row is selected. After the delete the list is reloaded from the
+            ' Nothing happens if no row is selected. After the delete the list is reloaded from the
             ' service, so row indexes line up again.
+            If Codigos_Actuales Is Nothing OrElse dgCodigos.SelectedRows.Count = 0 Then Exit Sub
             Cod_Actual = Codigos_Actuales(dgCodigos.SelectedRows(0).Index)
             ws.QuitarCodigos(Cod_Actual.IDCliente, Cod_Actual.Codigo)
             RaiseEvent Mensaje("Codigo Eliminado Correctamente")
