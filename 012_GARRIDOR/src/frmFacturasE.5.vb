@@ -183,6 +183,7 @@ Partial Public Class frmFacturasE
         chkcrearcli.Checked = False
         chkConfig.Checked = False
         chkClVales.Checked = False
+        chkCapturaVales.Checked = False
         chkReportes.Checked = False
         chkGenerales.Checked = False
         chkManual.Checked = False
@@ -269,7 +270,9 @@ Partial Public Class frmFacturasE
     End Sub
 
     Private Sub cmb_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbConfEst.KeyDown
-        If e.KeyData = Keys.Enter Or e.KeyData = Keys.F2 Then
+        ' With no station chosen since the tab opened, the one shown is taken.
+        If (e.KeyData = Keys.Enter Or e.KeyData = Keys.F2) And estacionactual Is Nothing And cmbConfEst.SelectedIndex >= 0 Then cmb_SelectedValueChanged(cmbConfEst, EventArgs.Empty)
+        If (e.KeyData = Keys.Enter Or e.KeyData = Keys.F2) And estacionactual IsNot Nothing Then
             ' Needs estacionactual, which the combo's SelectedValueChanged sets.
             confEstacion = ws.ObtieneConfEst(estacionactual.NoEstacion)
             txtVale.Text = confEstacion.ValeActual
@@ -291,7 +294,7 @@ Partial Public Class frmFacturasE
         Try
             If estacionactual IsNot Nothing Then
                 ' The station settings are saved unless both boxes are empty. estacionactual is
-                ' set only by choosing a value in cmbConfEst.
+                ' set by choosing a value in cmbConfEst, or by Enter or F2 on the one shown.
                 If Not (txtVale.Text = "" And txtMonto.Text = "") Then
                     confEstacion = New wsFactura.ConfEstaciones
                     confEstacion.ValeActual = txtVale.Text
@@ -328,7 +331,7 @@ Partial Public Class frmFacturasE
                 ' checked: impresion as nuevo, reemision as modificar, cancelacion as eliminar.
                 If chkbusfac.Checked Or chkreefac.Checked Or chkimpfac.Checked Or chkcanfac.Checked Then ws.AgregaPermiso(txtUsuarioConfig.Text, "Buscar", chkimpfac.Checked, chkreefac.Checked, chkcanfac.Checked, chkbusfac.Checked)
                 'añadido chkClvales.Checked para dar acceso a cancelar cliente
-                If chkbuscli.Checked Or chkmodcli.Checked Or chkcrearcli.Checked Then ws.AgregaPermiso(txtUsuarioConfig.Text, "Clientes", chkcrearcli.Checked, chkmodcli.Checked, chkClVales.Checked, chkbuscli.Checked) 'nombre de pantalla cambiado para inhabilitar clientes
+                If chkbuscli.Checked Or chkmodcli.Checked Or chkcrearcli.Checked Or chkClVales.Checked Then ws.AgregaPermiso(txtUsuarioConfig.Text, "Clientes", chkcrearcli.Checked, chkmodcli.Checked, chkClVales.Checked, chkbuscli.Checked) 'nombre de pantalla cambiado para inhabilitar clientes
                 If chkConfig.Checked Then ws.AgregaPermiso(txtUsuarioConfig.Text, "Configuracion", True, False, False, False)
                 If chkReportes.Checked Then ws.AgregaPermiso(txtUsuarioConfig.Text, "Reportes", True, False, False, False)
                 If chkGenerales.Checked Then ws.AgregaPermiso(txtUsuarioConfig.Text, "Generales", True, False, False, False)
@@ -640,7 +643,7 @@ Partial Public Class frmFacturasE
     Private Sub dgManual_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgManual.CellBeginEdit
         With dgManual
             If CStr(.Rows(e.RowIndex).Cells("colIVA1").Value) = "" Then
-                If CStr(.Rows(e.RowIndex).Cells("colFecha1").Value) = "" Then .Rows(e.RowIndex).Cells("colFecha1").Value = Format(Now, "yyyy-MM-dd hh:mm:ss")
+                If CStr(.Rows(e.RowIndex).Cells("colFecha1").Value) = "" Then .Rows(e.RowIndex).Cells("colFecha1").Value = Format(Now, "yyyy-MM-dd HH:mm:ss")
                 .Rows(e.RowIndex).Cells("colUnidad1").Value = "Litro"
                 .Rows(e.RowIndex).Cells("colIVA1").Value = Empresa_Actual.IVA
             End If

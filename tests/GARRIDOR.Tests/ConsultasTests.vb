@@ -205,8 +205,10 @@ Public Class ConsultasTests
         Using frm = Abrir("admin"), c As New Cerrador
             Menu(frm, "Configuracion")
             Assert.Equal(4, Campo(Of Integer)(frm, "Lugar"))
-            ' Station settings.
+            ' Station settings: Enter reads those of the station shown.
             Dim cmb = Ctl(Of ComboBox)(frm, "cmbConfEst")
+            Enter(frm, "cmb_KeyDown")
+            Assert.Equal(CStr(Campo(Of wsFactura.wsFactura)(frm, "ws").ObtieneConfEst(CInt(cmb.SelectedValue)).MontoMinimo), Ctl(Of TextBox)(frm, "txtMonto").Text)
             cmb.SelectedValue = "301"
             Dim vale = New Random().Next(100, 999)
             Ctl(Of TextBox)(frm, "txtVale").Text = vale
