@@ -3,6 +3,7 @@ Public Class frmPopUpAnexo
 
     Private Anexo_Actual As New wsFactura.ClienteAnexo
     Private ws As New wsFactura.wsFactura
+    Private FechaValida As Boolean = True
 
     Private Sub frm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With Me.CtrBarraMenus1
@@ -46,14 +47,21 @@ Public Class frmPopUpAnexo
                 Me.txtNumID.Text = .NumeroIdent
                 Try
                     ' The picker throws when a value falls outside MinDate and MaxDate, such as an
-                    ' unset date, and the picker then keeps its current value.
+                    ' unset date, and the picker then keeps its current value; the stored date is
+                    ' then saved back unless the picker is changed.
                     Me.dtpFecha.Value = .FecNacCon
+                    FechaValida = True
                 Catch ex As Exception
+                    FechaValida = False
                 End Try
 
             End With
         End Set
     End Property
+
+    Private Sub dtpFecha_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpFecha.ValueChanged
+        FechaValida = True
+    End Sub
 
     Private Sub CtrBarraMenus1_Cancelar() Handles CtrBarraMenus1.Cancelar
         MyBase.DialogResult = Windows.Forms.DialogResult.Cancel
@@ -72,7 +80,7 @@ Public Class frmPopUpAnexo
             .NumeroIdent = Me.txtNumID.Text
             ' Formatting to a date string and parsing it back drops the time of day, so a picker
             ' value of 15:30 is saved as midnight of the same day.
-            .FecNacCon = CDate(Format(Me.dtpFecha.Value, "yyyy-MM-dd"))
+            If FechaValida Then .FecNacCon = CDate(Format(Me.dtpFecha.Value, "yyyy-MM-dd"))
         End With
         ' The old record is removed before the new one is added; if AgregarAnexo throws, the
         ' client is left with no stored record and the form stays open.
