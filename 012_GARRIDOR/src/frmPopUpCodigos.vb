@@ -2,6 +2,7 @@ Imports RG.Controls
 
 Public Class frmPopUpCodigos
     Dim Codigo_Actual As New wsFactura.CodigoBarra
+    Dim Codigo_Original As String
     Dim Direcciones_Actuales() As wsFactura.Direccion
     Dim Correos_Actuales() As wsFactura.Correo
     Dim dtCorreos As New DataTable
@@ -57,7 +58,7 @@ Public Class frmPopUpCodigos
             Codigo_Actual.Correo = CInt(ComboBox1.SelectedValue)
 
             'En teoria no puede cambiar de cliente, siempre es el mismo
-            ws.QuitarCodigos(Codigo_Actual.IDCliente, Codigo_Actual.Codigo)
+            ws.QuitarCodigos(Codigo_Actual.IDCliente, If(Codigo_Original, Codigo_Actual.Codigo))
             ws.AgregarCodigo(Codigo_Actual)
 
             DialogResult = Windows.Forms.DialogResult.OK
@@ -76,6 +77,7 @@ Public Class frmPopUpCodigos
             ' Replaces the whole object, so a Cliente set earlier is lost; set Cliente after this,
             ' or pass an object that already carries IDCliente.
             Codigo_Actual = value
+            Codigo_Original = value.Codigo
             TextBox1.Text = Codigo_Actual.Codigo
             CheckBox1.Checked = Codigo_Actual.Activo
             ' Set Correos first so the combo has a ValueMember to match against.

@@ -327,4 +327,29 @@ Public Class ConsultasTests
             Assert.True(HayBoton(frm, "Apoderado"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Clientes_EditarUnCodigoLoReemplaza()
+        Using frm = Abrir("admin"), c As New Cerrador
+            Menu(frm, "Clientes")
+            Dim ctr = Campo(Of ctrCliente)(frm, "_DatosCliente")
+            ctr.RFCSeleccionado = "TRA990101XY2"
+            Application.DoEvents()
+            Dim ws = Campo(Of wsFactura.wsFactura)(frm, "ws")
+            Dim editar = Sub(de As String, a As String)
+                             c.Dialogo = Sub(f)
+                                             If TypeOf f IsNot frmPopUpCodigos Then Exit Sub
+                                             Buscar(Of TextBox)(f, Function(x) x.Name = "TextBox1").Text = a
+                                             f.GetType().GetMethod("CtrBarraMenus1_Guardar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                                         End Sub
+                             Dim fila = Array.FindIndex(ws.ObtenerCodigos(2), Function(x) x.Codigo = de)
+                             ctr.GetType().GetMethod("dgCodigos_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctr, {Nothing, New DataGridViewCellEventArgs(0, fila)})
+                         End Sub
+            editar("7500000000017", "7500000000093")
+            Dim codigos = ws.ObtenerCodigos(2).Select(Function(x) x.Codigo).ToList()
+            Assert.Contains("7500000000093", codigos)
+            Assert.DoesNotContain("7500000000017", codigos)
+            editar("7500000000093", "7500000000017")   ' the stand-in's code back
+        End Using
+    End Sub
 End Class
