@@ -82,11 +82,13 @@ Public Class frmConsola
     End Sub
 
     Private Sub frmConsola_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Cancelling the close keeps the form and its rows alive, so showing it again brings back
-        ' earlier messages.
-        e.Cancel = True
+        ' A close by the user is cancelled, which keeps the form and its rows alive, so showing it
+        ' again brings back earlier messages. An application exit or a shutdown closes it.
         iniciado = False
-        Me.Hide()
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
     Private Sub frmConsola_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
