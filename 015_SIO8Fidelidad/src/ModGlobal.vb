@@ -88,17 +88,17 @@ Module ModGlobal
 
     Public Sub ValidaServicioLanbeto()
         Try
-            ws.Url = "http://172.20.2.7/wsLanbeto/wsLanbeto.asmx"
-            ws.EstaActivo()
+            ws_lanbeto.Url = "http://172.20.2.7/wsLanbeto/wsLanbeto.asmx"
+            ws_lanbeto.EstaActivo()
         Catch ex As Exception
             Try
-                ws.Url = "http://172.20.2.44/wsLanbeto/wsLanbeto.asmx"
-                ws.EstaActivo()
+                ws_lanbeto.Url = "http://172.20.2.44/wsLanbeto/wsLanbeto.asmx"
+                ws_lanbeto.EstaActivo()
             Catch ex2 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web Lanbeto")
             End Try
         End Try
-        ws.Timeout = 600000
+        ws_lanbeto.Timeout = 600000
     End Sub
 
     Public Function CargarZonas() As DataTable
