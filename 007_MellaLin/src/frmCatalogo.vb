@@ -65,6 +65,7 @@ Public Class frmCatalogo
       dgResultados.DataSource = dtNotas
       dgResultados.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
     End If
+    lblRegistros.Text = "Total Registros: " & dgResultados.Rows.Count
 
   End Sub
 

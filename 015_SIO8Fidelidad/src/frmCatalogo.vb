@@ -60,7 +60,7 @@ Public Class frmCatalogo
             BarraMenu.CerrarVisible = True
             BarraMenu.ColorFondo = RG.Controls.ModGeneral.Fondo.Dorado
             BarraMenu.ColorLtras = RG.Controls.ModGeneral.ColorLetras.Blanco
-            lblRegistros.Text = "Total Registros:" + "0.00"
+            lblRegistros.Text = "Total Registros:" + dgResultados.Rows.Count.ToString
             txtDescripcion.Select()
             ' In customer mode the method returns before the "Agregar" button is added, so only
             ' suppliers can be added.
@@ -99,6 +99,7 @@ Public Class frmCatalogo
             End If
 
         End If
+        lblRegistros.Text = "Total Registros:" + dgResultados.Rows.Count.ToString
     End Sub
     Private Sub dgResultados_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgResultados.CellContentClick
         fila = dgResultados.CurrentCell.RowIndex
