@@ -58,8 +58,9 @@ Public Class usrCanjes
         End If
         If txtTarjeta.Text = "" Then
             t = 0
-        Else
-            t = txtTarjeta.Text
+        ElseIf Not Integer.TryParse(txtTarjeta.Text, t) Then
+            MsgBox("El numero de tarjeta no es valido.")
+            Exit Sub
         End If
 
         n = txtNombre.Text
@@ -92,7 +93,7 @@ Public Class usrCanjes
         Try
             CargaAlmacenes(cmbZonas.SelectedValue, cmbAlmacenes)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -109,6 +110,10 @@ Public Class usrCanjes
     ''' results arrive.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("No se pudo completar la busqueda: " & e.Error.Message)
+            Exit Sub
+        End If
         With UsrDataGrid1
             .BotonExportarVisible = False
             .BotonNuevoVisible = False
