@@ -31,7 +31,10 @@ Public Class usrClientes
         If txtNoTarjeta.Text = "" Then
             t = 0
         Else
-            t = CInt(txtNoTarjeta.Text)
+            If Not Integer.TryParse(txtNoTarjeta.Text, t) Then
+                RaiseEvent Mensaje("El numero de tarjeta no es valido")
+                Exit Sub
+            End If
         End If
         n = txtNombre.Text
         ' Formatting to text and converting back to Date drops the time of day, so fi and ff hold
@@ -56,6 +59,12 @@ Public Class usrClientes
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            Escribe("Error: " & e.Error.Message, TipoLogEnum.Debuggin)
+            UsrDataGrid1.DataSource = Nothing
+            RaiseEvent Mensaje("Error: No se pudo realizar la consulta de clientes")
+            Exit Sub
+        End If
 
         With UsrDataGrid1
             .BotonExportarVisible = False
