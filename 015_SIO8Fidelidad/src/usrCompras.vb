@@ -45,7 +45,7 @@ Public Class usrCompras
         Try
             CargaAlmacenesCentral(cmbZonas.SelectedValue, cmbAlmacenes)
         Catch ex As Exception
-
+            RaiseEvent Mensaje(ex.Message)
         End Try
 
     End Sub
@@ -69,6 +69,10 @@ Public Class usrCompras
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            RaiseEvent Mensaje(e.Error.Message)
+            Return
+        End If
         With UsrDataGrid1
             .BotonExportarVisible = False
             .BotonNuevoVisible = False
@@ -126,8 +130,13 @@ Public Class usrCompras
         End If
 
         If cmbAlmacenes.SelectedValue <> 0 Then
-            ' RunWorkerAsync throws if a previous query is still running.
-            BackgroundWorker1.RunWorkerAsync()
+            ' RunWorkerAsync throws if a previous query is still running, so the user is asked to
+            ' wait.
+            If BackgroundWorker1.IsBusy Then
+                RaiseEvent Mensaje("Se esta procesando una busqueda espere un segundo...")
+            Else
+                BackgroundWorker1.RunWorkerAsync()
+            End If
         End If
 
     End Sub
@@ -135,11 +144,11 @@ Public Class usrCompras
     Private Sub UsrDataGrid1_Imprimir(ByVal dr As System.Windows.Forms.DataGridViewRow) Handles UsrDataGrid1.Imprimir
 
         Try
-            ' Needs a "Compra" cell in the row. Any failure is swallowed and Imprime is not
-            ' raised.
+            ' Needs a "Compra" cell in the row. Any failure is reported through Mensaje and
+            ' Imprime is not raised.
             RaiseEvent Imprime(CompraImprimir(dr.Cells("Compra").Value), Config.Paths.PathReportes & "rptCompra.rdlc")
         Catch ex As Exception
-
+            RaiseEvent Mensaje(ex.Message)
         End Try
     End Sub
 
@@ -150,6 +159,7 @@ Public Class usrCompras
         zona = cmbZonas.SelectedValue
         Dim obj As New frmCatalogo
         obj.ShowDialog()
+        obj.Dispose()
         txtProveedor.Text = strProveedor
         If intProveedor = 0 Then
             txtProveedor.Text = "TODOS"
