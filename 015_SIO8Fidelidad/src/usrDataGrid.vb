@@ -240,17 +240,35 @@ Public Class usrDataGrid
         Dim fil As String = ""
         For Each c As DataGridViewColumn In dgFiltros.Columns
             If c.Name <> "" Then
-                ' Every named column must contain its typed text. Quotes are doubled so they stay
-                ' literal inside the expression.
-                fil = fil & c.Name & " like '%" & Convert.ToString(dgFiltros.Rows(e.RowIndex).Cells(c.Index).Value).Replace("'", "''") & "%' and "
+                ' Every named column with typed text must contain that text. Quotes are doubled
+                ' and wildcard characters bracketed so they stay literal inside the expression.
+                Dim txt As String = Convert.ToString(dgFiltros.Rows(e.RowIndex).Cells(c.Index).Value)
+                If txt <> "" Then
+                    fil = fil & "Convert([" & c.Name.Replace("\", "\\").Replace("]", "\]") & "], 'System.String') like '%" & EscapaLike(txt) & "%' and "
+                End If
             End If
         Next
-        ' Removes the final " and " (5 characters). This assumes the loop added at least one term.
-        fil = fil.Substring(0, fil.Length - 5)
+        ' Removes the final " and " (5 characters) when the loop added at least one term.
+        If fil <> "" Then fil = fil.Substring(0, fil.Length - 5)
         dv.RowFilter = fil
         lblRegistros.Text = "Registros: " & dv.Count
         AcomodaColumnas()
     End Sub
+
+    Private Function EscapaLike(ByVal s As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each ch As Char In s
+            Select Case ch
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(ch).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(ch)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub usrDataGrid_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         AcomodaColumnas()
@@ -258,7 +276,7 @@ Public Class usrDataGrid
     End Sub
 
     Private Sub dgDatos_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDatos.CellClick
-        If dgDatos.Columns(e.ColumnIndex).Name.Contains("btn_") Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso dgDatos.Columns(e.ColumnIndex).Name.Contains("btn_") Then
             RaiseEvent ClickBoton(dgDatos.Columns(e.ColumnIndex).Name, dgDatos.Rows(e.RowIndex))
         End If
 
