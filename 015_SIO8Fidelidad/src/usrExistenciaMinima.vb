@@ -155,7 +155,7 @@ Public Class usrExistenciaMinima
             CargaAlmacenes(cmbZonas.SelectedValue, cmbAlmacen)
             visible_validar(False)
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
     ''' <summary>
@@ -213,7 +213,7 @@ Public Class usrExistenciaMinima
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
