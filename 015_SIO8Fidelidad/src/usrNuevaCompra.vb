@@ -15,6 +15,7 @@ Public Class usrNuevaCompra
     Dim productos As Double = 0
     Dim NumeroCompra As Double = 0
     Dim texto_xml As String = ""
+    Dim recargarProductos As Boolean = False
     Public Event Mensaje(Texto As String)
     Public Event Imprime(Datos As DataTable, RutaReporte As String)
 
@@ -132,12 +133,16 @@ Public Class usrNuevaCompra
                 cmbProducto.DataSource = Nothing
                 cmbAllmacen.Enabled = False
                 cmbProducto.Enabled = False
-                ' If the worker is still busy from a previous zone change, RunWorkerAsync throws
-                ' and the Catch below ends the handler without reloading products.
-                BackgroundWorker1.RunWorkerAsync()
+                ' If the worker is still busy from a previous zone change, the load is repeated
+                ' for the current zone once that run completes.
+                If BackgroundWorker1.IsBusy Then
+                    recargarProductos = True
+                Else
+                    BackgroundWorker1.RunWorkerAsync()
+                End If
             End If
         Catch ex As Exception
-
+            RaiseEvent Mensaje(ex.Message)
         End Try
 
     End Sub
@@ -152,6 +157,11 @@ Public Class usrNuevaCompra
 
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If recargarProductos Then
+            recargarProductos = False
+            BackgroundWorker1.RunWorkerAsync()
+            Exit Sub
+        End If
         cmbProducto.Enabled = True
         cmbProducto.DisplayMember = "Descripcion"
         cmbProducto.ValueMember = "Producto"
@@ -312,12 +322,12 @@ Public Class usrNuevaCompra
     End Sub
 
     Sub leer_xml(Direccion_archivo As String)
-        ' Encoding.Default applies unless a byte-order mark is found. Lines are joined without
-        ' separators, so texto_xml is the file text without line breaks.
-        Dim lector As New StreamReader(Direccion_archivo, System.Text.Encoding.Default, True)
+        ' UTF-8 applies unless a byte-order mark is found. Lines are joined with line breaks,
+        ' so texto_xml keeps the separators between attributes.
+        Dim lector As New StreamReader(Direccion_archivo, System.Text.Encoding.UTF8, True)
         While lector.Peek <> -1
             Dim texto As String = lector.ReadLine()
-            texto_xml = texto_xml & texto
+            texto_xml = texto_xml & texto & vbCrLf
             If String.IsNullOrEmpty(texto) Then
             Else
             End If
@@ -365,9 +375,8 @@ Public Class usrNuevaCompra
                 txtRFCProveedor.Text = Atributo(nodoEmisor.Attributes("rfc"))
             Next
 
-            ' Fills dtProveedores by RFC. With zero rows the supplier is new. With one row it is
-            ' loaded. With more than one, neither branch runs and intProveedor keeps its previous
-            ' value.
+            ' Fills dtProveedores by RFC. With zero rows the supplier is new. With one or more
+            ' rows the last matching registered supplier is loaded.
             BuscaProveedores(zona, "", txtRFCProveedor.Text)
 
             If dtProveedores.Rows.Count <= 0 Then
@@ -376,7 +385,7 @@ Public Class usrNuevaCompra
                 strRFCProveedor = txtRFCProveedor.Text
             End If
 
-            If dtProveedores.Rows.Count = 1 Then
+            If dtProveedores.Rows.Count >= 1 Then
                 Dim dr As DataRow
                 For Each dr In dtProveedores.Rows
                     intProveedor = dr("intProveedor").ToString
@@ -509,6 +518,7 @@ Public Class usrNuevaCompra
         If (intProveedor = 0 And UUID = "") Or (intProveedor = 0 And UUID <> "" And txtRFCProveedor.Text = "") Then
             Dim obj As New frmCatalogo
             obj.ShowDialog()
+            obj.Dispose()
             txtProveedor.Text = strProveedor
             txtRFCProveedor.Text = strRFCProveedor
             txtReferencia.Select()
