@@ -3,6 +3,7 @@ Imports SIO8Fidelidad.wsFidelidad
 Public Class usrNuevoCanje
     Event Mensaje(ByVal Texto As String)
     Event Imprime(ByVal Datos As DataTable, ByVal RutaReporte As String)
+    Private RecargarProductos As Boolean
     Sub Inicio()
         cmbzona2.DisplayMember = "NombreCorto"
         cmbzona2.ValueMember = "Empresa"
@@ -58,7 +59,7 @@ Public Class usrNuevoCanje
         Try
             ' ValidaCanje looks the client up again first, so the balance check uses the current
             ' balance from the service.
-            If ValidaCanje(puntos) Then
+            If ValidaCanje(puntos * Cantidad) Then
                 Resp = ws.InsertaCanje2(CInt(txtcliente.Text), CInt(cmbAlmacen2.SelectedValue), CInt(cmbProducto.SelectedValue), Cantidad, puntos, pesos, IDUsuario, txtComentarios.Text)
                 RaiseEvent Mensaje("Canje # " & Resp & " Guardado Correctamente, Presione Aceptar para Imprimir")
                 ' The redemption is already stored at this point, so if the log or the print fails
@@ -125,9 +126,9 @@ Public Class usrNuevoCanje
             Mensaje.Add("Seleccione una Cantidad Valida")
             Valido = False
         End If
-        ' This fails when all three options are enabled and none is checked, or when the checked
-        ' option was disabled by a later product change.
-        If (rPuntos.Enabled = True And rPuntos.Checked = False And rPuntosPesos.Enabled = True And rPuntosPesos.Checked = False And rPesos.Enabled = True And rPesos.Checked = False) _
+        ' This fails when no option is checked, or when the checked option was disabled by a later
+        ' product change.
+        If (rPuntos.Checked = False And rPuntosPesos.Checked = False And rPesos.Checked = False) _
            Or ((rPuntos.Enabled = False And rPuntos.Checked = True) Or (rPuntosPesos.Enabled = False And rPuntosPesos.Checked = True) Or (rPesos.Enabled = False And rPesos.Checked = True)) Then
             Mensaje.Add("Seleccione un Tipo de Canje Valido")
             Valido = False
@@ -208,8 +209,13 @@ Public Class usrNuevoCanje
             CargaAlmacenes(zona, Me.cmbAlmacen2)
             ' The product list stays disabled until the background load finishes.
             cmbProducto.Enabled = False
-            BackgroundWorker1.RunWorkerAsync()
+            If BackgroundWorker1.IsBusy Then
+                RecargarProductos = True
+            Else
+                BackgroundWorker1.RunWorkerAsync()
+            End If
         Catch ex As Exception
+            RaiseEvent Mensaje(ex.Message)
         End Try
     End Sub
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
@@ -217,6 +223,11 @@ Public Class usrNuevoCanje
         CargaProductos(zona)
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If RecargarProductos Then
+            RecargarProductos = False
+            BackgroundWorker1.RunWorkerAsync()
+            Exit Sub
+        End If
         cmbProducto.Enabled = True
         cmbProducto.DisplayMember = "Descripcion"
         cmbProducto.ValueMember = "Producto"
@@ -225,7 +236,11 @@ Public Class usrNuevoCanje
     Private Sub Txtcliente_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) _
                                                                                       Handles txtcliente.KeyDown
         If e.KeyCode = Keys.Enter AndAlso IsNumeric(txtcliente.Text) Then
-            Call ConsultarSaldoCanje(CInt(txtcliente.Text), CInt(cmbzona2.SelectedValue))
+            Try
+                Call ConsultarSaldoCanje(CInt(txtcliente.Text), CInt(cmbzona2.SelectedValue))
+            Catch ex As OverflowException
+                RaiseEvent Mensaje("Proporcione un numero correcto!")
+            End Try
         End If
     End Sub
     Private Sub Limpiar3()

@@ -193,6 +193,21 @@ Public Class FidelidadTests
             Assert.Equal({"|El Cliente no tiene el Saldo de Puntos necesario"}, Mensajes(Sub() Boton(frm, "Guardar").PerformClick()))
             Assert.Equal(canjes, Ws.ObtenerCanjes(0, 0, 1002, "", Today, Today).Length)
             Assert.Empty(Vistas())
+
+            ' 1001 has the points for one but not for two.
+            Preparar(nc, "1001")
+            CType(M(nc, "txtCantidad"), TextBox).Text = "2"
+            canjes = Ws.ObtenerCanjes(0, 0, 1001, "", Today, Today).Length
+            Assert.Equal({"|El Cliente no tiene el Saldo de Puntos necesario"}, Mensajes(Sub() Boton(frm, "Guardar").PerformClick()))
+            Assert.Equal(canjes, Ws.ObtenerCanjes(0, 0, 1001, "", Today, Today).Length)
+
+            ' A product of one kind of redemption, with none checked, is not given away.
+            Preparar(nc, "3001")
+            CType(M(nc, "cmbProducto"), ComboBox).SelectedValue = "2"
+            CType(M(nc, "rPuntos"), RadioButton).Checked = False
+            canjes = Ws.ObtenerCanjes(0, 0, 3001, "", Today, Today).Length
+            Assert.Equal({"|Seleccione un Tipo de Canje Valido"}, Mensajes(Sub() Boton(frm, "Guardar").PerformClick()))
+            Assert.Equal(canjes, Ws.ObtenerCanjes(0, 0, 3001, "", Today, Today).Length)
         End Using
     End Sub
 
