@@ -56,28 +56,34 @@ Public Class usrPromociones
     End Sub
     Public Sub cambio_zona()
         Try
-            ' Loads warehouses and products only while ModGlobal.zona is nonzero; Inicio sets it
-            ' from cmbZona before the first call, so a zero zone never triggers a load.
+            ' ModGlobal.zona follows cmbZona; a zero zone loads no warehouses or products.
+            ModGlobal.zona = cmbZona.SelectedValue
             If ModGlobal.zona Then
-                ModGlobal.zona = cmbZona.SelectedValue
                 ModGlobal.CargaAlmacenes(ModGlobal.zona, cmbAlmacenDe)
                 ' The product list stays empty and disabled until the background load ends, so no
                 ' product from the previous zone can be picked.
                 cmbProducto.DataSource = Nothing
                 cmbProducto.Enabled = False
-                BackgroundWorker1.RunWorkerAsync()
+                If Not BackgroundWorker1.IsBusy Then
+                    BackgroundWorker1.RunWorkerAsync(ModGlobal.zona)
+                End If
             End If
         Catch ex As Exception
-
+            RaiseEvent Mensaje("Ocurrio un error:" & ex.Message.ToString)
         End Try
 
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        If ModGlobal.zona Then
-            ModGlobal.CargaProductos(ModGlobal.zona)
+        If e.Argument Then
+            ModGlobal.CargaProductos(e.Argument)
         End If
+        e.Result = e.Argument
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error Is Nothing AndAlso Not Object.Equals(e.Result, ModGlobal.zona) AndAlso ModGlobal.zona Then
+            BackgroundWorker1.RunWorkerAsync(ModGlobal.zona)
+            Exit Sub
+        End If
         cmbProducto.Enabled = True
         cmbProducto.DisplayMember = "Descripcion"
         cmbProducto.ValueMember = "Producto"
@@ -178,17 +184,23 @@ Public Class usrPromociones
                 Exit Sub
             End If
         Next
+        Dim insertadas As New List(Of DataRow)
         Try
         ' Every line is inserted under this same number, and the printed report is built from it.
         ultimapromocion = ws.UltimaPromocion()
             For Each fila As DataGridViewRow In dgResultados.Rows
                 ws.InsertaPromocion(cmbAlmacenDe.SelectedValue, fila.Cells(0).Value, fila.Cells(2).Value, IDUsuario, txtComentarios.Text, dtFecha.Value, cboContacto.Text, ultimapromocion, DirectCast(Me.ParentForm, frmFidelidad).Usuario, chkMerma.CheckState)
+                insertadas.Add(CType(fila.DataBoundItem, DataRowView).Row)
             Next
-            RaiseEvent Imprime(PromocionesImprimir(ultimapromocion), ModGlobal.Config.Paths.PathReportes & "rptPromocion.rdlc")
-            ' The detail is cleared only after all inserts and the report succeed; on an error the
-            ' lines stay for another attempt.
+            ' The detail is cleared once all inserts succeed, before the report; on an error only
+            ' the lines not yet inserted stay for another attempt.
             Limpiar()
+            insertadas.Clear()
+            RaiseEvent Imprime(PromocionesImprimir(ultimapromocion), ModGlobal.Config.Paths.PathReportes & "rptPromocion.rdlc")
         Catch ex As Exception
+            For Each insertada As DataRow In insertadas
+                DataTable.Rows.Remove(insertada)
+            Next
             RaiseEvent Mensaje("Ocurrio un error:" & ex.Message.ToString)
 
         End Try
