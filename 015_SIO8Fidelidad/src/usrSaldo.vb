@@ -35,6 +35,7 @@ Public Class usrSaldo
             Me.lblPuntos.Text = Convert.ToInt32(miCliente.Saldo) & " ptos"
         Catch ex As Exception
             Me.lblNombre.Text = "No Existe el Cliente"
+            Me.txtNombre.Text = ""
             Me.lblPuntos.Text = "0 ptos"
         End Try
     End Sub
@@ -50,7 +51,12 @@ Public Class usrSaldo
                 Me.TextBox1.Focus()
                 Exit Sub
             End If
-            ConsultarSaldo(Me.TextBox1.Text)
+            Try
+                ConsultarSaldo(Me.TextBox1.Text)
+            Catch ex As OverflowException
+                MessageBox.Show("Proporcione un numero correcto!")
+                Me.TextBox1.Focus()
+            End Try
         End If
 
     End Sub

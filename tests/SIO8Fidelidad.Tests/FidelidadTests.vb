@@ -124,6 +124,8 @@ Public Class FidelidadTests
             Assert.Equal("No Existe el Cliente", nombre.Text)
             tarjeta.Text = ""
             Assert.Equal({"Proporcione un numero correcto!"}, Mensajes(Sub() Enter(tarjeta)))
+            tarjeta.Text = "99999999999"
+            Assert.Equal({"Proporcione un numero correcto!"}, Mensajes(Sub() Enter(tarjeta)))
 
             ' By name: the catalogue lists who matches; a click on a row takes its card and balance.
             Using t As New Timer With {.Interval = 200}
