@@ -23,6 +23,7 @@ Public Class usrConsultaPromociones
         Try
             CargaAlmacenes(cmbZonas.SelectedValue, cmbAlmacen)
         Catch ex As Exception
+            RaiseEvent Mensaje(ex.Message)
         End Try
     End Sub
 

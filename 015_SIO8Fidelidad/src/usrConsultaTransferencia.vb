@@ -59,7 +59,7 @@ Public Class usrConsultaTransferencia
     Private Sub cmbZonas_SelectedValueChanged(sender As Object, e As System.EventArgs) Handles cmbZonas.SelectedValueChanged
         ' Changing zone reloads both warehouse lists and hides the validation panel, so a transfer
         ' chosen before the change cannot be saved.
-        Try : ModGlobal.CargaAlmacenesCentral(cmbZonas.SelectedValue, Me.cmbAlmacenDe) : ModGlobal.CargaAlmacenes(cmbZonas.SelectedValue, Me.cmbAlmacenA) : visible_validar(False) : Catch ex As Exception : Return : End Try
+        Try : ModGlobal.CargaAlmacenesCentral(cmbZonas.SelectedValue, Me.cmbAlmacenDe) : ModGlobal.CargaAlmacenes(cmbZonas.SelectedValue, Me.cmbAlmacenA) : visible_validar(False) : Catch ex As Exception : RaiseEvent Mensaje(ex.Message) : End Try
     End Sub
     Private Sub Limpiar2()
         'Llimpiar Variables

@@ -7,6 +7,7 @@ Public Class usrTransferencias
     Dim total As Double = 0
     Dim ValidaExistencia As String = ""
     Dim UltimoTraspaso As Double = 0
+    Dim ZonaPendiente As Boolean = False
 
     Public Event Mensaje(Texto As String)
     Public Event Imprime(Datos As DataTable, RutaReporte As String)
@@ -76,22 +77,30 @@ Public Class usrTransferencias
             cmbProducto.DataSource = Nothing
             cmbProducto.Enabled = False
 
-            If Not zona = Nothing Then
-                BackgroundWorker1.RunWorkerAsync()
+            If BackgroundWorker1.IsBusy Then
+                ZonaPendiente = True
+            ElseIf Not zona = Nothing Then
+                BackgroundWorker1.RunWorkerAsync(zona)
             End If
 
         Catch ex As Exception
-
+            RaiseEvent Mensaje(ex.Message)
         End Try
     End Sub
 
 #Region "BackgroundWorker"
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        CargaProductos(zona)
+        CargaProductos(e.Argument)
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If ZonaPendiente Then
+            ZonaPendiente = False
+            If Not zona = Nothing Then BackgroundWorker1.RunWorkerAsync(zona)
+            Exit Sub
+        End If
+
         cmbProducto.Enabled = True
 
         ' Binding happens here because RunWorkerCompleted runs on the UI thread, unlike DoWork.
