@@ -60,7 +60,8 @@ Public Class Form1
             Timer1.Enabled = True
             panelArchivos.Visible = True
         Catch ex As Exception
-
+            FLogs.Escribe("Error:" & ex.Message, FLogs.TipoLogEnum.mnuError)
+            Continua()
         End Try
     End Sub
 
