@@ -4,6 +4,8 @@ Public Class frmBuscar
 
     Private ListaActs() As ServicioWeb.Actualizacion
     Private ListaActsSeleccionadas As New List(Of ServicioWeb.Actualizacion)
+    Private TextoBuscar As String
+    Private ColorSobreBuscar As Color
     ''' <summary>
     ''' Must be True before the form loads; the list's groups and columns are created only then.
     ''' </summary>
@@ -43,6 +45,8 @@ Public Class frmBuscar
         ' The image doubles as a busy flag, so clicks during a search are ignored and
         ' RunWorkerAsync is not called again while it runs.
         If Button1.Image Is Nothing Then
+            TextoBuscar = Button1.Text
+            ColorSobreBuscar = Button1.FlatAppearance.MouseOverBackColor
             Button1.Image = My.Resources.cargando
             Button1.BackColor = Color.White
             Button1.ForeColor = Color.Black
@@ -61,6 +65,15 @@ Public Class frmBuscar
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            Button1.Image = Nothing
+            Button1.BackColor = Color.ForestGreen
+            Button1.ForeColor = Color.White
+            Button1.Text = TextoBuscar
+            Button1.FlatAppearance.MouseOverBackColor = ColorSobreBuscar
+            MessageBox.Show("No se pudieron buscar actualizaciones: " & e.Error.Message)
+            Return
+        End If
         Button1.Visible = False
         Panel1.Visible = False
         ListView1.Visible = True
