@@ -33,7 +33,17 @@ Public Class frmHistorial
         ListView1.Groups.Item("Correctas").Items.Clear()
         ListView1.Groups.Item("Errores").Items.Clear()
         ListView1.Items.Clear()
-        ' The button is enabled and reset to REINSTALAR only when at least one entry came back.
+        ' If the load failed, the button is reset to REINSTALAR so the request can be tried again.
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Historial", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Button2.Text = "REINSTALAR"
+            Button2.Image = Nothing
+            Button2.ForeColor = Color.White
+            Button2.Enabled = True
+            Button2.BackColor = Color.ForestGreen
+        End If
+        ' Otherwise the button is enabled and reset to REINSTALAR only when at least one entry came
+        ' back.
         If ListaActs IsNot Nothing AndAlso ListaActs.Length > 0 Then
             Button2.Text = "REINSTALAR"
             Button2.Image = Nothing
@@ -99,6 +109,9 @@ Public Class frmHistorial
 
 
     Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Historial", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         ' If the reload's service call throws, the list then shows empty rather than the old
         ' entries.
         ListaActs = Nothing
