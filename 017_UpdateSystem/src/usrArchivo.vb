@@ -30,6 +30,7 @@ Public Class usrArchivo
     Property ListaActualizaciones As ServicioWeb.Actualizacion()
     Private ActualizacionActual As Integer
     Private Trabajando As Boolean
+    Private HuboErrores As Boolean
 
     Public Sub Iniciar()
         Me.ProgressBar1.Visible = True
@@ -37,6 +38,7 @@ Public Class usrArchivo
         Me.Label1.Text = ""
         Descargando = True
         ActualizacionActual = 0
+        HuboErrores = False
         ActualizacionesProcesadas = 0
         ActualizacionesProcesando = 0
         ' ListaActualizaciones must be assigned before Iniciar; an empty array goes straight to
@@ -74,6 +76,10 @@ Public Class usrArchivo
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted, BackgroundWorker2.RunWorkerCompleted
         Trabajando = False
+        If e.Error IsNot Nothing Then
+            HuboErrores = True
+            FLogs.Escribe("Error #600:" & e.Error.Message, FLogs.TipoLogEnum.Errores)
+        End If
         ActualizacionActual += 1
         If ActualizacionActual < CantidadActualizaciones Then
             If sender Is BackgroundWorker2 Then
@@ -86,7 +92,11 @@ Public Class usrArchivo
             Me.ProgressBar1.Visible = False
             Me.Label3.Text = ""
             Me.Label2.Text = ""
-            Me.Label1.Text = "Actualizaciones Listas"
+            If HuboErrores Then
+                Me.Label1.Text = "Actualizaciones con errores"
+            Else
+                Me.Label1.Text = "Actualizaciones Listas"
+            End If
         End If
     End Sub
 
