@@ -1,4 +1,5 @@
 Imports System.Text.RegularExpressions
+Imports System.Globalization
 
 ''' <summary>
 ''' Checks one field value against a restriction from the central service. Every path returns a
@@ -235,21 +236,21 @@ Public Class clsValidacion
 
 
                 ' CInt rounds fractional input to the nearest even integer, so 2.5 becomes 2 and
-                ' 3.5 becomes 4. Values outside the Int32 range and DBNull throw and end in the
-                ' Catch.
+                ' 3.5 becomes 4. Values outside the Int32 range, and DBNull when ValidaNulo is not
+                ' set, throw and end in the Catch.
                 Try
 
                     '************************************************
                     'Obtenemos variables de la reestriccion y del
                     'valor
                     '************************************************
-                    Dim numValor As Integer = CInt(Valor)
+                    Dim numValor As Integer = If(Campo.ValidaNulo AndAlso EsNulo(Valor), 0, CInt(Valor))
 
                     '************************************************
                     'Si el valor es nulo no pasa
                     '************************************************
                     If Campo.ValidaNulo Then
-                        If IsDBNull(numValor) Then
+                        If EsNulo(Valor) Then
                             numValor = Campo.ValorSiNulo
                             Resultado.ConError = True
                             Resultado.MensajeError = "El campo es nulo y se sustituyo por " & numValor
@@ -336,10 +337,10 @@ Public Class clsValidacion
                     'Obtenemos variables de la reestriccion y del
                     'valor
                     '************************************************
-                    Dim BolValor As Boolean = CBool(Valor)
+                    Dim BolValor As Boolean = If(Campo.ValidaNulo AndAlso EsNulo(Valor), False, CBool(Valor))
 
                     If Campo.ValidaNulo Then
-                        If IsDBNull(BolValor) Then
+                        If EsNulo(Valor) Then
                             BolValor = Campo.ValorSiNulo
                             Resultado.ConError = True
                             Resultado.MensajeError = "El campo es nulo y se sustituyo por " & BolValor
@@ -371,13 +372,13 @@ Public Class clsValidacion
                     'Obtenemos variables de la reestriccion y del
                     'valor
                     '************************************************
-                    Dim fechaValor As Date = CDate(Valor)
+                    Dim fechaValor As Date = If(Campo.ValidaNulo AndAlso EsNulo(Valor), Date.MinValue, CDate(Valor))
 
                     '************************************************
                     'Si el valor es nulo no pasa
                     '************************************************
                     If Campo.ValidaNulo Then
-                        If IsDBNull(fechaValor) Then
+                        If EsNulo(Valor) Then
                             fechaValor = CType(Campo.ValorSiNulo, Date)
                             Resultado.ConError = True
                             Resultado.MensajeError = "El campo es nulo y se sustituyo por " & fechaValor
@@ -470,16 +471,17 @@ Public Class clsValidacion
                     'valor
                     '************************************************
                     Dim fechaValor As Date
-                    ' Unlike FechaHora, unparseable text does not throw here. TryParse leaves
-                    ' fechaValor at Date.MinValue, and the checks and formatting then run on that
-                    ' date.
-                    Date.TryParse(CStr(Valor), fechaValor)
+                    ' As in FechaHora, unparseable text ends in the Catch. An empty value with
+                    ' ValidaNulo set is left to the null check below.
+                    If Not (Campo.ValidaNulo AndAlso EsNulo(Valor)) AndAlso Not Date.TryParse(CStr(Valor), fechaValor) Then
+                        Throw New FormatException()
+                    End If
 
                     '************************************************
                     'Si el valor es nulo no pasa
                     '************************************************
                     If Campo.ValidaNulo Then
-                        If IsDBNull(fechaValor) Then
+                        If EsNulo(Valor) Then
                             fechaValor = CType(Campo.ValorSiNulo, Date)
                             Resultado.ConError = True
                             Resultado.MensajeError = "El campo es nulo y se sustituyo por " & fechaValor
@@ -572,8 +574,9 @@ Public Class clsValidacion
                     'valor
                     '************************************************
                     Dim DecValor As Decimal
-                    ' Conversion failures, including DBNull, throw and end in the Catch.
-                    DecValor = CDec(Valor)
+                    ' Conversion failures, including DBNull when ValidaNulo is not set, throw and
+                    ' end in the Catch.
+                    DecValor = If(Campo.ValidaNulo AndAlso EsNulo(Valor), 0D, CDec(Valor))
 
                     ' Truncation runs before rounding, so with both flags set the rounding finds
                     ' no extra digits and has no effect. For example, 2.678 with 2 decimals
@@ -593,7 +596,7 @@ Public Class clsValidacion
                     'Si el valor es nulo no pasa
                     '************************************************
                     If Campo.ValidaNulo Then
-                        If IsDBNull(DecValor) Then
+                        If EsNulo(Valor) Then
                             DecValor = Campo.ValorSiNulo
                             Resultado.ConError = True
                             Resultado.MensajeError = "El campo es nulo y se sustituyo por " & DecValor
@@ -681,6 +684,10 @@ Public Class clsValidacion
 
     End Function
 
+    Private Shared Function EsNulo(ByVal Valor As Object) As Boolean
+        Return Valor Is Nothing OrElse IsDBNull(Valor) OrElse (TypeOf Valor Is String AndAlso CStr(Valor) = "")
+    End Function
+
     ''' <summary>
     ''' Cuts Valor to Decimales digits after the point without rounding, moving toward zero. For
     ''' example, 12.3456 with 2 becomes 12.34, and -1.239 becomes -1.23. A value with fewer decimal
@@ -688,9 +695,9 @@ Public Class clsValidacion
     ''' </summary>
     Private Shared Function Truncar(ByVal Valor As Decimal, ByVal Decimales As Integer) As Decimal
         Dim resultado As Decimal
-        ' The split relies on CStr writing the decimal part after a "." character. Text without
-        ' that character is treated as having no decimals.
-        Dim strvalor As String = CStr(Valor)
+        ' The split relies on the invariant culture writing the decimal part after a "."
+        ' character. Text without that character is treated as having no decimals.
+        Dim strvalor As String = Valor.ToString(CultureInfo.InvariantCulture)
         Dim Valores() As String = strvalor.Split(".")
         Dim DblResult As String
         If Valores.Length > 1 Then
@@ -706,7 +713,7 @@ Public Class clsValidacion
         End If
         ' Converting back from text keeps the digits left in the string, trailing zeros included,
         ' so 12.3000 with 2 gives 12.30.
-        resultado = CDec(DblResult)
+        resultado = Decimal.Parse(DblResult, CultureInfo.InvariantCulture)
         Return resultado
 
 

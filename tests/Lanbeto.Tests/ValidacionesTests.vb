@@ -87,7 +87,7 @@ Public Class ValidacionesTests
         f.FormatoFecha = "yyyy/MM/dd"
         Assert.Equal("2024/05/01", clsValidacion.Validar("2024-05-01", f).Valor)
         Assert.True(clsValidacion.Validar("1999-12-31", f).ConError)
-        Assert.True(clsValidacion.Validar("no es fecha", f).ConError)   ' read as Date.MinValue
+        Assert.True(clsValidacion.Validar("no es fecha", f).ConError)   ' not a date: a type error
     End Sub
 
     <Fact>
