@@ -34,8 +34,8 @@ Partial Public Class frmFacturasE
                 ' service.
                 If Transacciones.Count > 0 Then
                     '=== Agregando encabezado
-                    Dim firena As New wsFactura.FacturaEnc
-                    With firena
+                    Dim encabezado As New wsFactura.FacturaEnc
+                    With encabezado
                         .LetraFolio = Empresa_Actual.LetraEfectivo
                         .NoEmpresa = Empresa_Actual.NoEmpresa
                         .NombreEmpresa = Empresa_Actual.NombreEmpresa
@@ -131,9 +131,9 @@ Partial Public Class frmFacturasE
                     ' Header amounts start at 0 and are replaced here by the sums of the line
                     ' amounts. For example, line totals of 100.00 and 50.50 give a header Total of
                     ' 150.50.
-                    firena.MontoIVA = MontoIVA
-                    firena.Subtotal = Subtotal
-                    firena.Total = Total
+                    encabezado.MontoIVA = MontoIVA
+                    encabezado.Subtotal = Subtotal
+                    encabezado.Total = Total
 
                     '=== Guardar
                     Dim resp As wsFactura.Resultado = New wsFactura.Resultado
@@ -141,9 +141,9 @@ Partial Public Class frmFacturasE
                     ' call is made.
                     FLogs.Escribe(clientecredito_actual.ClienteWelridor & "-" & Area & "-" & Empresa_Actual.IntEstacion & "-" & clientecredito_actual.DiasDeCredito, FLogs.TipoLogEnum.DEBUG)
                     If Lugar = 2 Then
-                        resp = ws.GuardaFacturaOtros(firena, fact, clientecredito_actual.ClienteWelridor, Area, Empresa_Actual.IntEstacion, clientecredito_actual.DiasDeCredito)
+                        resp = ws.GuardaFacturaOtros(encabezado, fact, clientecredito_actual.ClienteWelridor, Area, Empresa_Actual.IntEstacion, clientecredito_actual.DiasDeCredito)
                     Else
-                        resp = ws.GuardaFacturaCredito(firena, fact, clientecredito_actual.ClienteWelridor, Area, Empresa_Actual.IntEstacion, clientecredito_actual.DiasDeCredito)
+                        resp = ws.GuardaFacturaCredito(encabezado, fact, clientecredito_actual.ClienteWelridor, Area, Empresa_Actual.IntEstacion, clientecredito_actual.DiasDeCredito)
                     End If
 
                     ' A Codigo of 0 means the service saved the invoice. The folio letter, number
