@@ -332,7 +332,7 @@ Partial Public Class frmFacturasE
         btn = New MonthCalendar With {.Dock = DockStyle.Fill, .Margin = New Padding(0)}
         frm = New Form With {.TopLevel = False, .FormBorderStyle = FormBorderStyle.None, .Size = New Size(228, 165), .Padding = New Padding(0)}
         frm.Controls.Add(btn)
-        Dim contenedor As Control = If(CType(Me.ParentForm, Control), Me)
+        Dim contenedor As Control = If(Me.ParentForm, Me)
         contenedor.Controls.Add(frm)
         frm.Location = contenedor.PointToClient(locacion)
         frm.Show()
