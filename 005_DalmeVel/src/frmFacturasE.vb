@@ -550,7 +550,7 @@ Partial Public Class frmFacturasE
 
     Private Sub txtRFC_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtRFC.KeyDown
         If e.KeyCode = Keys.Enter Then
-            cliente = ws.ObtieneCliente(txtRFC.Text.Trim.ToUpper, 0, 0)
+            cliente = ws.ObtieneCliente(txtRFC.Text.Trim.ToUpper, 0, TipoBusqueda.RFC)
             ' The credit answer is a pipe-separated string. A first field of 1 allows credit at
             ' this station, and the second field becomes Area.
             credito = ws.ValidaClienteCredito(cliente.ClienteUnico, emp.IntZona, emp.IntEstacion).Split("|"c)
@@ -577,7 +577,7 @@ Partial Public Class frmFacturasE
             busqueda.Filtros = lista
             busqueda.Campo_Retorno = "RFC"
             If busqueda.ShowDialog = Windows.Forms.DialogResult.OK Then
-                cliente = ws.ObtieneCliente(busqueda.Valor, 0, 0)
+                cliente = ws.ObtieneCliente(busqueda.Valor, 0, TipoBusqueda.RFC)
                 credito = ws.ValidaClienteCredito(cliente.ClienteUnico, emp.IntZona, emp.IntEstacion).Split("|"c)
                 If Not cliente.RFC Is Nothing AndAlso cliente.RFC <> "" Then
                     If credito(0) = 1 Then

@@ -287,7 +287,7 @@ Partial Public Class frmFacturasE
     ''' The customer shown on the customer screen, as the service has it.
     ''' </summary>
     Private Function ClienteMostrado() As wsFactura.Cliente
-        Cliente_Actual = ws.ObtieneClienteGARRIDOR(DatosCliente.txtRFC_CL.Text, 0, 0)
+        Cliente_Actual = ws.ObtieneClienteGARRIDOR(DatosCliente.txtRFC_CL.Text, 0, ctrCliente.TipoBusqueda.RFC)
         Return Cliente_Actual
     End Function
 
