@@ -1,4 +1,0 @@
-Partial Class frmFacturasE
-    Inherits RG.Controls.frmPlantilla
-
-End Class
