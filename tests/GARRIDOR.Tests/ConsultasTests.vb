@@ -345,11 +345,11 @@ Public Class ConsultasTests
                              Dim fila = Array.FindIndex(ws.ObtenerCodigos(2), Function(x) x.Codigo = de)
                              ctr.GetType().GetMethod("dgCodigos_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctr, {Nothing, New DataGridViewCellEventArgs(0, fila)})
                          End Sub
-            editar("7500000000017", "7500000000093")
+            editar("7500000000024", "7500000000093")
             Dim codigos = ws.ObtenerCodigos(2).Select(Function(x) x.Codigo).ToList()
             Assert.Contains("7500000000093", codigos)
-            Assert.DoesNotContain("7500000000017", codigos)
-            editar("7500000000093", "7500000000017")   ' the stand-in's code back
+            Assert.DoesNotContain("7500000000024", codigos)
+            editar("7500000000093", "7500000000024")   ' the stand-in's last code back, so the order stays
         End Using
     End Sub
 End Class
