@@ -83,9 +83,15 @@ Public Class frmPopUpAnexo
             If FechaValida Then .FecNacCon = CDate(Format(Me.dtpFecha.Value, "yyyy-MM-dd"))
         End With
         ' The old record is removed before the new one is added; if AgregarAnexo throws, the
-        ' client is left with no stored record and the form stays open.
+        ' stored record is put back and the form stays open.
+        Dim Anterior As wsFactura.ClienteAnexo = ws.ObtenerAnexo(Anexo_Actual.IDCliente)
         ws.QuitaAnexo(Anexo_Actual.IDCliente)
-        ws.AgregarAnexo(Anexo_Actual)
+        Try
+            ws.AgregarAnexo(Anexo_Actual)
+        Catch
+            ws.AgregarAnexo(Anterior)
+            Throw
+        End Try
         MyBase.DialogResult = Windows.Forms.DialogResult.OK
         MyBase.Close()
     End Sub

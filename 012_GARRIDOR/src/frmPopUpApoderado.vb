@@ -106,9 +106,15 @@ Public Class frmPopUpApoderado
         End With
 
         ' The old representative is removed before the new one is added; if AgregarApoderado then
-        ' throws, the removal stays and the client is left with none.
+        ' throws, the stored one is put back.
+        Dim Anterior As wsFactura.Apoderado = Me.ws.ObtenerApoderado(Me.Apoderado_Actual.IDCliente)
         Me.ws.QuitaApoderado(Me.Apoderado_Actual.IDCliente)
-        Me.ws.AgregarApoderado(Me.Apoderado_Actual)
+        Try
+            Me.ws.AgregarApoderado(Me.Apoderado_Actual)
+        Catch
+            Me.ws.AgregarApoderado(Anterior)
+            Throw
+        End Try
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()

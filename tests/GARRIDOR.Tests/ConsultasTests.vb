@@ -36,6 +36,40 @@ Public Class ConsultasTests
         End Sub
     End Class
 
+    ''' <summary>The service client of a pop-up: its first call of one method fails as a dropped connection would.</summary>
+    Private Class ServicioSinAlta
+        Inherits wsFactura.wsFactura
+        Public Metodo As String
+        Protected Overrides Function GetWebResponse(request As Net.WebRequest) As Net.WebResponse
+            If Metodo IsNot Nothing AndAlso request.Headers("SOAPAction").Contains(Metodo) Then
+                Metodo = Nothing
+                request.Abort()
+                Throw New Net.WebException("Se perdio la conexion")
+            End If
+            Return MyBase.GetWebResponse(request)
+        End Function
+    End Class
+
+    ''' <summary>Opens a pop-up from the bar, types in one box and saves while the add call fails; returns the error.</summary>
+    Private Shared Function GuardarSinAlta(c As Cerrador, frm As frmFacturasE, opcion As String, caja As String, metodo As String) As Exception
+        Dim fallo As Exception = Nothing
+        c.Dialogo = Sub(f)
+                        Dim texto = Buscar(Of TextBox)(f, Function(x) x.Name = caja)
+                        If fallo IsNot Nothing OrElse texto Is Nothing Then Exit Sub
+                        f.GetType().GetField("ws", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, New ServicioSinAlta With {.Metodo = metodo})
+                        texto.Text = "OTRO"
+                        Try
+                            f.GetType().GetMethod("CtrBarraMenus1_Guardar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                        Catch ex As TargetInvocationException
+                            fallo = ex.InnerException
+                        End Try
+                        f.Close()
+                    End Sub
+        Boton(frm, opcion)
+        c.Dialogo = Nothing
+        Return fallo
+    End Function
+
     ''' <summary>A button of the window's toolbar, or the item of its "..." menu when it does not fit.</summary>
     Private Shared Function BotonBarra(frm As frmFacturasE, texto As String) As Action
         Dim barra = Buscar(Of RG.Controls.ctrBarraMenusDinamico)(frm)
@@ -323,8 +357,15 @@ Public Class ConsultasTests
                             f.GetType().GetMethod("CtrBarraMenus1_Guardar", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
                         End Sub
             Boton(frm, "Anexo")
-            Assert.Equal(nacionalidad, Campo(Of wsFactura.wsFactura)(frm, "ws").ObtenerAnexo(2).Nacionalidad)
+            Dim ws = Campo(Of wsFactura.wsFactura)(frm, "ws")
+            Assert.Equal(nacionalidad, ws.ObtenerAnexo(2).Nacionalidad)
             Assert.True(HayBoton(frm, "Apoderado"))
+
+            ' The add failing after the removal (a dropped connection): the stored record stays.
+            Assert.IsType(Of Net.WebException)(GuardarSinAlta(c, frm, "Anexo", "txtNacionalidad", "AgregarAnexo"))
+            Assert.Equal(nacionalidad, ws.ObtenerAnexo(2).Nacionalidad)
+            Assert.IsType(Of Net.WebException)(GuardarSinAlta(c, frm, "Apoderado", "txtNombre", "AgregarApoderado"))
+            Assert.Equal("MARIA", ws.ObtenerApoderado(2).Nombre)
         End Using
     End Sub
 
