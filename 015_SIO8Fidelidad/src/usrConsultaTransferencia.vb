@@ -90,6 +90,8 @@ Public Class usrConsultaTransferencia
         End Try
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' Traspasos answers Nothing when the query fails; the grid then keeps what it showed.
+        If ModGlobal.dtb Is Nothing Then RaiseEvent Mensaje("Error: No se pudo realizar la consulta de traspasos") : Exit Sub
         'Antes de configurar el grid, vamos a deshabilitar la exportacion de la clase usrDataGrid
         With UsrDataGrid1
             .BotonExportarVisible = False : .BotonNuevoVisible = False

@@ -87,6 +87,8 @@ Public Class usrExistenciaMinima
             For Each dr1 In UsrDataGrid1.dgDatos.Rows()
 
                 resultado = ws.InsertaAjuste(cmbAlmacen.SelectedValue, dr1.Cells("NOPRODUCTO").Value, dr1.Cells("REVISION").Value, IDUsuario, ultimoajuste)
+                ' Only "1" counts as success; any other result stops the save before the report.
+                If "1" <> resultado Then Throw New Exception("El ajuste del producto:" & dr1.Cells("PRODUCTO").Value & " no se guardo! (" & resultado & ")")
 
             Next
 

@@ -647,8 +647,10 @@ Namespace wsFidelidad
             End SyncLock
         End Function
 
-        ''' <summary>A line of the count: the stock becomes the counted quantity; the difference is kept.</summary>
+        ''' <summary>A line of the count: the stock becomes the counted quantity; the difference is kept. "1" = saved;
+        ''' a count below zero is refused with its reason.</summary>
         Public Function InsertaAjuste(intAlmacen As Integer, Producto As Integer, Cantidad As Integer, intUsuario As Integer, intID As Integer) As String Implements IwsFidelidad.InsertaAjuste
+            If Cantidad < 0 Then Return "La existencia no puede ser negativa"
             SyncLock Candado
                 Dim e = Existencia(intAlmacen, Producto)
                 D.Ajustes.Add(New AjusteFidelidad With {.IDAjuste = intID, .Almacen = intAlmacen, .Producto = Producto, .Cantidad = Cantidad,

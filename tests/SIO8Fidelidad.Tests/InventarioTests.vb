@@ -270,6 +270,21 @@ Public Class InventarioTests
             Assert.Equal({"Se marco como recibida la transferencia de productos"}, Mensajes(Sub() CType(M(ct, "cmdGuardar"), Button).PerformClick()))
             Dim recibido = Ws.ObtenerTraspasos(10, 11, Today, Today, 1).Single(Function(x) x.intTransferencia = numero)
             Assert.Equal("ADMIN", recibido.strUsuarioRecibio)
+
+            ' The service out of reach: the error is shown and the grid keeps what it showed.
+            Dim filas = CType(M(grid, "dgDatos"), DataGridView).Rows.Count
+            Dim url = Ws.Url
+            Ws.Url = "http://127.0.0.1:1/wsFidelidad.asmx"
+            Try
+                Assert.Equal({"Error: No se pudo realizar la consulta de traspasos"}, Mensajes(Sub()
+                                                                                                  Boton(frm, "Consultar").PerformClick()
+                                                                                                  Esperar(Function() Not CType(M(ct, "BackgroundWorker1"), ComponentModel.BackgroundWorker).IsBusy)
+                                                                                                  Application.DoEvents()
+                                                                                              End Sub))
+            Finally
+                Ws.Url = url
+            End Try
+            Assert.Equal(filas, CType(M(grid, "dgDatos"), DataGridView).Rows.Count)
         End Using
     End Sub
 
@@ -335,6 +350,14 @@ Public Class InventarioTests
             Dim linea = vista.Datos.Rows.Cast(Of DataRow)().Single(Function(r) CInt(r("IDAjuste")) = id AndAlso CInt(r("intProducto")) = 1)
             Assert.Equal(7, linea("cantidad"))
             Assert.Equal(7 - antes, linea("Ajuste"))
+
+            ' A count the service refuses: the save stops with its reason and prints no report.
+            CType(M(em, "cmbAlmacen"), ComboBox).SelectedValue = "11"
+            Seleccionar(grid, "NOPRODUCTO", 1).Cells("REVISION").Value = "-1"
+            Dim textos = Mensajes(Sub() Boton(frm, "Revision").PerformClick())
+            Assert.EndsWith("no se guardo! (La existencia no puede ser negativa)", textos.Last())
+            Assert.Empty(Vistas())
+            Assert.Equal(7, Existencia(11, 1))
         End Using
     End Sub
 
