@@ -200,6 +200,8 @@ Public Class clsSQL
             ' the caller gets Nothing rather than a partly filled table.
             RE = F
         Catch ex As Exception
+            ' A failed fill still detaches the parameters, so the next call can attach them again.
+            da?.SelectCommand.Parameters.Clear()
             x.genera_excepcion("022", "Funcion: EjecutarSentencia", ex.Message)
         End Try
         Desconectar()
@@ -250,6 +252,7 @@ Public Class clsSQL
             RE = F
 
         Catch ex As Exception
+            da?.SelectCommand.Parameters.Clear()
             x.genera_excepcion("022", "Funcion: EjecutarSentencia", ex.Message)
         End Try
         Desconectar()
@@ -287,6 +290,7 @@ Public Class clsSQL
             cmd.Parameters.Clear()
             cmd.Dispose()
         Catch ex As Exception
+            cmd.Parameters.Clear()
             Desconectar()
             x.genera_excepcion("010", "Funcion: EjecutarSentencia", ex.Message)
         End Try
@@ -321,6 +325,7 @@ Public Class clsSQL
             cmd.Parameters.Clear()
             cmd.Dispose()
         Catch ex As Exception
+            cmd.Parameters.Clear()
             x.genera_excepcion("009", "Funcion: EjecutarSentenciaDirecto", ex.Message)
         End Try
         Desconectar()
@@ -620,6 +625,7 @@ Public Class clsOLEDB
             ' the handler returns.
             RE = F
         Catch ex As Exception
+            da?.SelectCommand.Parameters.Clear()
             x.genera_excepcion("022", "Funcion: ObtieneDatatable", ex.Message)
         End Try
         Desconectar()
@@ -656,6 +662,7 @@ Public Class clsOLEDB
             RE = SQLReader
             cmd.Parameters.Clear()
         Catch ex As Exception
+            cmd.Parameters.Clear()
             Desconectar()
             x.genera_excepcion("010", "Funcion: ObtieneDataReader", ex.Message)
         End Try
@@ -687,6 +694,7 @@ Public Class clsOLEDB
             cmd.ExecuteNonQuery()
             cmd.Parameters.Clear()
         Catch ex As Exception
+            cmd.Parameters.Clear()
             x.genera_excepcion("009", "Funcion: EjecutarSentenciaDirecto", ex.Message)
         End Try
         Desconectar()
