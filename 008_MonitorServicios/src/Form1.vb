@@ -93,9 +93,9 @@ Public Class Form1
                            Handles MyBase.Load
         Dim _AuthenticationToken As New wsMonitorInternet.Authentication
 
-        _AuthenticationToken.User = "admin"
+        _AuthenticationToken.User = My.Settings.UsuarioServicio
 
-        _AuthenticationToken.Password = "YOUR_PASSWORD"
+        _AuthenticationToken.Password = My.Settings.PasswordServicio
 
         ' The token travels as a SOAP header on every call made through ws, including the calls
         ' from the background workers.

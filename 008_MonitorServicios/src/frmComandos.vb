@@ -65,8 +65,8 @@ Public Class frmComandos
 
     Private Sub frmComandos_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Dim auth As New wsMonitorInternet.Authentication
-        auth.User = "admin"
-        auth.Password = "<password>"
+        auth.User = My.Settings.UsuarioServicio
+        auth.Password = My.Settings.PasswordServicio
         ' Load runs before any button can be clicked, so every web service call carries these
         ' credentials.
         ws.AuthenticationValue = auth

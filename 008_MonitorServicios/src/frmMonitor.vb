@@ -51,8 +51,8 @@ Public Class frmMonitor
         If obj.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             If Usuario <> "" Then
                 Dim au As New wsMonitorInternet.Authentication
-                au.User = "admin"
-                au.Password = "YOUR_SERVICE_PASSWORD"
+                au.User = My.Settings.UsuarioServicio
+                au.Password = My.Settings.PasswordServicio
                 ' Must precede the Carga calls: the services list is fetched synchronously right
                 ' away, and the timers and workers started next use the same proxy.
                 ws.AuthenticationValue = au

@@ -15,8 +15,8 @@ Public Class usrServiceV2
         End Get
         Set(ByVal value As wsMonitorInternet.clsServicio)
             Dim Authentication As New wsMonitorInternet.Authentication
-            Authentication.User = "admin"
-            Authentication.Password = "YOUR_PASSWORD"
+            Authentication.User = My.Settings.UsuarioServicio
+            Authentication.Password = My.Settings.PasswordServicio
             ws.AuthenticationValue = Authentication
             _Servicio = value
             lblServicio.Text = _Servicio.Servicio

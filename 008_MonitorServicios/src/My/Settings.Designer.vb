@@ -3,7 +3,7 @@ Option Explicit On
 
 Namespace My
 
-    ''' <summary>The address of the wsMonitorInternet service and Form1's refresh intervals (seconds).</summary>
+    ''' <summary>The address of the wsMonitorInternet service, its sign-in and Form1's refresh intervals (seconds).</summary>
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
@@ -45,6 +45,23 @@ Namespace My
         Public ReadOnly Property RutaTemporal() As String
             Get
                 Return CType(Me("RutaTemporal"), String)
+            End Get
+        End Property
+
+        ''' <summary>The user and password of the service's Authentication header; the password is kept in the
+        ''' program's config alone.</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("admin")>
+        Public ReadOnly Property UsuarioServicio() As String
+            Get
+                Return CType(Me("UsuarioServicio"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute()>
+        Public ReadOnly Property PasswordServicio() As String
+            Get
+                Return CType(Me("PasswordServicio"), String)
             End Get
         End Property
     End Class
