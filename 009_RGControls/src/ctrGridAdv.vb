@@ -32,7 +32,8 @@ Public Class ctrGridAdv
     End Property
     Public ReadOnly Property IndexSeleccionado As Object
         Get
-            ' This needs at least one selected cell, or SelectedCells(0) throws.
+            ' -1 when no cell is selected, as ctrGrid answers for an empty grid.
+            If dgValores.SelectedCells.Count = 0 Then Return -1
             Return dgValores.SelectedCells(0).RowIndex
         End Get
     End Property
